@@ -1,0 +1,65 @@
+Partial Class TimerFrm
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents Panel5 As System.Windows.Forms.Panel
+    Friend WithEvents Label1 As System.Windows.Forms.Label
+    Friend WithEvents Label20 As System.Windows.Forms.Label
+    Friend WithEvents PanelCabin1 As System.Windows.Forms.Panel
+    Friend WithEvents PanelCabin6 As System.Windows.Forms.Panel
+    Friend WithEvents PanelCabin11 As System.Windows.Forms.Panel
+    Friend WithEvents PanelCabin16 As System.Windows.Forms.Panel
+    Friend WithEvents PanelCabin2 As System.Windows.Forms.Panel
+    Friend WithEvents PanelCabin3 As System.Windows.Forms.Panel
+    Friend WithEvents PanelCabin4 As System.Windows.Forms.Panel
+    Friend WithEvents PanelCabin5 As System.Windows.Forms.Panel
+    Friend WithEvents PanelCabin12 As System.Windows.Forms.Panel
+    Friend WithEvents PanelCabin7 As System.Windows.Forms.Panel
+    Friend WithEvents PanelCabin18 As System.Windows.Forms.Panel
+    Friend WithEvents PanelCabin13 As System.Windows.Forms.Panel
+    Friend WithEvents PanelCabin8 As System.Windows.Forms.Panel
+    Friend WithEvents PanelCabin19 As System.Windows.Forms.Panel
+    Friend WithEvents PanelCabin14 As System.Windows.Forms.Panel
+    Friend WithEvents PanelCabin9 As System.Windows.Forms.Panel
+    Friend WithEvents PanelCabin20 As System.Windows.Forms.Panel
+    Friend WithEvents PanelCabin15 As System.Windows.Forms.Panel
+    Friend WithEvents PanelCabin10 As System.Windows.Forms.Panel
+    Friend WithEvents Panel22 As System.Windows.Forms.Panel
+    Friend WithEvents Panel23 As System.Windows.Forms.Panel
+    Friend WithEvents Panel24 As System.Windows.Forms.Panel
+    Friend WithEvents Panel25 As System.Windows.Forms.Panel
+    Private WithEvents LinkLblCabin1 As System.Windows.Forms.LinkLabel
+    Private WithEvents LinkLblCabin6 As System.Windows.Forms.LinkLabel
+    Private WithEvents LinkLblCabin11 As System.Windows.Forms.LinkLabel
+    Private WithEvents LinkLblCabin16 As System.Windows.Forms.LinkLabel
+    Private WithEvents LinkLblCabin2 As System.Windows.Forms.LinkLabel
+    Private WithEvents LinkLblCabin3 As System.Windows.Forms.LinkLabel
+    Private WithEvents LinkLblCabin4 As System.Windows.Forms.LinkLabel
+    Private WithEvents LinkLblCabin5 As System.Windows.Forms.LinkLabel
+    Private WithEvents LinkLblCabin7 As System.Windows.Forms.LinkLabel
+    Private WithEvents LinkLblCabin8 As System.Windows.Forms.LinkLabel
+    Private WithEvents LinkLblCabin9 As System.Windows.Forms.LinkLabel
+    Private WithEvents LinkLblCabin12 As System.Windows.Forms.LinkLabel
+    Private WithEvents LinkLblCabin18 As System.Windows.Forms.LinkLabel
+    Private WithEvents LinkLblCabin13 As System.Windows.Forms.LinkLabel
+    Private WithEvents LinkLblCabin19 As System.Windows.Forms.LinkLabel
+    Private WithEvents LinkLblCabin14 As System.Windows.Forms.LinkLabel
+    Private WithEvents LinkLblCabin20 As System.Windows.Forms.LinkLabel
+    Private WithEvents LinkLblCabin15 As System.Windows.Forms.LinkLabel
+    Private WithEvents LinkLblCabin10 As System.Windows.Forms.LinkLabel
+    Friend WithEvents LblDurationCabin1 As System.Windows.Forms.Label
+    Friend WithEvents LblTimeCabin1 As System.Windows.Forms.Label
+    Friend WithEvents Label5 As System.Windows.Forms.Label
+    Friend WithEvents Label4 As System.Windows.Forms.Label
+    Friend WithEvents LblNameCabin1 As System.Windows.Forms.Label
+    Friend WithEvents Label2 As System.Windows.Forms.Label
+    Friend WithEvents LblDurationCabin2 As System.Windows.Forms.Label
+    Friend WithEvents LblTimeCabin2 As System.Windows.Forms.Label
+    Friend WithEvents Label10 As System.Windows.Forms.Label
+    Friend WithEvents Label11 As System.Windows.Forms.Label
+    Friend WithEvents LblNameCabin2 As System.Windows.Forms.Label
+    Friend WithEvents Label13 As System.Windows.Forms.Label
+    Friend WithEvents LblDurationCabin3 As System.Windows.Forms.Label
+    Friend WithEvents LblTimeCabin3 As System.Windows.Forms.Label
+    Friend WithEvents Label16 As System.Windows.Forms.Label
+
+End Class
