@@ -112,4 +112,57 @@ Partial Public Class EntryFrm2
             MsgBox(ex.Message, MsgBoxStyle.Critical, "Serial-No Error...")
         End Try
     End Sub
+    ''' <summary>
+    ''' Prints this form's record, as MainFrm's Print > Selected prints the selected one.
+    ''' </summary>
+    Private Sub LinkLabel2_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkLabel2.LinkClicked
+        Me.Cursor = Cursors.WaitCursor
+        Dim MyReport As New ReportDocument
+        Dim myTableLogonInfo As CrystalDecisions.Shared.TableLogOnInfo
+        Dim myConnectionInfo As New CrystalDecisions.Shared.ConnectionInfo
+        Try
+            With OleCn
+                If .State <> ConnectionState.Open Then
+                    .ConnectionString = StrConnection()
+                    .Open()
+                End If
+            End With
+        Catch ex As Exception
+            MessageBox.Show(ex.Message, "Message", MessageBoxButtons.OK, MessageBoxIcon.Information)
+        End Try
+
+        Try
+            MyReport.Load(My.Application.Info.DirectoryPath + "\Reports\Report1.rpt")
+            With myConnectionInfo
+                .ServerName = Application.StartupPath + "\BackUp\Printmaker11.Accdb"
+                .DatabaseName = Application.StartupPath + "\BackUp\Printmaker11.Accdb"
+                .UserID = ""
+                .Password = ""
+            End With
+            For Each myTable As Table In MyReport.Database.Tables
+                myTableLogonInfo = myTable.LogOnInfo
+                myTableLogonInfo.ConnectionInfo = myConnectionInfo
+                myTable.ApplyLogOnInfo(myTableLogonInfo)
+            Next
+
+            Dim cmd As New OleDb.OleDbCommand("Select SerialNo,CabinNo,Dat,CustomerName,ID_Proof,LoginTime,LogoutTime,Duration,Amount,Particular from Table1 where SerialNo = ?", OleCn)
+            cmd.Parameters.AddWithValue("@SerialNo", txtSerialNo.Text)
+            Dim da As New OleDb.OleDbDataAdapter(cmd)
+            Dim ds As New DataSet
+            da.Fill(ds, "Table1")
+            MyReport.SetDataSource(ds)
+
+            Reports.CrystalReportViewer1.ReportSource = MyReport
+            Reports.GroupBox1.Visible = False
+            Reports.cmdPrint.Visible = False
+            Reports.cmdRefresh.Visible = False
+            Reports.cmdExit.Visible = False
+            Reports.Show()
+            OleCn.Close()
+        Catch ex As Exception
+            MsgBox(ex.Message, MsgBoxStyle.Critical, "Print Report Error...")
+        Finally
+            Me.Cursor = Cursors.Default
+        End Try
+    End Sub
 End Class

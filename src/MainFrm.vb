@@ -316,7 +316,7 @@ Public Class MainFrm
             ' If no row has that serial, nothing is read and the dialog is not shown.
             If objdrSetup.Read() Then
                 'Load the dialogState
-                Dim EditFrm As New EditFrm
+                Dim EditFrm As New EntryFrm2
 
                 EditFrm.WindowState = FormWindowState.Normal
 
