@@ -426,6 +426,9 @@ Public Class MainFrm
 
 
             RecordsSelection1.ShowDialog()
+            ' Under Mono the dialog disables this form while it is open, so its own
+            ' cmdRefresh.PerformClick() does nothing there; the grid is refreshed here.
+            cmdRefresh.PerformClick()
 
 
         Catch ex As Exception
@@ -443,6 +446,9 @@ Public Class MainFrm
             RecordsSelection2.TxtLastDate.Value = Today
 
             RecordsSelection2.ShowDialog()
+            ' Under Mono the dialog disables this form while it is open, so its own
+            ' cmdRefresh.PerformClick() does nothing there; the grid is refreshed here.
+            cmdRefresh.PerformClick()
 
         Catch ex As Exception
 
