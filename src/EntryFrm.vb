@@ -48,17 +48,16 @@ Public Class EntryFrm
     ''' <summary>
     ''' The next serial number is the SerialNo of the last row plus one. With a last SerialNo of
     ''' "41", the string is converted to a number and added, giving 42. This relies on the ORDER BY
-    ''' in SNoNavigation putting the largest number last.
+    ''' in SNoNavigation putting the largest number last. An empty table gives 1.
     ''' </summary>
     Public Sub serialnogenerate()
         SNoNavigation()
         Dim serialno As Object
         Dim count As Integer = 0
         Try
-            ' When the table is empty, count is -1 and Rows(-1) throws. The Catch shows the error
-            ' and leaves txtSerialNo unchanged.
+            ' When the table is empty, count is -1 and there is no last row.
             count = Dst.Tables("Table1").rows.count - 1
-            serialno = Dst.Tables("Table1").Rows(count)("SerialNo").ToString + 1
+            If count = -1 Then serialno = 1 Else serialno = Dst.Tables("Table1").Rows(count)("SerialNo").ToString + 1
             txtSerialNo.Text = serialno
         Catch ex As Exception
             MsgBox(ex.Message, MsgBoxStyle.Critical, "Auto Genrate Serial-No Error...")
@@ -175,15 +174,15 @@ Public Class EntryFrm
                 FrmOleDbParameterDate.Value = txtDate.Text.ToString
                 Sqlcommand.Parameters.Add(FrmOleDbParameterDate)
 
-                FrmOleDbParameterCustomerName = New OleDbParameter("@CustomerName", OleDbType.VarChar, 20)
+                FrmOleDbParameterCustomerName = New OleDbParameter("@CustomerName", OleDbType.VarChar, 255)
                 FrmOleDbParameterCustomerName.Value = txtName.Text.ToString
                 Sqlcommand.Parameters.Add(FrmOleDbParameterCustomerName)
 
-                FrmOleDbParametercommand = New OleDbParameter("@ID_Proof", OleDbType.VarChar, 20)
+                FrmOleDbParametercommand = New OleDbParameter("@ID_Proof", OleDbType.VarChar, 255)
                 FrmOleDbParametercommand.Value = TxtIDProof.Text.ToString
                 Sqlcommand.Parameters.Add(FrmOleDbParametercommand)
 
-                FrmOleDbParameterAds = New OleDbParameter("@Particular", OleDbType.VarChar, 20)
+                FrmOleDbParameterAds = New OleDbParameter("@Particular", OleDbType.VarChar, 255)
                 FrmOleDbParameterAds.Value = TxtParticular.Text.ToString
                 Sqlcommand.Parameters.Add(FrmOleDbParameterAds)
 
@@ -450,7 +449,7 @@ Public Class EntryFrm
                 System.Windows.Forms.MessageBox.Show(ex.Message.ToString, "Data Error")
             End Try
         Catch ex As Exception
-
+            System.Windows.Forms.MessageBox.Show(ex.Message.ToString, "Data Error")
         End Try
     End Sub
     ''' <summary>

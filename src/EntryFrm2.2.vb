@@ -38,11 +38,11 @@ Partial Public Class EntryFrm2
             DatParaam.Value = txtDate.Text.ToString
             Cmd.Parameters.Add(DatParaam)
 
-            Dim CusNameParam As New OleDbParameter("@CustomerName", OleDbType.VarChar, 20)
+            Dim CusNameParam As New OleDbParameter("@CustomerName", OleDbType.VarChar, 255)
             CusNameParam.Value = txtName.Text.ToString
             Cmd.Parameters.Add(CusNameParam)
 
-            Dim IDProofParam As New OleDbParameter("@ID_Proof", OleDbType.VarChar, 20)
+            Dim IDProofParam As New OleDbParameter("@ID_Proof", OleDbType.VarChar, 255)
             IDProofParam.Value = TxtIDProof.Text.ToString
             Cmd.Parameters.Add(IDProofParam)
 
@@ -62,12 +62,12 @@ Partial Public Class EntryFrm2
             AmountParam.Value = TxtAmount.Text.ToString
             Cmd.Parameters.Add(AmountParam)
 
-            Dim ParticularParam As New OleDbParameter("@Particular", OleDbType.VarChar, 20)
+            Dim ParticularParam As New OleDbParameter("@Particular", OleDbType.VarChar, 255)
             ParticularParam.Value = TxtParticular.Text.ToString
             Cmd.Parameters.Add(ParticularParam)
 
-            ' The serial number is sent as the box's text.
-            Dim SerialNoParam As New OleDbParameter("@SerialNo", SqlDbType.BigInt)
+            ' The serial number is an integer parameter, given the box's text.
+            Dim SerialNoParam As New OleDbParameter("@SerialNo", OleDbType.Integer)
             SerialNoParam.Value = txtSerialNo.Text.ToString
             Cmd.Parameters.Add(SerialNoParam)
 

@@ -48,12 +48,11 @@ Partial Public Class EntryFrm2
             Dim x As Object
             Dim myNumb As Integer
 
-            ' x keeps only the last row's value. With no ORDER BY, that is whichever row the
-            ' provider returns last.
+            ' x keeps the highest value, in whatever order the provider returns the rows.
             While reader.Read()
-                x = reader.Item(0)
+                If CDbl(reader.Item(0)) > CDbl(x) Then x = reader.Item(0)
             End While
-            ' Proposes the last row's value plus one, e.g. 41 gives "42". An empty table leaves x
+            ' Proposes the highest value plus one, e.g. 41 gives "42". An empty table leaves x
             ' Nothing, which CDbl reads as 0, giving "1". A fractional value such as 41.5 fails
             ' TryParse and leaves the box unchanged.
             If Integer.TryParse(CDbl(x) + 1, myNumb) Then
@@ -63,6 +62,8 @@ Partial Public Class EntryFrm2
             OleCn.Close()
         Catch ex As Exception
             MsgBox(ex.Message, MsgBoxStyle.Critical, "Auto Genrate Serial-No Error...")
+        Finally
+            OleCn.Close()
         End Try
     End Sub
     Private Function RequiredEntry() As Boolean

@@ -21,12 +21,16 @@ Public Class Form1
                 ' OleDb binds ? placeholders by position, so FirstDate must be added before
                 ' LastDate; BETWEEN includes both end dates.
                 Dim da As New OleDb.OleDbDataAdapter("select * from Table1 where [Dat] between ? and ?", OleCn)
-                ' The picker text goes in its dd/MM/yyyy custom format.
-                da.SelectCommand.Parameters.AddWithValue("@FirstDate", Me.txtFirstDate.Text)
-                da.SelectCommand.Parameters.AddWithValue("@LastDate", Me.TxtLastDate.Text)
+                ' The pickers' dates go as Date values, so they compare as dates.
+                da.SelectCommand.Parameters.AddWithValue("@FirstDate", Me.txtFirstDate.Value.Date)
+                da.SelectCommand.Parameters.AddWithValue("@LastDate", Me.TxtLastDate.Value.Date)
                 Dim ds As New DataSet
                 da.Fill(ds, "table1")
-                ' The count shown is the number of rows the select returned.
+                Dim cmd As New OleDb.OleDbCommand("Delete From Table1 where [Dat] between ? and ?", OleCn)
+                cmd.Parameters.AddWithValue("@FirstDate", Me.txtFirstDate.Value.Date)
+                cmd.Parameters.AddWithValue("@LastDate", Me.TxtLastDate.Value.Date)
+                cmd.ExecuteNonQuery()
+                ' The count shown is the number of rows the select returned before the delete.
                 MsgBox("( " & CStr(Me.BindingContext(ds, "Table1").Count) & " ) Records Deleted Successfully", MsgBoxStyle.Information, "Records Deleted")
                 OleCn.Close()
 
@@ -35,6 +39,8 @@ Public Class Form1
             Catch ex As Exception
                 MessageBox.Show(ex.Message.ToString, "Deletion Error")
                 Exit Sub
+            Finally
+                OleCn.Close()
             End Try
         End If
     End Sub
@@ -43,6 +49,7 @@ Public Class Form1
         ' Timer1 reads this label back as the start time on every tick.
         LblTimeCabin1.Text = Now.ToLongTimeString.ToString
         TxtLogoutTimeCabin1.Enabled = True
+        TimerCabin1.Enabled = True
         Timer1.Enabled = True
 
     End Sub
@@ -58,8 +65,9 @@ Public Class Form1
             LoginTime = CDate(LblTimeCabin1.Text)
             Dim CurrentTime As Date
             ' The long time string drops the date, so both values share one base date. Example:
-            ' login 10:15:00, now 11:30:20 gives 01:15:20; after midnight it turns negative.
+            ' login 10:15:00, now 11:30:20 gives 01:15:20; after midnight, now is on the next day.
             CurrentTime = CDate(Now.ToLongTimeString.ToString)
+            If CurrentTime < LoginTime Then CurrentTime = CurrentTime.AddDays(1)
             Dim TimeDiff As New TimeSpan
             TimeDiff = CurrentTime - LoginTime
             LblDurationCabin1.Text = TimeDiff.ToString

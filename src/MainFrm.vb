@@ -109,9 +109,9 @@ Public Class MainFrm
     Private Sub PrintmakerGridView_CellClick(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles PrintmakerGridView.CellClick
 
         ' Marking applies only when the first column has an empty header. With any other layout,
-        ' clicks are ignored here.
+        ' clicks are ignored here, as are clicks on the header row (row index -1).
         If PrintmakerGridView.Columns.Item(0).HeaderText = "" Then
-            If e.ColumnIndex = 0 Then
+            If e.ColumnIndex = 0 And e.RowIndex >= 0 Then
                 ' Flips the check in the grid first. The branches below then write that new state
                 ' to RecSelection.
                 If Me.PrintmakerGridView.SelectedCells.Item(0).Value = False Then
@@ -332,7 +332,7 @@ Public Class MainFrm
 
                 EditFrm.txtName.Text = UCase(objdrSetup.Item(3)).ToString
 
-                EditFrm.txtIDProof.Text = UCase(objdrSetup.Item(4)).ToString
+                EditFrm.txtIDProof.Text = UCase(objdrSetup.Item(4).ToString)
 
                 EditFrm.txtLogin.Text = objdrSetup.Item(5).ToString
 
@@ -342,7 +342,7 @@ Public Class MainFrm
 
                 EditFrm.TxtAmount.Text = objdrSetup.Item(8).ToString
 
-                EditFrm.TxtParticular.Text = UCase(objdrSetup.Item(9)).ToString
+                EditFrm.TxtParticular.Text = UCase(objdrSetup.Item(9).ToString)
 
                 ' The reader and connection stay open while the edit dialog is shown. They are
                 ' closed only after it returns.
@@ -356,7 +356,8 @@ Public Class MainFrm
 
 
         Catch ex As Exception
-
+            OleCn.Close()
+            MsgBox(ex.Message, MsgBoxStyle.Critical, "Error...")
         End Try
 
     End Sub
@@ -381,7 +382,7 @@ Public Class MainFrm
                 Try
                     Dim strDelTable As String = "Delete From Table1 where [SerialNo]=@SerialNo"
                     Dim delTable As OleDbCommand = New OleDbCommand(strDelTable, OleCn)
-                    Dim paramSerialNo As OleDbParameter = New OleDbParameter("@SerialNo", SqlDbType.Int)
+                    Dim paramSerialNo As OleDbParameter = New OleDbParameter("@SerialNo", OleDbType.Integer)
                     paramSerialNo.Value = Me.PrintmakerGridView.SelectedCells.Item(0).Value.ToString
 
 
@@ -396,6 +397,7 @@ Public Class MainFrm
                         MsgBox("Record Deleted Successfully", MsgBoxStyle.Information, "Record Deleted")
                         cmdRefresh.PerformClick()
                     Else
+                        OleCn.Close()
                         MsgBox("Record Deletion Failed ", MsgBoxStyle.Critical, "Deletion Failed")
                         Exit Sub
                     End If
@@ -529,6 +531,7 @@ Public Class MainFrm
 
         Catch ex As Exception
             Me.Cursor = Cursors.Default
+            OleCn.Close()
             MsgBox(ex.Message, MsgBoxStyle.Critical, "Print Report Error...")
 
         End Try
@@ -747,6 +750,7 @@ Public Class MainFrm
 
         Catch ex As Exception
             Me.Cursor = Cursors.Default
+            OleCn.Close()
             MsgBox(ex.Message, MsgBoxStyle.Critical, "Print Report Error...")
 
         End Try
@@ -861,6 +865,7 @@ Public Class MainFrm
 
             Catch ex As Exception
                 Me.Cursor = Cursors.Default
+                OleCn.Close()
                 MsgBox(ex.Message, MsgBoxStyle.Critical, "Print Report Error...")
 
             End Try

@@ -203,6 +203,8 @@ Public Class RecordsSelection1
                     Me.Cursor = Cursors.Default
                     MsgBox(ex.Message, MsgBoxStyle.Critical, "Print Report Error...")
                 End Try
+            Else
+                Me.Cursor = Cursors.Default
             End If
         End If
     End Sub

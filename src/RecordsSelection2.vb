@@ -33,16 +33,16 @@ Public Class RecordsSelection2
                         ' afterwards. ExecuteNonQuery's count is only used as a nonzero test.
                         AD = New OleDbDataAdapter("select * from Table1 where [Dat] between  ? and ?", OleCn)
                         ' OLE DB ignores parameter names and binds by position, so these must be
-                        ' added in the same order as the ? marks. The values are the pickers' text
-                        ' in dd/MM/yyyy form, not Date values.
-                        AD.SelectCommand.Parameters.AddWithValue("@FirstDate", txtFirstDate.Text)
-                        AD.SelectCommand.Parameters.AddWithValue("@LastDate", TxtLastDate.Text)
+                        ' added in the same order as the ? marks. The values are the pickers'
+                        ' dates as Date values, so they compare as dates.
+                        AD.SelectCommand.Parameters.AddWithValue("@FirstDate", txtFirstDate.Value.Date)
+                        AD.SelectCommand.Parameters.AddWithValue("@LastDate", TxtLastDate.Value.Date)
                         Ds = New DataSet
                         AD.Fill(Ds, "table1")
                         MyStr = "Delete From Table1 where [Dat] between ? and ?"
                         CMD = New OleDbCommand(MyStr, OleCn)
-                        CMD.Parameters.AddWithValue("@FirstDate", txtFirstDate.Text)
-                        CMD.Parameters.AddWithValue("@LastDate", TxtLastDate.Text)
+                        CMD.Parameters.AddWithValue("@FirstDate", txtFirstDate.Value.Date)
+                        CMD.Parameters.AddWithValue("@LastDate", TxtLastDate.Value.Date)
                         ' The Integer result converts to Boolean, so zero rows deleted takes the
                         ' failure branch.
                         If CMD.ExecuteNonQuery() Then
@@ -86,7 +86,7 @@ Public Class RecordsSelection2
         Me.Cursor = Cursors.WaitCursor
 
         ' CBFormState is hidden, so its text must be set to "Print" before this click. Any other
-        ' value does nothing.
+        ' value only restores the cursor.
         If CBFormState.Text = "Print" Then
 
             Dim Report As New CrystalDecisions.CrystalReports.Engine.ReportDocument
@@ -128,8 +128,8 @@ Public Class RecordsSelection2
 
                 Sqlstr = "Select SerialNo,CabinNo,Dat,CustomerName,ID_Proof,LoginTime,LogoutTime,Duration,Amount,Particular from Table1 where Dat between ? and ? Order by SerialNo "
                 MyCmd = New OleDbCommand(Sqlstr, OleCn)
-                MyCmd.Parameters.AddWithValue("@FirstDate", txtFirstDate.Text)
-                MyCmd.Parameters.AddWithValue("@LastDate", TxtLastDate.Text)
+                MyCmd.Parameters.AddWithValue("@FirstDate", txtFirstDate.Value.Date)
+                MyCmd.Parameters.AddWithValue("@LastDate", TxtLastDate.Value.Date)
                 MyAd = New OleDbDataAdapter(MyCmd)
                 Ds = New DataSet
                 MyAd.Fill(Ds, "Table1")
@@ -153,6 +153,8 @@ Public Class RecordsSelection2
                 MsgBox(ex.Message, MsgBoxStyle.Critical, "Print Report Error...")
             End Try
 
+        Else
+            Me.Cursor = Cursors.Default
         End If
 
     End Sub

@@ -73,8 +73,8 @@ Partial Public Class TimerFrm
                     ' the logout form is not shown.
                     add3.txtDate.Value = UCase(rdr.Item(2)).ToString
                     add3.txtName.Text = UCase(rdr.Item(3)).ToString
-                    add3.TxtIDProof.Text = UCase(rdr.Item(4)).ToString
-                    add3.TxtParticular.Text = UCase(rdr.Item(5)).ToString
+                    add3.TxtIDProof.Text = UCase(rdr.Item(4).ToString)
+                    add3.TxtParticular.Text = UCase(rdr.Item(5).ToString)
                     ' The login time and duration are copied from the labels, so the duration is
                     ' the one written at the last tick and is not recomputed at this moment.
                     add3.TxtLogin.Text = LblTimeCabin1.Text
@@ -87,10 +87,11 @@ Partial Public Class TimerFrm
                     EntryFrm.ShowDialog()
                 End If
                 ' These run only after the modal dialogs close. An exception earlier in the block
-                ' skips them and leaves the connection open.
+                ' skips them, and the Catch closes the connection instead.
                 OleCn.Close()
                 rdr.Close()
             Catch ex As Exception
+                OleCn.Close()
                 MessageBox.Show(ex.Message, "User-Logout Error:", MessageBoxButtons.OK, MessageBoxIcon.Error)
             End Try
         End If
@@ -109,9 +110,10 @@ Partial Public Class TimerFrm
             Dim fividate As Date = CType(LblTimeCabin1.Text, Date)
             ' Now is formatted as a long time string and parsed back, so it carries only the time
             ' of day. If the label also holds only a time, the date parts cancel in the
-            ' subtraction. Example: start 10:15:30 and now 11:47:05 give 01:31:35. Across midnight
-            ' the result is negative: start 23:50:00 and now 00:10:00 give -23:40:00.
+            ' subtraction. Example: start 10:15:30 and now 11:47:05 give 01:31:35. A time of day
+            ' before the start is on the next day: start 23:50:00 and now 00:10:00 give 00:20:00.
             Dim sectime As Date = CType(Now.ToLongTimeString.ToString, Date)
+            If sectime < fividate Then sectime = sectime.AddDays(1)
             Dim duration As TimeSpan = (sectime - fividate)
             LblDurationCabin1.Text = duration.ToString
 
@@ -133,6 +135,7 @@ Partial Public Class TimerFrm
 
             Dim fividate As Date = CType(LblTimeCabin2.Text, Date)
             Dim sectime As Date = CType(Now.ToLongTimeString.ToString, Date)
+            If sectime < fividate Then sectime = sectime.AddDays(1)
             Dim duration As TimeSpan = (sectime - fividate)
             LblDurationCabin2.Text = duration.ToString
 
@@ -150,6 +153,7 @@ Partial Public Class TimerFrm
 
             Dim fividate As Date = CType(LblTimeCabin3.Text, Date)
             Dim sectime As Date = CType(Now.ToLongTimeString.ToString, Date)
+            If sectime < fividate Then sectime = sectime.AddDays(1)
             Dim duration As TimeSpan = (sectime - fividate)
             LblDurationCabin3.Text = duration.ToString
 
@@ -167,6 +171,7 @@ Partial Public Class TimerFrm
 
             Dim fividate As Date = CType(LblTimeCabin4.Text, Date)
             Dim sectime As Date = CType(Now.ToLongTimeString.ToString, Date)
+            If sectime < fividate Then sectime = sectime.AddDays(1)
             Dim duration As TimeSpan = (sectime - fividate)
             LblDurationCabin4.Text = duration.ToString
 
@@ -184,6 +189,7 @@ Partial Public Class TimerFrm
 
             Dim fividate As Date = CType(LblTimeCabin5.Text, Date)
             Dim sectime As Date = CType(Now.ToLongTimeString.ToString, Date)
+            If sectime < fividate Then sectime = sectime.AddDays(1)
             Dim duration As TimeSpan = (sectime - fividate)
             LblDurationCabin5.Text = duration.ToString
 
@@ -201,6 +207,7 @@ Partial Public Class TimerFrm
 
             Dim fividate As Date = CType(LblTimeCabin6.Text, Date)
             Dim sectime As Date = CType(Now.ToLongTimeString.ToString, Date)
+            If sectime < fividate Then sectime = sectime.AddDays(1)
             Dim duration As TimeSpan = (sectime - fividate)
             LblDurationCabin6.Text = duration.ToString
         Catch ex As Exception
@@ -217,6 +224,7 @@ Partial Public Class TimerFrm
 
             Dim fividate As Date = CType(LblTimeCabin7.Text, Date)
             Dim sectime As Date = CType(Now.ToLongTimeString.ToString, Date)
+            If sectime < fividate Then sectime = sectime.AddDays(1)
             Dim duration As TimeSpan = (sectime - fividate)
             LblDurationCabin7.Text = duration.ToString
 
@@ -234,6 +242,7 @@ Partial Public Class TimerFrm
 
             Dim fividate As Date = CType(LblTimeCabin8.Text, Date)
             Dim sectime As Date = CType(Now.ToLongTimeString.ToString, Date)
+            If sectime < fividate Then sectime = sectime.AddDays(1)
             Dim duration As TimeSpan = (sectime - fividate)
             LblDurationCabin8.Text = duration.ToString
 
@@ -251,6 +260,7 @@ Partial Public Class TimerFrm
 
             Dim fividate As Date = CType(LblTimeCabin9.Text, Date)
             Dim sectime As Date = CType(Now.ToLongTimeString.ToString, Date)
+            If sectime < fividate Then sectime = sectime.AddDays(1)
             Dim duration As TimeSpan = (sectime - fividate)
             LblDurationCabin9.Text = duration.ToString
 
@@ -268,6 +278,7 @@ Partial Public Class TimerFrm
 
             Dim fividate As Date = CType(LblTimeCabin10.Text, Date)
             Dim sectime As Date = CType(Now.ToLongTimeString.ToString, Date)
+            If sectime < fividate Then sectime = sectime.AddDays(1)
             Dim duration As TimeSpan = (sectime - fividate)
             LblDurationCabin10.Text = duration.ToString
 
@@ -285,6 +296,7 @@ Partial Public Class TimerFrm
 
             Dim fividate As Date = CType(LblTimeCabin11.Text, Date)
             Dim sectime As Date = CType(Now.ToLongTimeString.ToString, Date)
+            If sectime < fividate Then sectime = sectime.AddDays(1)
             Dim duration As TimeSpan = (sectime - fividate)
             LblDurationCabin11.Text = duration.ToString
 
@@ -302,6 +314,7 @@ Partial Public Class TimerFrm
 
             Dim fividate As Date = CType(LblTimeCabin12.Text, Date)
             Dim sectime As Date = CType(Now.ToLongTimeString.ToString, Date)
+            If sectime < fividate Then sectime = sectime.AddDays(1)
             Dim duration As TimeSpan = (sectime - fividate)
             LblDurationCabin12.Text = duration.ToString
 
@@ -319,6 +332,7 @@ Partial Public Class TimerFrm
 
             Dim fividate As Date = CType(LblTimeCabin13.Text, Date)
             Dim sectime As Date = CType(Now.ToLongTimeString.ToString, Date)
+            If sectime < fividate Then sectime = sectime.AddDays(1)
             Dim duration As TimeSpan = (sectime - fividate)
             LblDurationCabin13.Text = duration.ToString
 
@@ -336,6 +350,7 @@ Partial Public Class TimerFrm
 
             Dim fividate As Date = CType(LblTimeCabin14.Text, Date)
             Dim sectime As Date = CType(Now.ToLongTimeString.ToString, Date)
+            If sectime < fividate Then sectime = sectime.AddDays(1)
             Dim duration As TimeSpan = (sectime - fividate)
             LblDurationCabin14.Text = duration.ToString
 
@@ -353,6 +368,7 @@ Partial Public Class TimerFrm
 
             Dim fividate As Date = CType(LblTimeCabin15.Text, Date)
             Dim sectime As Date = CType(Now.ToLongTimeString.ToString, Date)
+            If sectime < fividate Then sectime = sectime.AddDays(1)
             Dim duration As TimeSpan = (sectime - fividate)
             LblDurationCabin15.Text = duration.ToString
 
@@ -370,6 +386,7 @@ Partial Public Class TimerFrm
 
             Dim fividate As Date = CType(LblTimeCabin16.Text, Date)
             Dim sectime As Date = CType(Now.ToLongTimeString.ToString, Date)
+            If sectime < fividate Then sectime = sectime.AddDays(1)
             Dim duration As TimeSpan = (sectime - fividate)
             LblDurationCabin16.Text = duration.ToString
 
@@ -387,6 +404,7 @@ Partial Public Class TimerFrm
 
             Dim fividate As Date = CType(LblTimeCabin17.Text, Date)
             Dim sectime As Date = CType(Now.ToLongTimeString.ToString, Date)
+            If sectime < fividate Then sectime = sectime.AddDays(1)
             Dim duration As TimeSpan = (sectime - fividate)
             LblDurationCabin17.Text = duration.ToString
 
@@ -404,6 +422,7 @@ Partial Public Class TimerFrm
 
             Dim fividate As Date = CType(LblTimeCabin18.Text, Date)
             Dim sectime As Date = CType(Now.ToLongTimeString.ToString, Date)
+            If sectime < fividate Then sectime = sectime.AddDays(1)
             Dim duration As TimeSpan = (sectime - fividate)
             LblDurationCabin18.Text = duration.ToString
 
@@ -421,6 +440,7 @@ Partial Public Class TimerFrm
 
             Dim fividate As Date = CType(LblTimeCabin19.Text, Date)
             Dim sectime As Date = CType(Now.ToLongTimeString.ToString, Date)
+            If sectime < fividate Then sectime = sectime.AddDays(1)
             Dim duration As TimeSpan = (sectime - fividate)
             LblDurationCabin19.Text = duration.ToString
 
@@ -438,6 +458,7 @@ Partial Public Class TimerFrm
 
             Dim fividate As Date = CType(LblTimeCabin20.Text, Date)
             Dim sectime As Date = CType(Now.ToLongTimeString.ToString, Date)
+            If sectime < fividate Then sectime = sectime.AddDays(1)
             Dim duration As TimeSpan = (sectime - fividate)
             LblDurationCabin20.Text = duration.ToString
 
@@ -494,8 +515,8 @@ Partial Public Class TimerFrm
                     add3.txtSerialNo.Text = UCase(rdr.Item(0)).ToString
                     add3.txtDate.Value = UCase(rdr.Item(2)).ToString
                     add3.txtName.Text = UCase(rdr.Item(3)).ToString
-                    add3.TxtIDProof.Text = UCase(rdr.Item(4)).ToString
-                    add3.TxtParticular.Text = UCase(rdr.Item(5)).ToString
+                    add3.TxtIDProof.Text = UCase(rdr.Item(4).ToString)
+                    add3.TxtParticular.Text = UCase(rdr.Item(5).ToString)
                     add3.TxtLogin.Text = LblTimeCabin2.Text
                     add3.txtLogout.Text = Now.ToLongTimeString.ToString
                     add3.TxtDuration.Text = LblDurationCabin2.Text
@@ -508,6 +529,7 @@ Partial Public Class TimerFrm
                 OleCn.Close()
                 rdr.Close()
             Catch ex As Exception
+                OleCn.Close()
                 MessageBox.Show(ex.Message, "User-Logout Error:", MessageBoxButtons.OK, MessageBoxIcon.Error)
             End Try
         End If

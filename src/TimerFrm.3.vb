@@ -74,15 +74,16 @@ Partial Public Class TimerFrm
                     Dim Cont As New EntryFrm2
                     Cont.WindowState = FormWindowState.Normal
                     Cont.CBFormState.Text = "3"
-                    ' A DBNull in any of these columns cannot convert to String, so the error is
-                    ' shown below and the logout form is not opened.
+                    ' A DBNull in the serial, date or name cannot convert to String, so the error
+                    ' is shown below and the logout form is not opened. An empty ID proof or
+                    ' particular shows as blank.
                     Cont.txtSerialNo.Text = UCase(Rdr(0)).ToString
                     ' The date is turned into upper-case text before being assigned to Value, so
                     ' it goes through an implicit conversion from string in the current culture.
                     Cont.txtDate.Value = UCase(Rdr(2)).ToString
                     Cont.txtName.Text = UCase(Rdr(3)).ToString
-                    Cont.TxtIDProof.Text = UCase(Rdr(4)).ToString
-                    Cont.TxtParticular.Text = UCase(Rdr(5)).ToString
+                    Cont.TxtIDProof.Text = UCase(Rdr(4).ToString)
+                    Cont.TxtParticular.Text = UCase(Rdr(5).ToString)
                     ' Login time and duration come from the labels kept by this cabin's timer, not
                     ' from the database row.
                     Cont.TxtLogin.Text = LblTimeCabin3.Text
@@ -107,14 +108,14 @@ Partial Public Class TimerFrm
                 End If
 
 
-                ' These lines are skipped when anything above throws, which leaves OleCn open; the
-                ' State check then reuses it on the next click.
+                ' These lines are skipped when anything above throws; the Catch then closes OleCn.
                 OleCn.Close()
                 Rdr.Close()
 
             Catch ex As Exception
                 ' This catches query failures, null columns, date conversion failures and errors
                 ' raised while either dialog is open.
+                OleCn.Close()
                 MessageBox.Show(ex.Message, "User-Logout Error:", MessageBoxButtons.OK, MessageBoxIcon.Error)
             End Try
 
@@ -179,8 +180,8 @@ Partial Public Class TimerFrm
                     Cont.txtSerialNo.Text = UCase(Rdr(0)).ToString
                     Cont.txtDate.Value = UCase(Rdr(2)).ToString
                     Cont.txtName.Text = UCase(Rdr(3)).ToString
-                    Cont.TxtIDProof.Text = UCase(Rdr(4)).ToString
-                    Cont.TxtParticular.Text = UCase(Rdr(5)).ToString
+                    Cont.TxtIDProof.Text = UCase(Rdr(4).ToString)
+                    Cont.TxtParticular.Text = UCase(Rdr(5).ToString)
                     Cont.TxtLogin.Text = LblTimeCabin4.Text
                     Cont.txtLogout.Text = Now.ToLongTimeString.ToString
                     Cont.TxtDuration.Text = LblDurationCabin4.Text
@@ -201,6 +202,7 @@ Partial Public Class TimerFrm
                 Rdr.Close()
 
             Catch ex As Exception
+                OleCn.Close()
                 MessageBox.Show(ex.Message, "User-Logout Error:", MessageBoxButtons.OK, MessageBoxIcon.Error)
             End Try
 
@@ -264,8 +266,8 @@ Partial Public Class TimerFrm
                     Cont.txtSerialNo.Text = UCase(Rdr(0)).ToString
                     Cont.txtDate.Value = UCase(Rdr(2)).ToString
                     Cont.txtName.Text = UCase(Rdr(3)).ToString
-                    Cont.TxtIDProof.Text = UCase(Rdr(4)).ToString
-                    Cont.TxtParticular.Text = UCase(Rdr(5)).ToString
+                    Cont.TxtIDProof.Text = UCase(Rdr(4).ToString)
+                    Cont.TxtParticular.Text = UCase(Rdr(5).ToString)
                     Cont.TxtLogin.Text = LblTimeCabin5.Text
                     Cont.txtLogout.Text = Now.ToLongTimeString.ToString
                     Cont.TxtDuration.Text = LblDurationCabin5.Text
@@ -286,6 +288,7 @@ Partial Public Class TimerFrm
                 Rdr.Close()
 
             Catch ex As Exception
+                OleCn.Close()
                 MessageBox.Show(ex.Message, "User-Logout Error:", MessageBoxButtons.OK, MessageBoxIcon.Error)
             End Try
 
@@ -349,8 +352,8 @@ Partial Public Class TimerFrm
                     Cont.txtSerialNo.Text = UCase(Rdr(0)).ToString
                     Cont.txtDate.Value = UCase(Rdr(2)).ToString
                     Cont.txtName.Text = UCase(Rdr(3)).ToString
-                    Cont.TxtIDProof.Text = UCase(Rdr(4)).ToString
-                    Cont.TxtParticular.Text = UCase(Rdr(5)).ToString
+                    Cont.TxtIDProof.Text = UCase(Rdr(4).ToString)
+                    Cont.TxtParticular.Text = UCase(Rdr(5).ToString)
                     Cont.TxtLogin.Text = LblTimeCabin6.Text
                     Cont.txtLogout.Text = Now.ToLongTimeString.ToString
                     Cont.TxtDuration.Text = LblDurationCabin6.Text
@@ -371,6 +374,7 @@ Partial Public Class TimerFrm
                 Rdr.Close()
 
             Catch ex As Exception
+                OleCn.Close()
                 MessageBox.Show(ex.Message, "User-Logout Error:", MessageBoxButtons.OK, MessageBoxIcon.Error)
             End Try
 
@@ -434,8 +438,8 @@ Partial Public Class TimerFrm
                     Cont.txtSerialNo.Text = UCase(Rdr(0)).ToString
                     Cont.txtDate.Value = UCase(Rdr(2)).ToString
                     Cont.txtName.Text = UCase(Rdr(3)).ToString
-                    Cont.TxtIDProof.Text = UCase(Rdr(4)).ToString
-                    Cont.TxtParticular.Text = UCase(Rdr(5)).ToString
+                    Cont.TxtIDProof.Text = UCase(Rdr(4).ToString)
+                    Cont.TxtParticular.Text = UCase(Rdr(5).ToString)
                     Cont.TxtLogin.Text = LblTimeCabin7.Text
                     Cont.txtLogout.Text = Now.ToLongTimeString.ToString
                     Cont.TxtDuration.Text = LblDurationCabin7.Text
@@ -456,6 +460,7 @@ Partial Public Class TimerFrm
                 Rdr.Close()
 
             Catch ex As Exception
+                OleCn.Close()
                 MessageBox.Show(ex.Message, "User-Logout Error:", MessageBoxButtons.OK, MessageBoxIcon.Error)
             End Try
 

@@ -64,8 +64,8 @@ Partial Public Class TimerFrm
                     EntryFrm2.txtSerialNo.Text = UCase(Reader(0)).ToString
                     EntryFrm2.txtDate.Value = UCase(Reader(2)).ToString
                     EntryFrm2.txtName.Text = UCase(Reader(3)).ToString
-                    EntryFrm2.TxtIDProof.Text = UCase(Reader(4)).ToString
-                    EntryFrm2.TxtParticular.Text = UCase(Reader(5)).ToString
+                    EntryFrm2.TxtIDProof.Text = UCase(Reader(4).ToString)
+                    EntryFrm2.TxtParticular.Text = UCase(Reader(5).ToString)
                     ' Login time and duration are read from this cabin's labels at the moment of
                     ' the click. The timer keeps running behind the dialog, so later ticks do not
                     ' reach this form.
@@ -81,11 +81,12 @@ Partial Public Class TimerFrm
                     EntryFrm.CBFormState.SelectedItem = "8"
                     EntryFrm.ShowDialog()
                 End If
-                ' This line is reached only if nothing above threw. On an error the connection and
-                ' reader are left as they were.
+                ' This line is reached only if nothing above threw. On an error the Catch closes
+                ' the connection, and with it the reader.
                 OleCn.Close()
                 Reader.Close()
             Catch ex As Exception
+                OleCn.Close()
                 MessageBox.Show(ex.Message, "User-Logout Error:", MessageBoxButtons.OK, MessageBoxIcon.Error)
 
             End Try
@@ -135,8 +136,8 @@ Partial Public Class TimerFrm
                     EntryFrm2.txtSerialNo.Text = UCase(Reader(0)).ToString
                     EntryFrm2.txtDate.Value = UCase(Reader(2)).ToString
                     EntryFrm2.txtName.Text = UCase(Reader(3)).ToString
-                    EntryFrm2.TxtIDProof.Text = UCase(Reader(4)).ToString
-                    EntryFrm2.TxtParticular.Text = UCase(Reader(5)).ToString
+                    EntryFrm2.TxtIDProof.Text = UCase(Reader(4).ToString)
+                    EntryFrm2.TxtParticular.Text = UCase(Reader(5).ToString)
                     EntryFrm2.TxtLogin.Text = LblTimeCabin9.Text
                     EntryFrm2.txtLogout.Text = Now.ToLongTimeString.ToString
                     EntryFrm2.TxtDuration.Text = LblDurationCabin9.Text
@@ -149,6 +150,7 @@ Partial Public Class TimerFrm
                 OleCn.Close()
                 Reader.Close()
             Catch ex As Exception
+                OleCn.Close()
                 MessageBox.Show(ex.Message, "User-Logout Error:", MessageBoxButtons.OK, MessageBoxIcon.Error)
 
             End Try
@@ -198,8 +200,8 @@ Partial Public Class TimerFrm
                     EntryFrm2.txtSerialNo.Text = UCase(Reader(0)).ToString
                     EntryFrm2.txtDate.Value = UCase(Reader(2)).ToString
                     EntryFrm2.txtName.Text = UCase(Reader(3)).ToString
-                    EntryFrm2.TxtIDProof.Text = UCase(Reader(4)).ToString
-                    EntryFrm2.TxtParticular.Text = UCase(Reader(5)).ToString
+                    EntryFrm2.TxtIDProof.Text = UCase(Reader(4).ToString)
+                    EntryFrm2.TxtParticular.Text = UCase(Reader(5).ToString)
                     EntryFrm2.TxtLogin.Text = LblTimeCabin10.Text
                     EntryFrm2.txtLogout.Text = Now.ToLongTimeString.ToString
                     EntryFrm2.TxtDuration.Text = LblDurationCabin10.Text
@@ -212,6 +214,7 @@ Partial Public Class TimerFrm
                 OleCn.Close()
                 Reader.Close()
             Catch ex As Exception
+                OleCn.Close()
                 MessageBox.Show(ex.Message, "User-Logout Error:", MessageBoxButtons.OK, MessageBoxIcon.Error)
 
             End Try
@@ -258,8 +261,8 @@ Partial Public Class TimerFrm
                     EntryFrm2.txtSerialNo.Text = UCase(Reader(0)).ToString
                     EntryFrm2.txtDate.Value = UCase(Reader(2)).ToString
                     EntryFrm2.txtName.Text = UCase(Reader(3)).ToString
-                    EntryFrm2.TxtIDProof.Text = UCase(Reader(4)).ToString
-                    EntryFrm2.TxtParticular.Text = UCase(Reader(5)).ToString
+                    EntryFrm2.TxtIDProof.Text = UCase(Reader(4).ToString)
+                    EntryFrm2.TxtParticular.Text = UCase(Reader(5).ToString)
                     EntryFrm2.TxtLogin.Text = LblTimeCabin11.Text
                     EntryFrm2.txtLogout.Text = Now.ToLongTimeString.ToString
                     EntryFrm2.TxtDuration.Text = LblDurationCabin11.Text
@@ -273,6 +276,7 @@ Partial Public Class TimerFrm
                 OleCn.Close()
                 Reader.Close()
             Catch ex As Exception
+                OleCn.Close()
                 MessageBox.Show(ex.Message, "User-Logout Error:", MessageBoxButtons.OK, MessageBoxIcon.Error)
 
             End Try
@@ -323,8 +327,8 @@ Partial Public Class TimerFrm
                     EntryFrm2.txtSerialNo.Text = UCase(Reader(0)).ToString
                     EntryFrm2.txtDate.Value = UCase(Reader(2)).ToString
                     EntryFrm2.txtName.Text = UCase(Reader(3)).ToString
-                    EntryFrm2.TxtIDProof.Text = UCase(Reader(4)).ToString
-                    EntryFrm2.TxtParticular.Text = UCase(Reader(5)).ToString
+                    EntryFrm2.TxtIDProof.Text = UCase(Reader(4).ToString)
+                    EntryFrm2.TxtParticular.Text = UCase(Reader(5).ToString)
                     EntryFrm2.TxtLogin.Text = LblTimeCabin12.Text
                     EntryFrm2.txtLogout.Text = Now.ToLongTimeString.ToString
                     EntryFrm2.TxtDuration.Text = LblDurationCabin12.Text
@@ -337,6 +341,7 @@ Partial Public Class TimerFrm
                 OleCn.Close()
                 Reader.Close()
             Catch ex As Exception
+                OleCn.Close()
                 MessageBox.Show(ex.Message, "User-Logout Error:", MessageBoxButtons.OK, MessageBoxIcon.Error)
 
             End Try

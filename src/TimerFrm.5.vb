@@ -59,8 +59,8 @@ Partial Public Class TimerFrm
                     entryfrm3.txtSerialNo.Text = UCase(Dtr(0)).ToString
                     entryfrm3.txtDate.Value = UCase(Dtr(2)).ToString
                     entryfrm3.txtName.Text = UCase(Dtr(3)).ToString
-                    entryfrm3.TxtIDProof.Text = UCase(Dtr(4)).ToString
-                    entryfrm3.TxtParticular.Text = UCase(Dtr(5)).ToString
+                    entryfrm3.TxtIDProof.Text = UCase(Dtr(4).ToString)
+                    entryfrm3.TxtParticular.Text = UCase(Dtr(5).ToString)
                     ' Login time and duration come from the labels this cabin's timer keeps, not
                     ' from the database.
                     entryfrm3.TxtLogin.Text = LblTimeCabin13.Text
@@ -79,6 +79,7 @@ Partial Public Class TimerFrm
                 OleCn.Close()
                 Dtr.Close()
             Catch ex2
+                OleCn.Close()
                 MessageBox.Show(ex2.Message, "User-Logout Error:", MessageBoxButtons.OK, MessageBoxIcon.Error)
             End Try
         Else
@@ -133,8 +134,8 @@ Partial Public Class TimerFrm
                     entryfrm3.txtSerialNo.Text = UCase(Dtr(0)).ToString
                     entryfrm3.txtDate.Value = UCase(Dtr(2)).ToString
                     entryfrm3.txtName.Text = UCase(Dtr(3)).ToString
-                    entryfrm3.TxtIDProof.Text = UCase(Dtr(4)).ToString
-                    entryfrm3.TxtParticular.Text = UCase(Dtr(5)).ToString
+                    entryfrm3.TxtIDProof.Text = UCase(Dtr(4).ToString)
+                    entryfrm3.TxtParticular.Text = UCase(Dtr(5).ToString)
                     entryfrm3.TxtLogin.Text = LblTimeCabin14.Text
                     entryfrm3.txtLogout.Text = Now.ToLongTimeString.ToString
                     entryfrm3.TxtDuration.Text = LblDurationCabin14.Text
@@ -147,6 +148,7 @@ Partial Public Class TimerFrm
                 OleCn.Close()
                 Dtr.Close()
             Catch ex2
+                OleCn.Close()
                 MessageBox.Show(ex2.Message, "User-Logout Error:", MessageBoxButtons.OK, MessageBoxIcon.Error)
             End Try
         Else
@@ -197,8 +199,8 @@ Partial Public Class TimerFrm
                     entryfrm3.txtSerialNo.Text = UCase(Dtr(0)).ToString
                     entryfrm3.txtDate.Value = UCase(Dtr(2)).ToString
                     entryfrm3.txtName.Text = UCase(Dtr(3)).ToString
-                    entryfrm3.TxtIDProof.Text = UCase(Dtr(4)).ToString
-                    entryfrm3.TxtParticular.Text = UCase(Dtr(5)).ToString
+                    entryfrm3.TxtIDProof.Text = UCase(Dtr(4).ToString)
+                    entryfrm3.TxtParticular.Text = UCase(Dtr(5).ToString)
                     entryfrm3.TxtLogin.Text = LblTimeCabin15.Text
                     entryfrm3.txtLogout.Text = Now.ToLongTimeString.ToString
                     entryfrm3.TxtDuration.Text = LblDurationCabin15.Text
@@ -211,6 +213,7 @@ Partial Public Class TimerFrm
                 OleCn.Close()
                 Dtr.Close()
             Catch ex2
+                OleCn.Close()
                 MessageBox.Show(ex2.Message, "User-Logout Error:", MessageBoxButtons.OK, MessageBoxIcon.Error)
             End Try
         Else
@@ -261,8 +264,8 @@ Partial Public Class TimerFrm
                     entryfrm3.txtSerialNo.Text = UCase(Dtr(0)).ToString
                     entryfrm3.txtDate.Value = UCase(Dtr(2)).ToString
                     entryfrm3.txtName.Text = UCase(Dtr(3)).ToString
-                    entryfrm3.TxtIDProof.Text = UCase(Dtr(4)).ToString
-                    entryfrm3.TxtParticular.Text = UCase(Dtr(5)).ToString
+                    entryfrm3.TxtIDProof.Text = UCase(Dtr(4).ToString)
+                    entryfrm3.TxtParticular.Text = UCase(Dtr(5).ToString)
                     entryfrm3.TxtLogin.Text = LblTimeCabin16.Text
                     entryfrm3.txtLogout.Text = Now.ToLongTimeString.ToString
                     entryfrm3.TxtDuration.Text = LblDurationCabin16.Text
@@ -275,6 +278,7 @@ Partial Public Class TimerFrm
                 OleCn.Close()
                 Dtr.Close()
             Catch ex2
+                OleCn.Close()
                 MessageBox.Show(ex2.Message, "User-Logout Error:", MessageBoxButtons.OK, MessageBoxIcon.Error)
             End Try
         Else
@@ -325,8 +329,8 @@ Partial Public Class TimerFrm
                     entryfrm3.txtSerialNo.Text = UCase(Dtr(0)).ToString
                     entryfrm3.txtDate.Value = UCase(Dtr(2)).ToString
                     entryfrm3.txtName.Text = UCase(Dtr(3)).ToString
-                    entryfrm3.TxtIDProof.Text = UCase(Dtr(4)).ToString
-                    entryfrm3.TxtParticular.Text = UCase(Dtr(5)).ToString
+                    entryfrm3.TxtIDProof.Text = UCase(Dtr(4).ToString)
+                    entryfrm3.TxtParticular.Text = UCase(Dtr(5).ToString)
                     entryfrm3.TxtLogin.Text = LblTimeCabin17.Text
                     entryfrm3.txtLogout.Text = Now.ToLongTimeString.ToString
                     entryfrm3.TxtDuration.Text = LblDurationCabin17.Text
@@ -339,6 +343,7 @@ Partial Public Class TimerFrm
                 OleCn.Close()
                 Dtr.Close()
             Catch ex2
+                OleCn.Close()
                 MessageBox.Show(ex2.Message, "User-Logout Error:", MessageBoxButtons.OK, MessageBoxIcon.Error)
             End Try
         Else

@@ -62,8 +62,8 @@ Partial Public Class TimerFrm
                     EntryForm2.txtSerialNo.Text = UCase(MainReader.Item(0)).ToString
                     EntryForm2.txtDate.Value = UCase(MainReader.Item(2)).ToString
                     EntryForm2.txtName.Text = UCase(MainReader.Item(3)).ToString
-                    EntryForm2.TxtIDProof.Text = UCase(MainReader.Item(4)).ToString
-                    EntryForm2.TxtParticular.Text = UCase(MainReader.Item(5)).ToString
+                    EntryForm2.TxtIDProof.Text = UCase(MainReader.Item(4).ToString)
+                    EntryForm2.TxtParticular.Text = UCase(MainReader.Item(5).ToString)
 
                     ' Login time and duration are copied from the cabin labels as they read at the
                     ' click, not recomputed. Logout is the current clock time in long time format.
@@ -81,6 +81,7 @@ Partial Public Class TimerFrm
                 OleCn.Close()
                 MainReader.Close()
             Catch ex As Exception
+                OleCn.Close()
                 MessageBox.Show(ex.Message, "User-Logout Error:", MessageBoxButtons.OK, MessageBoxIcon.Error)
             End Try
         Else
@@ -132,8 +133,8 @@ Partial Public Class TimerFrm
                     EntryForm2.txtSerialNo.Text = UCase(MainReader.Item(0)).ToString
                     EntryForm2.txtDate.Value = UCase(MainReader.Item(2)).ToString
                     EntryForm2.txtName.Text = UCase(MainReader.Item(3)).ToString
-                    EntryForm2.TxtIDProof.Text = UCase(MainReader.Item(4)).ToString
-                    EntryForm2.TxtParticular.Text = UCase(MainReader.Item(5)).ToString
+                    EntryForm2.TxtIDProof.Text = UCase(MainReader.Item(4).ToString)
+                    EntryForm2.TxtParticular.Text = UCase(MainReader.Item(5).ToString)
 
                     EntryForm2.TxtLogin.Text = Me.LblTimeCabin19.Text
                     EntryForm2.txtLogout.Text = Now.ToLongTimeString.ToString
@@ -148,6 +149,7 @@ Partial Public Class TimerFrm
                 OleCn.Close()
                 MainReader.Close()
             Catch ex As Exception
+                OleCn.Close()
                 MessageBox.Show(ex.Message, "User-Logout Error:", MessageBoxButtons.OK, MessageBoxIcon.Error)
             End Try
         Else
@@ -198,8 +200,8 @@ Partial Public Class TimerFrm
                     EntryForm2.txtSerialNo.Text = UCase(MainReader.Item(0)).ToString
                     EntryForm2.txtDate.Value = UCase(MainReader.Item(2)).ToString
                     EntryForm2.txtName.Text = UCase(MainReader.Item(3)).ToString
-                    EntryForm2.TxtIDProof.Text = UCase(MainReader.Item(4)).ToString
-                    EntryForm2.TxtParticular.Text = UCase(MainReader.Item(5)).ToString
+                    EntryForm2.TxtIDProof.Text = UCase(MainReader.Item(4).ToString)
+                    EntryForm2.TxtParticular.Text = UCase(MainReader.Item(5).ToString)
 
                     EntryForm2.TxtLogin.Text = Me.LblTimeCabin20.Text
                     EntryForm2.txtLogout.Text = Now.ToLongTimeString.ToString
@@ -214,6 +216,7 @@ Partial Public Class TimerFrm
                 OleCn.Close()
                 MainReader.Close()
             Catch ex As Exception
+                OleCn.Close()
                 MessageBox.Show(ex.Message, "User-Logout Error:", MessageBoxButtons.OK, MessageBoxIcon.Error)
             End Try
         Else

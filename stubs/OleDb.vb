@@ -13,6 +13,7 @@ Imports Mono.Data.Sqlite
 Namespace Global.System.Data.OleDb
 
     Public Enum OleDbType
+        [Integer] = 3
         VarChar = 200
     End Enum
 
@@ -126,6 +127,7 @@ Namespace Global.System.Data.OleDb
         ''' <summary>
         ''' The statement as SQLite takes it: every @Name becomes ?, so that the parameters bind in
         ''' the order they were added, and Yes and No become 1 and 0. Quoted text and [names] stay.
+        ''' A Date value is bound as the date column's dd/MM/yyyy text.
         ''' </summary>
         Friend Function ToSqlite() As SqliteCommand
             Dim sql As String = Regex.Replace(CommandText, "('[^']*'|\[[^\]]*\])|@\w+|\b(Yes|No)\b", AddressOf Translate, RegexOptions.IgnoreCase)
@@ -133,6 +135,7 @@ Namespace Global.System.Data.OleDb
             For Each param As OleDbParameter In Parameters
                 Dim value As Object = param.Value
                 If param.Size > 0 AndAlso TypeOf value Is String AndAlso CStr(value).Length > param.Size Then value = CStr(value).Substring(0, param.Size)
+                If TypeOf value Is Date Then value = CDate(value).ToString("dd/MM/yyyy", CultureInfo.CurrentCulture)
                 cmd.Parameters.Add(New SqliteParameter With {.Value = value})
             Next
             Return cmd
@@ -211,6 +214,9 @@ Namespace Global.System.Data.OleDb
         ''' </summary>
         Public Sub New(ByVal name As String, ByVal value As Object)
             Me.Value = value
+        End Sub
+
+        Public Sub New(ByVal name As String, ByVal dataType As OleDbType)
         End Sub
 
         Public Sub New(ByVal name As String, ByVal dataType As OleDbType, ByVal size As Integer)

@@ -68,19 +68,10 @@ Public Class CabinTests
     End Sub
 
     <Fact>
-    Public Sub CheckInOnAnEmptyTableTakesTheTypedSerial()
+    Public Sub CheckInOnAnEmptyTableProposesSerialOne()
         Ui.Run(Sub()
                    Dim timer = Ui.Open(Ui.Forms.TimerFrm)
-                   Using dialogs As New Dialogs(Dialogs.Ok, Sub(window)
-                                                                Dim entry As Global.PrideFen.EntryFrm = window
-                                                                entry.txtSerialNo.Text = "1"
-                                                                entry.txtName.Text = "RAVI"
-                                                                entry.cmdLogin.PerformClick()
-                                                            End Sub)
-                       Ui.ClickLink(timer, "LinkLblCabin20")
-                       Assert.Equal("Auto Genrate Serial-No Error...", dialogs.Messages(0).Split(":"c)(0))
-                       Assert.Equal("EntryFrm", dialogs.Messages(1))
-                   End Using
+                   CheckIn(timer, 20, "RAVI")
                    Assert.Equal({"20", "RAVI"}, Db.Row(1, "CabinNo,CustomerName"))
                    Assert.True(timer.TimerCabin20.Enabled)
                End Sub)
@@ -137,6 +128,32 @@ Public Class CabinTests
                    Assert.Equal({"", "", ""}, Db.Row(2, "LogoutTime,Duration,Amount"))
                    Assert.True(timer.TimerCabin14.Enabled)
                    Assert.Equal("RAVI", timer.LblNameCabin14.Text)
+               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub CheckOutShowsEmptyColumnsBlankAndReleasesTheConnectionAfterAnError()
+        Ui.Run(Sub()
+                   Dim timer = Ui.Open(Ui.Forms.TimerFrm)
+                   Db.Add(1, "01/12/2026", "RAJ")
+                   CheckIn(timer, 2, "RAVI")
+                   CheckIn(timer, 13, "SITA")
+                   Db.Execute("Update Table1 set ID_Proof = Null, Particular = Null where SerialNo = 2")
+                   Db.Execute("Update Table1 set Dat = Null where SerialNo = 3")
+                   Dim shown As String() = Nothing
+                   Using dialogs As New Dialogs(Sub(window)
+                                                    Dim checkout As Global.PrideFen.EntryFrm2 = window
+                                                    shown = {checkout.txtName.Text, checkout.TxtIDProof.Text, checkout.TxtParticular.Text}
+                                                    Ui.Click(checkout, "cmdCancel")
+                                                End Sub, Dialogs.Ok)
+                       Ui.ClickLink(timer, "LinkLblCabin2")
+                       Ui.ClickLink(timer, "LinkLblCabin13")
+                       Assert.Equal("EntryFrm2", dialogs.Messages(0))
+                       Assert.StartsWith("User-Logout Error:: ", dialogs.Messages(1))
+                   End Using
+                   Assert.Equal({"RAVI", "", ""}, shown)
+                   Assert.Equal(ConnectionState.Closed, Global.PrideFen.Module1.OleCn.State)
+                   Assert.True(timer.TimerCabin13.Enabled)
                End Sub)
     End Sub
 

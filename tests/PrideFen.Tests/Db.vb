@@ -48,7 +48,7 @@ Friend Module Db
         Return Rows("select " & columns & " from Table1 where SerialNo = " & serial).Rows(0).ItemArray.Select(Function(value) value.ToString()).ToArray()
     End Function
 
-    Private Sub Execute(ByVal sql As String, ByVal ParamArray values() As Object)
+    Public Sub Execute(ByVal sql As String, ByVal ParamArray values() As Object)
         Dim connection As Object = Open()
         Try
             Dim cmd As Object = Activator.CreateInstance(Program.GetType("System.Data.OleDb.OleDbCommand"), sql, connection)

@@ -89,19 +89,35 @@ Public Class RecordsTests
     Public Sub EditOpensTheSelectedRowAndSavesTheChangedAmount()
         Ui.Run(Sub()
                    Dim main = OpenOnFourRows()
+                   Db.Execute("Update Table1 set ID_Proof = Null, Particular = Null where SerialNo = 2")
                    Dim shown As String() = Nothing
                    Using dialogs As New Dialogs(Sub(window)
                                                     Dim edit As Global.PrideFen.EntryFrm2 = window
-                                                    shown = {edit.txtSerialNo.Text, edit.CBFormState.Text, edit.txtDate.Text, edit.txtName.Text, edit.TxtLogin.Text, edit.txtLogout.Text, edit.TxtDuration.Text, edit.TxtAmount.Text}
+                                                    shown = {edit.txtSerialNo.Text, edit.CBFormState.Text, edit.txtDate.Text, edit.txtName.Text, edit.TxtIDProof.Text, edit.TxtLogin.Text, edit.txtLogout.Text, edit.TxtDuration.Text, edit.TxtAmount.Text}
                                                     edit.TxtAmount.Text = "75"
                                                     edit.cmdLogin.PerformClick()
                                                 End Sub)
                        main.EditToolStripMenuItem.PerformClick()
                        Assert.Equal({"EntryFrm2"}, dialogs.Messages)
                    End Using
-                   Assert.Equal({"2", "6", "05/01/2027", "SITA", "10:00:00", "11:00:00", "01:00:00", "60"}, shown)
+                   Assert.Equal({"2", "6", "05/01/2027", "SITA", "", "10:00:00", "11:00:00", "01:00:00", "60"}, shown)
                    Ui.Click(main, "cmdRefresh")
                    Assert.Equal({"40", "75", "", ""}, Ui.Column(Grid(main), "Amount"))
+               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub EditOfARowWithoutADateReportsTheErrorAndRefreshStillReloads()
+        Ui.Run(Sub()
+                   Dim main = OpenOnFourRows()
+                   Db.Execute("Update Table1 set Dat = Null where SerialNo = 2")
+                   Using dialogs As New Dialogs(Dialogs.Ok)
+                       main.EditToolStripMenuItem.PerformClick()
+                       Assert.Equal("Error...", dialogs.Messages.Single().Split(":"c)(0))
+                   End Using
+                   Db.Add(5, "01/12/2026", "GOPAL")
+                   Ui.Click(main, "cmdRefresh")
+                   Assert.Equal({"1", "2", "3", "4", "5"}, Ui.Column(Grid(main), "SerialNo"))
                End Sub)
     End Sub
 
@@ -166,6 +182,9 @@ Public Class RecordsTests
                    main.MultipleToolStripMenuItemDelete.PerformClick()
                    Assert.Equal({"", "SerialNo"}, {Grid(main).Columns(0).HeaderText, Grid(main).Columns(1).HeaderText})
                    Assert.IsType(Of DataGridViewCheckBoxColumn)(Grid(main).Columns(0))
+                   ' A click on the header row: Windows Forms raises CellClick with row -1 (Mono raises none).
+                   Dim header = GetType(Global.PrideFen.MainFrm).GetMethod("PrintmakerGridView_CellClick", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic)
+                   header.Invoke(main, New Object() {Grid(main), New DataGridViewCellEventArgs(0, -1)})
                    Ui.ClickCell(Grid(main), 0, 1)
                    Ui.ClickCell(Grid(main), 0, 2)
                    Ui.ClickCell(Grid(main), 0, 3)
