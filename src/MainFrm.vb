@@ -1,13 +1,8 @@
-Imports System.Data
 Imports System.Data.OleDb
-Imports System.Data.SqlClient
-Imports System.Windows.Forms
-Imports System.io
 Imports CrystalDecisions.CrystalReports.Engine
 Imports CrystalDecisions.Shared
 
 Public Class MainFrm
-    Dim cmd As SqlCommand 'Sql Command
     Dim Dst As Object = New DataSet ' Dataset to contain the results of Select statement
     Dim con As OleDb.OleDbConnection = New OleDb.OleDbConnection()
 

@@ -1,6 +1,4 @@
 Imports System.Data.OleDb
-Imports PrideFen.EntryFrm2
-Imports System.Data
 Partial Public Class TimerFrm
     Inherits System.Windows.Forms.Form
 

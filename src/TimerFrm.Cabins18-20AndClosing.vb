@@ -1,11 +1,4 @@
-Imports Microsoft.VisualBasic
-Imports System
-Imports System.Windows.Forms
-Imports System.Data
 Imports System.Data.OleDb
-Imports System.Drawing.Printing
-Imports CrystalDecisions.CrystalReports.Engine
-Imports CrystalDecisions.[Shared]
 
 Partial Public Class TimerFrm
     Inherits System.Windows.Forms.Form
