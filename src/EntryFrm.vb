@@ -126,7 +126,7 @@ Public Class EntryFrm
     ''' check sees the latest rows, then open the shared OleCn and insert. After a successful
     ''' insert, hand the entry to the chosen cabin on TimerFrm.
     ''' </summary>
-    Private Sub cmdEdit_Click(ByVal sender As Object, ByVal e As EventArgs) Handles cmdLogin.Click
+    Private Sub cmdLogin_Click(ByVal sender As Object, ByVal e As EventArgs) Handles cmdLogin.Click
         Try
             If RequiredEntry() = True Then Exit Sub
             ' Refreshing here catches serial numbers added since the form was loaded.

@@ -7,7 +7,7 @@ Partial Public Class EntryFrm2
     Public WithEvents CBFormState As System.Windows.Forms.ComboBox
     Friend WithEvents TxtIDProof As System.Windows.Forms.TextBox
 
-    Private Sub cmdLogin_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdLogin.Click
+    Private Sub cmdLogin_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdLogin.Click
 
         ' A True result from RequiredEntry stops the checkout before any connection or update.
         If RequiredEntry() = True Then Exit Sub

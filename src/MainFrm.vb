@@ -6,7 +6,7 @@ Public Class MainFrm
     Dim Dst As Object = New DataSet ' Dataset to contain the results of Select statement
     Dim con As OleDb.OleDbConnection = New OleDb.OleDbConnection()
 
-    Private Sub Form1_FormClosing(ByVal sender As System.Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
+    Private Sub MainFrm_FormClosing(ByVal sender As System.Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
         Try
             ' Closing the form closes the connection and disposes the form. Errors here are
             ' ignored.
@@ -16,7 +16,7 @@ Public Class MainFrm
         End Try
     End Sub
 
-    Private Sub Form1_KeyDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles Me.KeyDown
+    Private Sub MainFrm_KeyDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles Me.KeyDown
         ' With KeyPreview on, the form sees keys first. Any key pressed with Ctrl held is
         ' suppressed.
         e.SuppressKeyPress = e.Control
@@ -24,7 +24,7 @@ Public Class MainFrm
         If e.KeyCode = Keys.Enter Then SendKeys.Send("{tab}")
     End Sub
 
-    Private Sub Form1_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub MainFrm_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
         If Me.PrintmakerGridView.Rows.Count > 0 Then
             Me.PrintmakerGridView.Rows.Item(0).Selected = True
         End If
@@ -89,7 +89,7 @@ Public Class MainFrm
 
     End Sub
 
-    Private Sub cmdFind_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdFind.Click
+    Private Sub cmdFind_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdFind.Click
         Try
 
             Dim frmFilter As New FrmFilter
@@ -165,7 +165,7 @@ Public Class MainFrm
         Navigation()
 
     End Sub
-    Private Sub cmdRefresh_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdRefresh.Click
+    Private Sub cmdRefresh_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdRefresh.Click
         Try
 
             With PrintmakerGridView
@@ -215,7 +215,7 @@ Public Class MainFrm
 
     End Sub
 
-    Private Sub cmdLast_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdLast.Click
+    Private Sub cmdLast_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdLast.Click
         Try
             Me.BindingContext.Item(DtaSet, "Table1").Position = Me.BindingContext.Item(DtaSet, "Table1").Count - 1
             Navigation()
@@ -235,7 +235,7 @@ Public Class MainFrm
         End Try
     End Sub
 
-    Private Sub cmdPrevious_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdPrevious.Click
+    Private Sub cmdPrevious_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdPrevious.Click
         Try
             If Me.BindingContext.Item(DtaSet, "Table1").Position <> 0 Then
                 Me.BindingContext.Item(DtaSet, "Table1").Position -= 1
@@ -246,7 +246,7 @@ Public Class MainFrm
         End Try
     End Sub
 
-    Private Sub cmdFirst_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdFirst.Click
+    Private Sub cmdFirst_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdFirst.Click
         Try
             Me.BindingContext.Item(DtaSet, "Table1").Position = 0
             Navigation()
@@ -266,15 +266,15 @@ Public Class MainFrm
     End Sub
 
 
-    Private Sub CloseToolStripMenuItem_Click1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CloseToolStripMenuItem.Click
+    Private Sub CloseToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CloseToolStripMenuItem.Click
         cmdClose.PerformClick()
     End Sub
 
-    Private Sub FindToolStripMenuItem_Click1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles FindToolStripMenuItem.Click
+    Private Sub FindToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles FindToolStripMenuItem.Click
         cmdFind.PerformClick()
     End Sub
 
-    Private Sub RefreshToolStripMenuItem_Click1(ByVal sender As Object, ByVal e As System.EventArgs) Handles RefreshToolStripMenuItem.Click
+    Private Sub RefreshToolStripMenuItem_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles RefreshToolStripMenuItem.Click
         cmdRefresh.PerformClick()
     End Sub
     Private Sub EditToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles EditToolStripMenuItem.Click
@@ -683,7 +683,7 @@ Public Class MainFrm
     End Sub
 
 
-    Private Sub AllToolStripMenuItem_Click1(sender As System.Object, e As System.EventArgs) Handles AllToolStripMenuItem.Click
+    Private Sub AllToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs) Handles AllToolStripMenuItem.Click
 
         Me.Cursor = Cursors.WaitCursor
         Dim MyReport As New ReportDocument

@@ -218,13 +218,13 @@ Partial Public Class TimerFrm
     End Sub
 
     ''' <summary>
-    ''' Closing is cancelled while any cabin session runs. EnabledTimer1 already shows the warning,
-    ''' so no further message is needed here. An exception in the check is ignored and the form
-    ''' closes.
+    ''' Closing is cancelled while any cabin session runs. AnyTimerEnabled already shows the
+    ''' warning, so no further message is needed here. An exception in the check is ignored and the
+    ''' form closes.
     ''' </summary>
     Private Sub TimerFrm_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles MyBase.FormClosing
         Try
-            If EnabledTimer1() = True Then
+            If AnyTimerEnabled() = True Then
                 e.Cancel = True
                 Exit Sub
             End If
@@ -263,7 +263,7 @@ Partial Public Class TimerFrm
     ''' Returns True and shows the warning when any of the twenty cabin timers is enabled. When none
     ''' is running it falls through and returns the default False.
     ''' </summary>
-    Private Function EnabledTimer1() As Boolean
+    Private Function AnyTimerEnabled() As Boolean
         If TimerCabin1.Enabled = True Or TimerCabin2.Enabled = True Or TimerCabin3.Enabled = True Or TimerCabin4.Enabled = True Or TimerCabin5.Enabled = True Or TimerCabin6.Enabled = True Or _
         TimerCabin7.Enabled = True Or TimerCabin8.Enabled = True Or TimerCabin9.Enabled = True Or TimerCabin10.Enabled = True Or TimerCabin11.Enabled = True Or TimerCabin12.Enabled = True Or _
         TimerCabin13.Enabled = True Or TimerCabin14.Enabled = True Or TimerCabin15.Enabled = True Or TimerCabin16.Enabled = True Or TimerCabin17.Enabled = True Or TimerCabin18.Enabled = True Or TimerCabin19.Enabled = True Or TimerCabin20.Enabled = True Then
