@@ -60,25 +60,25 @@ Partial Public Class TimerFrm
                 ' Only the first matching row is used. No match is treated as a deleted record,
                 ' and the cabin is entered again through the entry form.
                 If rdr.Read Then
-                    Dim add3 As New EntryFrm2
-                    add3.WindowState = FormWindowState.Normal
+                    Dim LogoutFrm As New EntryFrm2
+                    LogoutFrm.WindowState = FormWindowState.Normal
                     ' The cabin number is passed as text and matches the item selected on the
                     ' entry form for the same cabin.
-                    add3.CBFormState.Text = "1"
-                    add3.txtSerialNo.Text = UCase(rdr.Item(0)).ToString
+                    LogoutFrm.CBFormState.Text = "1"
+                    LogoutFrm.txtSerialNo.Text = UCase(rdr.Item(0)).ToString
                     ' UCase turns the Dat value into a string, which is converted back to a date
                     ' when assigned to Value. It must therefore parse in the current culture, or
                     ' the logout form is not shown.
-                    add3.txtDate.Value = UCase(rdr.Item(2)).ToString
-                    add3.txtName.Text = UCase(rdr.Item(3)).ToString
-                    add3.TxtIDProof.Text = UCase(rdr.Item(4).ToString)
-                    add3.TxtParticular.Text = UCase(rdr.Item(5).ToString)
+                    LogoutFrm.txtDate.Value = UCase(rdr.Item(2)).ToString
+                    LogoutFrm.txtName.Text = UCase(rdr.Item(3)).ToString
+                    LogoutFrm.TxtIDProof.Text = UCase(rdr.Item(4).ToString)
+                    LogoutFrm.TxtParticular.Text = UCase(rdr.Item(5).ToString)
                     ' The login time and duration are copied from the labels, so the duration is
                     ' the one written at the last tick and is not recomputed at this moment.
-                    add3.TxtLogin.Text = LblTimeCabin1.Text
-                    add3.txtLogout.Text = Now.ToLongTimeString.ToString
-                    add3.TxtDuration.Text = LblDurationCabin1.Text
-                    add3.ShowDialog()
+                    LogoutFrm.TxtLogin.Text = LblTimeCabin1.Text
+                    LogoutFrm.txtLogout.Text = Now.ToLongTimeString.ToString
+                    LogoutFrm.TxtDuration.Text = LblDurationCabin1.Text
+                    LogoutFrm.ShowDialog()
                 Else
                     MessageBox.Show("This user record is deleted. Please re-enter this user information", "Record Deleted", MessageBoxButtons.OK, MessageBoxIcon.Error)
                     EntryFrm.CBFormState.SelectedItem = "1"
@@ -507,18 +507,18 @@ Partial Public Class TimerFrm
                     rdr = .ExecuteReader
                 End With
                 If rdr.Read Then
-                    Dim add3 As New EntryFrm2
-                    add3.WindowState = FormWindowState.Normal
-                    add3.CBFormState.Text = "2"
-                    add3.txtSerialNo.Text = UCase(rdr.Item(0)).ToString
-                    add3.txtDate.Value = UCase(rdr.Item(2)).ToString
-                    add3.txtName.Text = UCase(rdr.Item(3)).ToString
-                    add3.TxtIDProof.Text = UCase(rdr.Item(4).ToString)
-                    add3.TxtParticular.Text = UCase(rdr.Item(5).ToString)
-                    add3.TxtLogin.Text = LblTimeCabin2.Text
-                    add3.txtLogout.Text = Now.ToLongTimeString.ToString
-                    add3.TxtDuration.Text = LblDurationCabin2.Text
-                    add3.ShowDialog()
+                    Dim LogoutFrm As New EntryFrm2
+                    LogoutFrm.WindowState = FormWindowState.Normal
+                    LogoutFrm.CBFormState.Text = "2"
+                    LogoutFrm.txtSerialNo.Text = UCase(rdr.Item(0)).ToString
+                    LogoutFrm.txtDate.Value = UCase(rdr.Item(2)).ToString
+                    LogoutFrm.txtName.Text = UCase(rdr.Item(3)).ToString
+                    LogoutFrm.TxtIDProof.Text = UCase(rdr.Item(4).ToString)
+                    LogoutFrm.TxtParticular.Text = UCase(rdr.Item(5).ToString)
+                    LogoutFrm.TxtLogin.Text = LblTimeCabin2.Text
+                    LogoutFrm.txtLogout.Text = Now.ToLongTimeString.ToString
+                    LogoutFrm.TxtDuration.Text = LblDurationCabin2.Text
+                    LogoutFrm.ShowDialog()
                 Else
                     MessageBox.Show("This user record is deleted. Please re-enter this user information", "Record Deleted", MessageBoxButtons.OK, MessageBoxIcon.Error)
                     EntryFrm.CBFormState.SelectedItem = "2"

@@ -11,7 +11,7 @@ Partial Public Class TimerFrm
         Dim Cmd As OleDbCommand
         Dim Dtr As OleDbDataReader
         Dim ex1 As Exception
-        Dim entryfrm3 As EntryFrm2
+        Dim LogoutFrm As EntryFrm2
         Dim ex2 As Exception
         Try
             ' Exit Sub stops the running-cabin check below from reading the timer again after the
@@ -53,24 +53,24 @@ Partial Public Class TimerFrm
                 ' Only the first matching row is used. No row means the entry for this serial is
                 ' gone, and the user is sent to the new-entry form for the same cabin.
                 If Dtr.Read Then
-                    entryfrm3 = New EntryFrm2
-                    entryfrm3.WindowState = FormWindowState.Normal
-                    entryfrm3.CBFormState.Text = "13"
-                    entryfrm3.txtSerialNo.Text = UCase(Dtr(0)).ToString
-                    entryfrm3.txtDate.Value = UCase(Dtr(2)).ToString
-                    entryfrm3.txtName.Text = UCase(Dtr(3)).ToString
-                    entryfrm3.TxtIDProof.Text = UCase(Dtr(4).ToString)
-                    entryfrm3.TxtParticular.Text = UCase(Dtr(5).ToString)
+                    LogoutFrm = New EntryFrm2
+                    LogoutFrm.WindowState = FormWindowState.Normal
+                    LogoutFrm.CBFormState.Text = "13"
+                    LogoutFrm.txtSerialNo.Text = UCase(Dtr(0)).ToString
+                    LogoutFrm.txtDate.Value = UCase(Dtr(2)).ToString
+                    LogoutFrm.txtName.Text = UCase(Dtr(3)).ToString
+                    LogoutFrm.TxtIDProof.Text = UCase(Dtr(4).ToString)
+                    LogoutFrm.TxtParticular.Text = UCase(Dtr(5).ToString)
                     ' Login time and duration come from the labels this cabin's timer keeps, not
                     ' from the database.
-                    entryfrm3.TxtLogin.Text = LblTimeCabin13.Text
+                    LogoutFrm.TxtLogin.Text = LblTimeCabin13.Text
                     ' Logout is the click time in the current culture's long time format, e.g.
                     ' 2:05:09 PM.
-                    entryfrm3.txtLogout.Text = Now.ToLongTimeString.ToString
-                    entryfrm3.TxtDuration.Text = LblDurationCabin13.Text
+                    LogoutFrm.txtLogout.Text = Now.ToLongTimeString.ToString
+                    LogoutFrm.TxtDuration.Text = LblDurationCabin13.Text
                     ' The checkout form is modal. The reader and connection stay open until it
                     ' closes.
-                    entryfrm3.ShowDialog()
+                    LogoutFrm.ShowDialog()
                 Else
                     MessageBox.Show("This user record is deleted. Please re-enter this user information", "Record Deleted", MessageBoxButtons.OK, MessageBoxIcon.Error)
                     EntryFrm.CBFormState.SelectedItem = "13"
@@ -96,7 +96,7 @@ Partial Public Class TimerFrm
         Dim Cmd As OleDbCommand
         Dim Dtr As OleDbDataReader
         Dim ex1 As Exception
-        Dim entryfrm3 As EntryFrm2
+        Dim LogoutFrm As EntryFrm2
         Dim ex2 As Exception
         Try
             ' Exit Sub stops the running-cabin check from reading the timer again after the dialog
@@ -128,18 +128,18 @@ Partial Public Class TimerFrm
                 Cmd.Connection = OleCn
                 Dtr = Cmd.ExecuteReader
                 If Dtr.Read Then
-                    entryfrm3 = New EntryFrm2
-                    entryfrm3.WindowState = FormWindowState.Normal
-                    entryfrm3.CBFormState.Text = "14"
-                    entryfrm3.txtSerialNo.Text = UCase(Dtr(0)).ToString
-                    entryfrm3.txtDate.Value = UCase(Dtr(2)).ToString
-                    entryfrm3.txtName.Text = UCase(Dtr(3)).ToString
-                    entryfrm3.TxtIDProof.Text = UCase(Dtr(4).ToString)
-                    entryfrm3.TxtParticular.Text = UCase(Dtr(5).ToString)
-                    entryfrm3.TxtLogin.Text = LblTimeCabin14.Text
-                    entryfrm3.txtLogout.Text = Now.ToLongTimeString.ToString
-                    entryfrm3.TxtDuration.Text = LblDurationCabin14.Text
-                    entryfrm3.ShowDialog()
+                    LogoutFrm = New EntryFrm2
+                    LogoutFrm.WindowState = FormWindowState.Normal
+                    LogoutFrm.CBFormState.Text = "14"
+                    LogoutFrm.txtSerialNo.Text = UCase(Dtr(0)).ToString
+                    LogoutFrm.txtDate.Value = UCase(Dtr(2)).ToString
+                    LogoutFrm.txtName.Text = UCase(Dtr(3)).ToString
+                    LogoutFrm.TxtIDProof.Text = UCase(Dtr(4).ToString)
+                    LogoutFrm.TxtParticular.Text = UCase(Dtr(5).ToString)
+                    LogoutFrm.TxtLogin.Text = LblTimeCabin14.Text
+                    LogoutFrm.txtLogout.Text = Now.ToLongTimeString.ToString
+                    LogoutFrm.TxtDuration.Text = LblDurationCabin14.Text
+                    LogoutFrm.ShowDialog()
                 Else
                     MessageBox.Show("This user record is deleted. Please re-enter this user information", "Record Deleted", MessageBoxButtons.OK, MessageBoxIcon.Error)
                     EntryFrm.CBFormState.SelectedItem = "14"
@@ -163,7 +163,7 @@ Partial Public Class TimerFrm
         Dim Cmd As OleDbCommand
         Dim Dtr As OleDbDataReader
         Dim ex1 As Exception
-        Dim entryfrm3 As EntryFrm2
+        Dim LogoutFrm As EntryFrm2
         Dim ex2 As Exception
         Try
             If TimerCabin15.Enabled = False Then
@@ -193,18 +193,18 @@ Partial Public Class TimerFrm
                 Cmd.Connection = OleCn
                 Dtr = Cmd.ExecuteReader
                 If Dtr.Read Then
-                    entryfrm3 = New EntryFrm2
-                    entryfrm3.WindowState = FormWindowState.Normal
-                    entryfrm3.CBFormState.Text = "15"
-                    entryfrm3.txtSerialNo.Text = UCase(Dtr(0)).ToString
-                    entryfrm3.txtDate.Value = UCase(Dtr(2)).ToString
-                    entryfrm3.txtName.Text = UCase(Dtr(3)).ToString
-                    entryfrm3.TxtIDProof.Text = UCase(Dtr(4).ToString)
-                    entryfrm3.TxtParticular.Text = UCase(Dtr(5).ToString)
-                    entryfrm3.TxtLogin.Text = LblTimeCabin15.Text
-                    entryfrm3.txtLogout.Text = Now.ToLongTimeString.ToString
-                    entryfrm3.TxtDuration.Text = LblDurationCabin15.Text
-                    entryfrm3.ShowDialog()
+                    LogoutFrm = New EntryFrm2
+                    LogoutFrm.WindowState = FormWindowState.Normal
+                    LogoutFrm.CBFormState.Text = "15"
+                    LogoutFrm.txtSerialNo.Text = UCase(Dtr(0)).ToString
+                    LogoutFrm.txtDate.Value = UCase(Dtr(2)).ToString
+                    LogoutFrm.txtName.Text = UCase(Dtr(3)).ToString
+                    LogoutFrm.TxtIDProof.Text = UCase(Dtr(4).ToString)
+                    LogoutFrm.TxtParticular.Text = UCase(Dtr(5).ToString)
+                    LogoutFrm.TxtLogin.Text = LblTimeCabin15.Text
+                    LogoutFrm.txtLogout.Text = Now.ToLongTimeString.ToString
+                    LogoutFrm.TxtDuration.Text = LblDurationCabin15.Text
+                    LogoutFrm.ShowDialog()
                 Else
                     MessageBox.Show("This user record is deleted. Please re-enter this user information", "Record Deleted", MessageBoxButtons.OK, MessageBoxIcon.Error)
                     EntryFrm.CBFormState.SelectedItem = "15"
@@ -228,7 +228,7 @@ Partial Public Class TimerFrm
         Dim Cmd As OleDbCommand
         Dim Dtr As OleDbDataReader
         Dim ex1 As Exception
-        Dim entryfrm3 As EntryFrm2
+        Dim LogoutFrm As EntryFrm2
         Dim ex2 As Exception
         Try
             If TimerCabin16.Enabled = False Then
@@ -258,18 +258,18 @@ Partial Public Class TimerFrm
                 Cmd.Connection = OleCn
                 Dtr = Cmd.ExecuteReader
                 If Dtr.Read Then
-                    entryfrm3 = New EntryFrm2
-                    entryfrm3.WindowState = FormWindowState.Normal
-                    entryfrm3.CBFormState.Text = "16"
-                    entryfrm3.txtSerialNo.Text = UCase(Dtr(0)).ToString
-                    entryfrm3.txtDate.Value = UCase(Dtr(2)).ToString
-                    entryfrm3.txtName.Text = UCase(Dtr(3)).ToString
-                    entryfrm3.TxtIDProof.Text = UCase(Dtr(4).ToString)
-                    entryfrm3.TxtParticular.Text = UCase(Dtr(5).ToString)
-                    entryfrm3.TxtLogin.Text = LblTimeCabin16.Text
-                    entryfrm3.txtLogout.Text = Now.ToLongTimeString.ToString
-                    entryfrm3.TxtDuration.Text = LblDurationCabin16.Text
-                    entryfrm3.ShowDialog()
+                    LogoutFrm = New EntryFrm2
+                    LogoutFrm.WindowState = FormWindowState.Normal
+                    LogoutFrm.CBFormState.Text = "16"
+                    LogoutFrm.txtSerialNo.Text = UCase(Dtr(0)).ToString
+                    LogoutFrm.txtDate.Value = UCase(Dtr(2)).ToString
+                    LogoutFrm.txtName.Text = UCase(Dtr(3)).ToString
+                    LogoutFrm.TxtIDProof.Text = UCase(Dtr(4).ToString)
+                    LogoutFrm.TxtParticular.Text = UCase(Dtr(5).ToString)
+                    LogoutFrm.TxtLogin.Text = LblTimeCabin16.Text
+                    LogoutFrm.txtLogout.Text = Now.ToLongTimeString.ToString
+                    LogoutFrm.TxtDuration.Text = LblDurationCabin16.Text
+                    LogoutFrm.ShowDialog()
                 Else
                     MessageBox.Show("This user record is deleted. Please re-enter this user information", "Record Deleted", MessageBoxButtons.OK, MessageBoxIcon.Error)
                     EntryFrm.CBFormState.SelectedItem = "16"
@@ -293,7 +293,7 @@ Partial Public Class TimerFrm
         Dim Cmd As OleDbCommand
         Dim Dtr As OleDbDataReader
         Dim ex1 As Exception
-        Dim entryfrm3 As EntryFrm2
+        Dim LogoutFrm As EntryFrm2
         Dim ex2 As Exception
         Try
             If TimerCabin17.Enabled = False Then
@@ -323,18 +323,18 @@ Partial Public Class TimerFrm
                 Cmd.Connection = OleCn
                 Dtr = Cmd.ExecuteReader
                 If Dtr.Read Then
-                    entryfrm3 = New EntryFrm2
-                    entryfrm3.WindowState = FormWindowState.Normal
-                    entryfrm3.CBFormState.Text = "17"
-                    entryfrm3.txtSerialNo.Text = UCase(Dtr(0)).ToString
-                    entryfrm3.txtDate.Value = UCase(Dtr(2)).ToString
-                    entryfrm3.txtName.Text = UCase(Dtr(3)).ToString
-                    entryfrm3.TxtIDProof.Text = UCase(Dtr(4).ToString)
-                    entryfrm3.TxtParticular.Text = UCase(Dtr(5).ToString)
-                    entryfrm3.TxtLogin.Text = LblTimeCabin17.Text
-                    entryfrm3.txtLogout.Text = Now.ToLongTimeString.ToString
-                    entryfrm3.TxtDuration.Text = LblDurationCabin17.Text
-                    entryfrm3.ShowDialog()
+                    LogoutFrm = New EntryFrm2
+                    LogoutFrm.WindowState = FormWindowState.Normal
+                    LogoutFrm.CBFormState.Text = "17"
+                    LogoutFrm.txtSerialNo.Text = UCase(Dtr(0)).ToString
+                    LogoutFrm.txtDate.Value = UCase(Dtr(2)).ToString
+                    LogoutFrm.txtName.Text = UCase(Dtr(3)).ToString
+                    LogoutFrm.TxtIDProof.Text = UCase(Dtr(4).ToString)
+                    LogoutFrm.TxtParticular.Text = UCase(Dtr(5).ToString)
+                    LogoutFrm.TxtLogin.Text = LblTimeCabin17.Text
+                    LogoutFrm.txtLogout.Text = Now.ToLongTimeString.ToString
+                    LogoutFrm.TxtDuration.Text = LblDurationCabin17.Text
+                    LogoutFrm.ShowDialog()
                 Else
                     MessageBox.Show("This user record is deleted. Please re-enter this user information", "Record Deleted", MessageBoxButtons.OK, MessageBoxIcon.Error)
                     EntryFrm.CBFormState.SelectedItem = "17"

@@ -47,25 +47,25 @@ Partial Public Class TimerFrm
                 ' No row means the serial in the cabin's text box no longer exists in Table1.
                 ' Staff are sent to the entry form to re-enter the customer for this cabin.
                 If MainReader.Read Then
-                    Dim EntryForm2 As New EntryFrm2
-                    EntryForm2.WindowState = FormWindowState.Normal
-                    EntryForm2.CBFormState.Text = "18"
+                    Dim LogoutFrm As New EntryFrm2
+                    LogoutFrm.WindowState = FormWindowState.Normal
+                    LogoutFrm.CBFormState.Text = "18"
                     ' CabinNo, column 1, is skipped. The cabin number comes from which link was
                     ' clicked. Each value is upper-cased before it is shown.
-                    EntryForm2.txtSerialNo.Text = UCase(MainReader.Item(0)).ToString
-                    EntryForm2.txtDate.Value = UCase(MainReader.Item(2)).ToString
-                    EntryForm2.txtName.Text = UCase(MainReader.Item(3)).ToString
-                    EntryForm2.TxtIDProof.Text = UCase(MainReader.Item(4).ToString)
-                    EntryForm2.TxtParticular.Text = UCase(MainReader.Item(5).ToString)
+                    LogoutFrm.txtSerialNo.Text = UCase(MainReader.Item(0)).ToString
+                    LogoutFrm.txtDate.Value = UCase(MainReader.Item(2)).ToString
+                    LogoutFrm.txtName.Text = UCase(MainReader.Item(3)).ToString
+                    LogoutFrm.TxtIDProof.Text = UCase(MainReader.Item(4).ToString)
+                    LogoutFrm.TxtParticular.Text = UCase(MainReader.Item(5).ToString)
 
                     ' Login time and duration are copied from the cabin labels as they read at the
                     ' click, not recomputed. Logout is the current clock time in long time format.
-                    EntryForm2.TxtLogin.Text = Me.LblTimeCabin18.Text
-                    EntryForm2.txtLogout.Text = Now.ToLongTimeString.ToString
-                    EntryForm2.TxtDuration.Text = Me.LblDurationCabin18.Text
+                    LogoutFrm.TxtLogin.Text = Me.LblTimeCabin18.Text
+                    LogoutFrm.txtLogout.Text = Now.ToLongTimeString.ToString
+                    LogoutFrm.TxtDuration.Text = Me.LblDurationCabin18.Text
                     ' The logout form is modal, so the connection below is not closed until staff
                     ' dismiss it.
-                    EntryForm2.ShowDialog()
+                    LogoutFrm.ShowDialog()
                 Else
                     MessageBox.Show("This user record is deleted. Please re-enter this user information", "Record Deleted", MessageBoxButtons.OK, MessageBoxIcon.Error)
                     EntryFrm.CBFormState.SelectedItem = "18"
@@ -120,19 +120,19 @@ Partial Public Class TimerFrm
                     MainReader = .ExecuteReader
                 End With
                 If MainReader.Read Then
-                    Dim EntryForm2 As New EntryFrm2
-                    EntryForm2.WindowState = FormWindowState.Normal
-                    EntryForm2.CBFormState.Text = "19"
-                    EntryForm2.txtSerialNo.Text = UCase(MainReader.Item(0)).ToString
-                    EntryForm2.txtDate.Value = UCase(MainReader.Item(2)).ToString
-                    EntryForm2.txtName.Text = UCase(MainReader.Item(3)).ToString
-                    EntryForm2.TxtIDProof.Text = UCase(MainReader.Item(4).ToString)
-                    EntryForm2.TxtParticular.Text = UCase(MainReader.Item(5).ToString)
+                    Dim LogoutFrm As New EntryFrm2
+                    LogoutFrm.WindowState = FormWindowState.Normal
+                    LogoutFrm.CBFormState.Text = "19"
+                    LogoutFrm.txtSerialNo.Text = UCase(MainReader.Item(0)).ToString
+                    LogoutFrm.txtDate.Value = UCase(MainReader.Item(2)).ToString
+                    LogoutFrm.txtName.Text = UCase(MainReader.Item(3)).ToString
+                    LogoutFrm.TxtIDProof.Text = UCase(MainReader.Item(4).ToString)
+                    LogoutFrm.TxtParticular.Text = UCase(MainReader.Item(5).ToString)
 
-                    EntryForm2.TxtLogin.Text = Me.LblTimeCabin19.Text
-                    EntryForm2.txtLogout.Text = Now.ToLongTimeString.ToString
-                    EntryForm2.TxtDuration.Text = Me.LblDurationCabin19.Text
-                    EntryForm2.ShowDialog()
+                    LogoutFrm.TxtLogin.Text = Me.LblTimeCabin19.Text
+                    LogoutFrm.txtLogout.Text = Now.ToLongTimeString.ToString
+                    LogoutFrm.TxtDuration.Text = Me.LblDurationCabin19.Text
+                    LogoutFrm.ShowDialog()
                 Else
                     MessageBox.Show("This user record is deleted. Please re-enter this user information", "Record Deleted", MessageBoxButtons.OK, MessageBoxIcon.Error)
                     EntryFrm.CBFormState.SelectedItem = "19"
@@ -187,19 +187,19 @@ Partial Public Class TimerFrm
                     MainReader = .ExecuteReader
                 End With
                 If MainReader.Read Then
-                    Dim EntryForm2 As New EntryFrm2
-                    EntryForm2.WindowState = FormWindowState.Normal
-                    EntryForm2.CBFormState.Text = "20"
-                    EntryForm2.txtSerialNo.Text = UCase(MainReader.Item(0)).ToString
-                    EntryForm2.txtDate.Value = UCase(MainReader.Item(2)).ToString
-                    EntryForm2.txtName.Text = UCase(MainReader.Item(3)).ToString
-                    EntryForm2.TxtIDProof.Text = UCase(MainReader.Item(4).ToString)
-                    EntryForm2.TxtParticular.Text = UCase(MainReader.Item(5).ToString)
+                    Dim LogoutFrm As New EntryFrm2
+                    LogoutFrm.WindowState = FormWindowState.Normal
+                    LogoutFrm.CBFormState.Text = "20"
+                    LogoutFrm.txtSerialNo.Text = UCase(MainReader.Item(0)).ToString
+                    LogoutFrm.txtDate.Value = UCase(MainReader.Item(2)).ToString
+                    LogoutFrm.txtName.Text = UCase(MainReader.Item(3)).ToString
+                    LogoutFrm.TxtIDProof.Text = UCase(MainReader.Item(4).ToString)
+                    LogoutFrm.TxtParticular.Text = UCase(MainReader.Item(5).ToString)
 
-                    EntryForm2.TxtLogin.Text = Me.LblTimeCabin20.Text
-                    EntryForm2.txtLogout.Text = Now.ToLongTimeString.ToString
-                    EntryForm2.TxtDuration.Text = Me.LblDurationCabin20.Text
-                    EntryForm2.ShowDialog()
+                    LogoutFrm.TxtLogin.Text = Me.LblTimeCabin20.Text
+                    LogoutFrm.txtLogout.Text = Now.ToLongTimeString.ToString
+                    LogoutFrm.TxtDuration.Text = Me.LblDurationCabin20.Text
+                    LogoutFrm.ShowDialog()
                 Else
                     MessageBox.Show("This user record is deleted. Please re-enter this user information", "Record Deleted", MessageBoxButtons.OK, MessageBoxIcon.Error)
                     EntryFrm.CBFormState.SelectedItem = "20"

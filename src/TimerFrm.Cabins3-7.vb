@@ -71,30 +71,30 @@ Partial Public Class TimerFrm
                 If Rdr.Read() = True Then
 
                     'If the value is not deleted(false) then proceed this step.
-                    Dim Cont As New EntryFrm2
-                    Cont.WindowState = FormWindowState.Normal
-                    Cont.CBFormState.Text = "3"
+                    Dim LogoutFrm As New EntryFrm2
+                    LogoutFrm.WindowState = FormWindowState.Normal
+                    LogoutFrm.CBFormState.Text = "3"
                     ' A DBNull in the serial, date or name cannot convert to String, so the error
                     ' is shown below and the logout form is not opened. An empty ID proof or
                     ' particular shows as blank.
-                    Cont.txtSerialNo.Text = UCase(Rdr(0)).ToString
+                    LogoutFrm.txtSerialNo.Text = UCase(Rdr(0)).ToString
                     ' The date is turned into upper-case text before being assigned to Value, so
                     ' it goes through an implicit conversion from string in the current culture.
-                    Cont.txtDate.Value = UCase(Rdr(2)).ToString
-                    Cont.txtName.Text = UCase(Rdr(3)).ToString
-                    Cont.TxtIDProof.Text = UCase(Rdr(4).ToString)
-                    Cont.TxtParticular.Text = UCase(Rdr(5).ToString)
+                    LogoutFrm.txtDate.Value = UCase(Rdr(2)).ToString
+                    LogoutFrm.txtName.Text = UCase(Rdr(3)).ToString
+                    LogoutFrm.TxtIDProof.Text = UCase(Rdr(4).ToString)
+                    LogoutFrm.TxtParticular.Text = UCase(Rdr(5).ToString)
                     ' Login time and duration come from the labels kept by this cabin's timer, not
                     ' from the database row.
-                    Cont.TxtLogin.Text = LblTimeCabin3.Text
+                    LogoutFrm.TxtLogin.Text = LblTimeCabin3.Text
                     ' Logout time is the moment of the click, formatted with the current culture's
                     ' long time pattern.
-                    Cont.txtLogout.Text = Now.ToLongTimeString.ToString
-                    Cont.TxtDuration.Text = LblDurationCabin3.Text
+                    LogoutFrm.txtLogout.Text = Now.ToLongTimeString.ToString
+                    LogoutFrm.TxtDuration.Text = LblDurationCabin3.Text
 
                     ' A new EntryFrm2 is created on every click. The reader and connection stay
                     ' open until this dialog closes.
-                    Cont.ShowDialog()
+                    LogoutFrm.ShowDialog()
                 Else
                     'If it is null or deleted.
 
@@ -174,19 +174,19 @@ Partial Public Class TimerFrm
                 If Rdr.Read() = True Then
 
                     'If the value is not deleted(false) then proceed this step.
-                    Dim Cont As New EntryFrm2
-                    Cont.WindowState = FormWindowState.Normal
-                    Cont.CBFormState.Text = "4"
-                    Cont.txtSerialNo.Text = UCase(Rdr(0)).ToString
-                    Cont.txtDate.Value = UCase(Rdr(2)).ToString
-                    Cont.txtName.Text = UCase(Rdr(3)).ToString
-                    Cont.TxtIDProof.Text = UCase(Rdr(4).ToString)
-                    Cont.TxtParticular.Text = UCase(Rdr(5).ToString)
-                    Cont.TxtLogin.Text = LblTimeCabin4.Text
-                    Cont.txtLogout.Text = Now.ToLongTimeString.ToString
-                    Cont.TxtDuration.Text = LblDurationCabin4.Text
+                    Dim LogoutFrm As New EntryFrm2
+                    LogoutFrm.WindowState = FormWindowState.Normal
+                    LogoutFrm.CBFormState.Text = "4"
+                    LogoutFrm.txtSerialNo.Text = UCase(Rdr(0)).ToString
+                    LogoutFrm.txtDate.Value = UCase(Rdr(2)).ToString
+                    LogoutFrm.txtName.Text = UCase(Rdr(3)).ToString
+                    LogoutFrm.TxtIDProof.Text = UCase(Rdr(4).ToString)
+                    LogoutFrm.TxtParticular.Text = UCase(Rdr(5).ToString)
+                    LogoutFrm.TxtLogin.Text = LblTimeCabin4.Text
+                    LogoutFrm.txtLogout.Text = Now.ToLongTimeString.ToString
+                    LogoutFrm.TxtDuration.Text = LblDurationCabin4.Text
 
-                    Cont.ShowDialog()
+                    LogoutFrm.ShowDialog()
                 Else
                     'If it is null or deleted.
 
@@ -260,19 +260,19 @@ Partial Public Class TimerFrm
                 If Rdr.Read() = True Then
 
                     'If the value is not deleted(false) then proceed this step.
-                    Dim Cont As New EntryFrm2
-                    Cont.WindowState = FormWindowState.Normal
-                    Cont.CBFormState.Text = "5"
-                    Cont.txtSerialNo.Text = UCase(Rdr(0)).ToString
-                    Cont.txtDate.Value = UCase(Rdr(2)).ToString
-                    Cont.txtName.Text = UCase(Rdr(3)).ToString
-                    Cont.TxtIDProof.Text = UCase(Rdr(4).ToString)
-                    Cont.TxtParticular.Text = UCase(Rdr(5).ToString)
-                    Cont.TxtLogin.Text = LblTimeCabin5.Text
-                    Cont.txtLogout.Text = Now.ToLongTimeString.ToString
-                    Cont.TxtDuration.Text = LblDurationCabin5.Text
+                    Dim LogoutFrm As New EntryFrm2
+                    LogoutFrm.WindowState = FormWindowState.Normal
+                    LogoutFrm.CBFormState.Text = "5"
+                    LogoutFrm.txtSerialNo.Text = UCase(Rdr(0)).ToString
+                    LogoutFrm.txtDate.Value = UCase(Rdr(2)).ToString
+                    LogoutFrm.txtName.Text = UCase(Rdr(3)).ToString
+                    LogoutFrm.TxtIDProof.Text = UCase(Rdr(4).ToString)
+                    LogoutFrm.TxtParticular.Text = UCase(Rdr(5).ToString)
+                    LogoutFrm.TxtLogin.Text = LblTimeCabin5.Text
+                    LogoutFrm.txtLogout.Text = Now.ToLongTimeString.ToString
+                    LogoutFrm.TxtDuration.Text = LblDurationCabin5.Text
 
-                    Cont.ShowDialog()
+                    LogoutFrm.ShowDialog()
                 Else
                     'If it is null or deleted.
 
@@ -346,19 +346,19 @@ Partial Public Class TimerFrm
                 If Rdr.Read() = True Then
 
                     'If the value is not deleted(false) then proceed this step.
-                    Dim Cont As New EntryFrm2
-                    Cont.WindowState = FormWindowState.Normal
-                    Cont.CBFormState.Text = "6"
-                    Cont.txtSerialNo.Text = UCase(Rdr(0)).ToString
-                    Cont.txtDate.Value = UCase(Rdr(2)).ToString
-                    Cont.txtName.Text = UCase(Rdr(3)).ToString
-                    Cont.TxtIDProof.Text = UCase(Rdr(4).ToString)
-                    Cont.TxtParticular.Text = UCase(Rdr(5).ToString)
-                    Cont.TxtLogin.Text = LblTimeCabin6.Text
-                    Cont.txtLogout.Text = Now.ToLongTimeString.ToString
-                    Cont.TxtDuration.Text = LblDurationCabin6.Text
+                    Dim LogoutFrm As New EntryFrm2
+                    LogoutFrm.WindowState = FormWindowState.Normal
+                    LogoutFrm.CBFormState.Text = "6"
+                    LogoutFrm.txtSerialNo.Text = UCase(Rdr(0)).ToString
+                    LogoutFrm.txtDate.Value = UCase(Rdr(2)).ToString
+                    LogoutFrm.txtName.Text = UCase(Rdr(3)).ToString
+                    LogoutFrm.TxtIDProof.Text = UCase(Rdr(4).ToString)
+                    LogoutFrm.TxtParticular.Text = UCase(Rdr(5).ToString)
+                    LogoutFrm.TxtLogin.Text = LblTimeCabin6.Text
+                    LogoutFrm.txtLogout.Text = Now.ToLongTimeString.ToString
+                    LogoutFrm.TxtDuration.Text = LblDurationCabin6.Text
 
-                    Cont.ShowDialog()
+                    LogoutFrm.ShowDialog()
                 Else
                     'If it is null or deleted.
 
@@ -432,19 +432,19 @@ Partial Public Class TimerFrm
                 If Rdr.Read() = True Then
 
                     'If the value is not deleted(false) then proceed this step.
-                    Dim Cont As New EntryFrm2
-                    Cont.WindowState = FormWindowState.Normal
-                    Cont.CBFormState.Text = "7"
-                    Cont.txtSerialNo.Text = UCase(Rdr(0)).ToString
-                    Cont.txtDate.Value = UCase(Rdr(2)).ToString
-                    Cont.txtName.Text = UCase(Rdr(3)).ToString
-                    Cont.TxtIDProof.Text = UCase(Rdr(4).ToString)
-                    Cont.TxtParticular.Text = UCase(Rdr(5).ToString)
-                    Cont.TxtLogin.Text = LblTimeCabin7.Text
-                    Cont.txtLogout.Text = Now.ToLongTimeString.ToString
-                    Cont.TxtDuration.Text = LblDurationCabin7.Text
+                    Dim LogoutFrm As New EntryFrm2
+                    LogoutFrm.WindowState = FormWindowState.Normal
+                    LogoutFrm.CBFormState.Text = "7"
+                    LogoutFrm.txtSerialNo.Text = UCase(Rdr(0)).ToString
+                    LogoutFrm.txtDate.Value = UCase(Rdr(2)).ToString
+                    LogoutFrm.txtName.Text = UCase(Rdr(3)).ToString
+                    LogoutFrm.TxtIDProof.Text = UCase(Rdr(4).ToString)
+                    LogoutFrm.TxtParticular.Text = UCase(Rdr(5).ToString)
+                    LogoutFrm.TxtLogin.Text = LblTimeCabin7.Text
+                    LogoutFrm.txtLogout.Text = Now.ToLongTimeString.ToString
+                    LogoutFrm.TxtDuration.Text = LblDurationCabin7.Text
 
-                    Cont.ShowDialog()
+                    LogoutFrm.ShowDialog()
                 Else
                     'If it is null or deleted.
 

@@ -58,24 +58,24 @@ Partial Public Class TimerFrm
                 If Reader.Read() Then
                     ' A fresh checkout form is created on each click, so no values carry over from
                     ' an earlier checkout.
-                    Dim EntryFrm2 As New EntryFrm2                        'just copy the text from login frm and invoice frm
-                    EntryFrm2.WindowState = FormWindowState.Normal    'No need to show that fields again, just put that fields values in respective combos.
-                    EntryFrm2.CBFormState.Text = "8"
-                    EntryFrm2.txtSerialNo.Text = UCase(Reader(0)).ToString
-                    EntryFrm2.txtDate.Value = UCase(Reader(2)).ToString
-                    EntryFrm2.txtName.Text = UCase(Reader(3)).ToString
-                    EntryFrm2.TxtIDProof.Text = UCase(Reader(4).ToString)
-                    EntryFrm2.TxtParticular.Text = UCase(Reader(5).ToString)
+                    Dim LogoutFrm As New EntryFrm2                        'just copy the text from login frm and invoice frm
+                    LogoutFrm.WindowState = FormWindowState.Normal    'No need to show that fields again, just put that fields values in respective combos.
+                    LogoutFrm.CBFormState.Text = "8"
+                    LogoutFrm.txtSerialNo.Text = UCase(Reader(0)).ToString
+                    LogoutFrm.txtDate.Value = UCase(Reader(2)).ToString
+                    LogoutFrm.txtName.Text = UCase(Reader(3)).ToString
+                    LogoutFrm.TxtIDProof.Text = UCase(Reader(4).ToString)
+                    LogoutFrm.TxtParticular.Text = UCase(Reader(5).ToString)
                     ' Login time and duration are read from this cabin's labels at the moment of
                     ' the click. The timer keeps running behind the dialog, so later ticks do not
                     ' reach this form.
-                    EntryFrm2.TxtLogin.Text = LblTimeCabin8.Text
+                    LogoutFrm.TxtLogin.Text = LblTimeCabin8.Text
                     ' Logout is stamped at the click, not when the checkout form is confirmed.
-                    EntryFrm2.txtLogout.Text = Now.ToLongTimeString.ToString
-                    EntryFrm2.TxtDuration.Text = LblDurationCabin8.Text
+                    LogoutFrm.txtLogout.Text = Now.ToLongTimeString.ToString
+                    LogoutFrm.TxtDuration.Text = LblDurationCabin8.Text
                     ' ShowDialog blocks, so the connection and reader stay open until the checkout
                     ' form closes.
-                    EntryFrm2.ShowDialog()
+                    LogoutFrm.ShowDialog()
                 Else
                     MessageBox.Show("This user record is deleted. Please re-enter this user information", "Record Deleted", MessageBoxButtons.OK, MessageBoxIcon.Error)
                     EntryFrm.CBFormState.SelectedItem = "8"
@@ -130,18 +130,18 @@ Partial Public Class TimerFrm
 
                 ' A missing row sends the cabin back to check-in.
                 If Reader.Read() Then
-                    Dim EntryFrm2 As New EntryFrm2
-                    EntryFrm2.WindowState = FormWindowState.Normal
-                    EntryFrm2.CBFormState.Text = "9"
-                    EntryFrm2.txtSerialNo.Text = UCase(Reader(0)).ToString
-                    EntryFrm2.txtDate.Value = UCase(Reader(2)).ToString
-                    EntryFrm2.txtName.Text = UCase(Reader(3)).ToString
-                    EntryFrm2.TxtIDProof.Text = UCase(Reader(4).ToString)
-                    EntryFrm2.TxtParticular.Text = UCase(Reader(5).ToString)
-                    EntryFrm2.TxtLogin.Text = LblTimeCabin9.Text
-                    EntryFrm2.txtLogout.Text = Now.ToLongTimeString.ToString
-                    EntryFrm2.TxtDuration.Text = LblDurationCabin9.Text
-                    EntryFrm2.ShowDialog()
+                    Dim LogoutFrm As New EntryFrm2
+                    LogoutFrm.WindowState = FormWindowState.Normal
+                    LogoutFrm.CBFormState.Text = "9"
+                    LogoutFrm.txtSerialNo.Text = UCase(Reader(0)).ToString
+                    LogoutFrm.txtDate.Value = UCase(Reader(2)).ToString
+                    LogoutFrm.txtName.Text = UCase(Reader(3)).ToString
+                    LogoutFrm.TxtIDProof.Text = UCase(Reader(4).ToString)
+                    LogoutFrm.TxtParticular.Text = UCase(Reader(5).ToString)
+                    LogoutFrm.TxtLogin.Text = LblTimeCabin9.Text
+                    LogoutFrm.txtLogout.Text = Now.ToLongTimeString.ToString
+                    LogoutFrm.TxtDuration.Text = LblDurationCabin9.Text
+                    LogoutFrm.ShowDialog()
                 Else
                     MessageBox.Show("This user record is deleted. Please re-enter this user information", "Record Deleted", MessageBoxButtons.OK, MessageBoxIcon.Error)
                     EntryFrm.CBFormState.SelectedItem = "9"
@@ -194,18 +194,18 @@ Partial Public Class TimerFrm
                 Reader = cmd.ExecuteReader()
 
                 If Reader.Read() Then
-                    Dim EntryFrm2 As New EntryFrm2                        'just copy the text from login frm and invoice frm
-                    EntryFrm2.WindowState = FormWindowState.Normal    'No need to show that fields again, just put that fields values in respective combos.
-                    EntryFrm2.CBFormState.Text = "10"
-                    EntryFrm2.txtSerialNo.Text = UCase(Reader(0)).ToString
-                    EntryFrm2.txtDate.Value = UCase(Reader(2)).ToString
-                    EntryFrm2.txtName.Text = UCase(Reader(3)).ToString
-                    EntryFrm2.TxtIDProof.Text = UCase(Reader(4).ToString)
-                    EntryFrm2.TxtParticular.Text = UCase(Reader(5).ToString)
-                    EntryFrm2.TxtLogin.Text = LblTimeCabin10.Text
-                    EntryFrm2.txtLogout.Text = Now.ToLongTimeString.ToString
-                    EntryFrm2.TxtDuration.Text = LblDurationCabin10.Text
-                    EntryFrm2.ShowDialog()
+                    Dim LogoutFrm As New EntryFrm2                        'just copy the text from login frm and invoice frm
+                    LogoutFrm.WindowState = FormWindowState.Normal    'No need to show that fields again, just put that fields values in respective combos.
+                    LogoutFrm.CBFormState.Text = "10"
+                    LogoutFrm.txtSerialNo.Text = UCase(Reader(0)).ToString
+                    LogoutFrm.txtDate.Value = UCase(Reader(2)).ToString
+                    LogoutFrm.txtName.Text = UCase(Reader(3)).ToString
+                    LogoutFrm.TxtIDProof.Text = UCase(Reader(4).ToString)
+                    LogoutFrm.TxtParticular.Text = UCase(Reader(5).ToString)
+                    LogoutFrm.TxtLogin.Text = LblTimeCabin10.Text
+                    LogoutFrm.txtLogout.Text = Now.ToLongTimeString.ToString
+                    LogoutFrm.TxtDuration.Text = LblDurationCabin10.Text
+                    LogoutFrm.ShowDialog()
                 Else
                     MessageBox.Show("This user record is deleted. Please re-enter this user information", "Record Deleted", MessageBoxButtons.OK, MessageBoxIcon.Error)
                     EntryFrm.CBFormState.SelectedItem = "10"
@@ -255,18 +255,18 @@ Partial Public Class TimerFrm
                 Reader = cmd.ExecuteReader()
 
                 If Reader.Read() Then
-                    Dim EntryFrm2 As New EntryFrm2                        'just copy the text from login frm and invoice frm
-                    EntryFrm2.WindowState = FormWindowState.Normal    'No need to show that fields again, just put that fields values in respective combos.
-                    EntryFrm2.CBFormState.Text = "11"
-                    EntryFrm2.txtSerialNo.Text = UCase(Reader(0)).ToString
-                    EntryFrm2.txtDate.Value = UCase(Reader(2)).ToString
-                    EntryFrm2.txtName.Text = UCase(Reader(3)).ToString
-                    EntryFrm2.TxtIDProof.Text = UCase(Reader(4).ToString)
-                    EntryFrm2.TxtParticular.Text = UCase(Reader(5).ToString)
-                    EntryFrm2.TxtLogin.Text = LblTimeCabin11.Text
-                    EntryFrm2.txtLogout.Text = Now.ToLongTimeString.ToString
-                    EntryFrm2.TxtDuration.Text = LblDurationCabin11.Text
-                    EntryFrm2.ShowDialog()
+                    Dim LogoutFrm As New EntryFrm2                        'just copy the text from login frm and invoice frm
+                    LogoutFrm.WindowState = FormWindowState.Normal    'No need to show that fields again, just put that fields values in respective combos.
+                    LogoutFrm.CBFormState.Text = "11"
+                    LogoutFrm.txtSerialNo.Text = UCase(Reader(0)).ToString
+                    LogoutFrm.txtDate.Value = UCase(Reader(2)).ToString
+                    LogoutFrm.txtName.Text = UCase(Reader(3)).ToString
+                    LogoutFrm.TxtIDProof.Text = UCase(Reader(4).ToString)
+                    LogoutFrm.TxtParticular.Text = UCase(Reader(5).ToString)
+                    LogoutFrm.TxtLogin.Text = LblTimeCabin11.Text
+                    LogoutFrm.txtLogout.Text = Now.ToLongTimeString.ToString
+                    LogoutFrm.TxtDuration.Text = LblDurationCabin11.Text
+                    LogoutFrm.ShowDialog()
                 Else
                     MessageBox.Show("This user record is deleted. Please re-enter this user information", "Record Deleted", MessageBoxButtons.OK, MessageBoxIcon.Error)
                     EntryFrm.CBFormState.SelectedItem = "11"
@@ -321,18 +321,18 @@ Partial Public Class TimerFrm
                 Reader = cmd.ExecuteReader()
 
                 If Reader.Read() Then
-                    Dim EntryFrm2 As New EntryFrm2
-                    EntryFrm2.WindowState = FormWindowState.Normal
-                    EntryFrm2.CBFormState.Text = "12"
-                    EntryFrm2.txtSerialNo.Text = UCase(Reader(0)).ToString
-                    EntryFrm2.txtDate.Value = UCase(Reader(2)).ToString
-                    EntryFrm2.txtName.Text = UCase(Reader(3)).ToString
-                    EntryFrm2.TxtIDProof.Text = UCase(Reader(4).ToString)
-                    EntryFrm2.TxtParticular.Text = UCase(Reader(5).ToString)
-                    EntryFrm2.TxtLogin.Text = LblTimeCabin12.Text
-                    EntryFrm2.txtLogout.Text = Now.ToLongTimeString.ToString
-                    EntryFrm2.TxtDuration.Text = LblDurationCabin12.Text
-                    EntryFrm2.ShowDialog()
+                    Dim LogoutFrm As New EntryFrm2
+                    LogoutFrm.WindowState = FormWindowState.Normal
+                    LogoutFrm.CBFormState.Text = "12"
+                    LogoutFrm.txtSerialNo.Text = UCase(Reader(0)).ToString
+                    LogoutFrm.txtDate.Value = UCase(Reader(2)).ToString
+                    LogoutFrm.txtName.Text = UCase(Reader(3)).ToString
+                    LogoutFrm.TxtIDProof.Text = UCase(Reader(4).ToString)
+                    LogoutFrm.TxtParticular.Text = UCase(Reader(5).ToString)
+                    LogoutFrm.TxtLogin.Text = LblTimeCabin12.Text
+                    LogoutFrm.txtLogout.Text = Now.ToLongTimeString.ToString
+                    LogoutFrm.TxtDuration.Text = LblDurationCabin12.Text
+                    LogoutFrm.ShowDialog()
                 Else
                     MessageBox.Show("This user record is deleted. Please re-enter this user information", "Record Deleted", MessageBoxButtons.OK, MessageBoxIcon.Error)
                     EntryFrm.CBFormState.SelectedItem = "12"
