@@ -99,8 +99,6 @@ Public Class EntryFrm
         If txtSerialNo.Text = "" Or txtName.Text = "" Or txtDate.Text = "" Then
             MsgBox("Please enter required (*) information....", MsgBoxStyle.Critical, "Attention...")
             Return (True)
-        Else
-
         End If
     End Function
 

@@ -73,8 +73,6 @@ Partial Public Class EntryFrm2
         If (txtSerialNo.Text = "") Or (txtName.Text = "") Or (txtDate.Text = "") Or (TxtLogin.Text = "") Or (txtLogout.Text = "") Or (TxtDuration.Text = "") Then
             MsgBox("Please enter required (*) information....", MsgBoxStyle.Critical, "Attention...")
             Return True
-        Else
-
         End If
     End Function
     Private Function SNoExist()

@@ -146,15 +146,9 @@ Public Class MainFrm
                     objCheck.Connection = OleCn
                     objCheck.ExecuteNonQuery()
                     OleCn.Close()
-                Else
-
                 End If
 
-            Else
-
             End If
-        Else
-
         End If
 
 
@@ -648,8 +642,6 @@ Public Class MainFrm
 
                 End If
             End If
-        Else
-
         End If
 
     End Sub
@@ -864,8 +856,6 @@ Public Class MainFrm
                 MsgBox(ex.Message, MsgBoxStyle.Critical, "Print Report Error...")
 
             End Try
-
-        Else
 
         End If
     End Sub

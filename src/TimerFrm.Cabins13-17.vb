@@ -7,12 +7,6 @@ Partial Public Class TimerFrm
     ''' running cabin looks up its serial number and opens the checkout form.
     ''' </summary>
     Private Sub LinkLblCabin13_LinkClicked(sender As System.Object, e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkLblCabin13.LinkClicked
-        Dim EX As Exception
-        Dim Cmd As OleDbCommand
-        Dim Dtr As OleDbDataReader
-        Dim ex1 As Exception
-        Dim LogoutFrm As EntryFrm2
-        Dim ex2 As Exception
         Try
             ' Exit Sub stops the running-cabin check below from reading the timer again after the
             ' entry dialog closes.
@@ -21,10 +15,11 @@ Partial Public Class TimerFrm
                 EntryFrm.ShowDialog()
                 Exit Sub
             End If
-        Catch EX
+        Catch ex As Exception
         End Try
         If TimerCabin13.Enabled = True Then
-            Cmd = New OleDbCommand
+            Dim Cmd As New OleDbCommand
+            Dim Dtr As OleDbDataReader
             Try
                 With OleCn
                     ' OleCn is shared across handlers. It is opened only when it is not already
@@ -34,10 +29,10 @@ Partial Public Class TimerFrm
                         .Open()
                     End If
                 End With
-            Catch ex1
+            Catch ex As Exception
                 ' Execution goes on into the query block after this message. Any failure there is
                 ' reported under the logout caption.
-                MessageBox.Show(ex1.Message, "Connection Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
+                MessageBox.Show(ex.Message, "Connection Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
             End Try
             Try
                 ' OLE DB binds ? placeholders by position, so the parameter name is not used. The
@@ -53,7 +48,7 @@ Partial Public Class TimerFrm
                 ' Only the first matching row is used. No row means the entry for this serial is
                 ' gone, and the user is sent to the new-entry form for the same cabin.
                 If Dtr.Read Then
-                    LogoutFrm = New EntryFrm2
+                    Dim LogoutFrm As New EntryFrm2
                     LogoutFrm.WindowState = FormWindowState.Normal
                     LogoutFrm.CBFormState.Text = "13"
                     LogoutFrm.txtSerialNo.Text = UCase(Dtr(0)).ToString
@@ -78,11 +73,10 @@ Partial Public Class TimerFrm
                 End If
                 OleCn.Close()
                 Dtr.Close()
-            Catch ex2
+            Catch ex As Exception
                 OleCn.Close()
-                MessageBox.Show(ex2.Message, "User-Logout Error:", MessageBoxButtons.OK, MessageBoxIcon.Error)
+                MessageBox.Show(ex.Message, "User-Logout Error:", MessageBoxButtons.OK, MessageBoxIcon.Error)
             End Try
-        Else
         End If
 
     End Sub
@@ -92,12 +86,6 @@ Partial Public Class TimerFrm
     ''' others.
     ''' </summary>
     Private Sub LinkLblCabin14_LinkClicked(sender As System.Object, e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkLblCabin14.LinkClicked
-        Dim EX As Exception
-        Dim Cmd As OleDbCommand
-        Dim Dtr As OleDbDataReader
-        Dim ex1 As Exception
-        Dim LogoutFrm As EntryFrm2
-        Dim ex2 As Exception
         Try
             ' Exit Sub stops the running-cabin check from reading the timer again after the dialog
             ' closes.
@@ -106,10 +94,11 @@ Partial Public Class TimerFrm
                 EntryFrm.ShowDialog()
                 Exit Sub
             End If
-        Catch EX
+        Catch ex As Exception
         End Try
         If TimerCabin14.Enabled = True Then
-            Cmd = New OleDbCommand
+            Dim Cmd As New OleDbCommand
+            Dim Dtr As OleDbDataReader
             Try
                 With OleCn
                     If .State <> ConnectionState.Open Then
@@ -117,8 +106,8 @@ Partial Public Class TimerFrm
                         .Open()
                     End If
                 End With
-            Catch ex1
-                MessageBox.Show(ex1.Message, "Connection Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
+            Catch ex As Exception
+                MessageBox.Show(ex.Message, "Connection Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
             End Try
             Try
                 ' Columns are read by position, so this list must stay in the same order as in the
@@ -128,7 +117,7 @@ Partial Public Class TimerFrm
                 Cmd.Connection = OleCn
                 Dtr = Cmd.ExecuteReader
                 If Dtr.Read Then
-                    LogoutFrm = New EntryFrm2
+                    Dim LogoutFrm As New EntryFrm2
                     LogoutFrm.WindowState = FormWindowState.Normal
                     LogoutFrm.CBFormState.Text = "14"
                     LogoutFrm.txtSerialNo.Text = UCase(Dtr(0)).ToString
@@ -147,11 +136,10 @@ Partial Public Class TimerFrm
                 End If
                 OleCn.Close()
                 Dtr.Close()
-            Catch ex2
+            Catch ex As Exception
                 OleCn.Close()
-                MessageBox.Show(ex2.Message, "User-Logout Error:", MessageBoxButtons.OK, MessageBoxIcon.Error)
+                MessageBox.Show(ex.Message, "User-Logout Error:", MessageBoxButtons.OK, MessageBoxIcon.Error)
             End Try
-        Else
         End If
     End Sub
     ''' <summary>
@@ -159,22 +147,17 @@ Partial Public Class TimerFrm
     ''' TxtSnoCabin15 and the cabin string "15".
     ''' </summary>
     Private Sub LinkLblCabin15_LinkClicked(sender As System.Object, e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkLblCabin15.LinkClicked
-        Dim EX As Exception
-        Dim Cmd As OleDbCommand
-        Dim Dtr As OleDbDataReader
-        Dim ex1 As Exception
-        Dim LogoutFrm As EntryFrm2
-        Dim ex2 As Exception
         Try
             If TimerCabin15.Enabled = False Then
                 EntryFrm.CBFormState.SelectedItem = "15"
                 EntryFrm.ShowDialog()
                 Exit Sub
             End If
-        Catch EX
+        Catch ex As Exception
         End Try
         If TimerCabin15.Enabled = True Then
-            Cmd = New OleDbCommand
+            Dim Cmd As New OleDbCommand
+            Dim Dtr As OleDbDataReader
             Try
                 With OleCn
                     If .State <> ConnectionState.Open Then
@@ -182,8 +165,8 @@ Partial Public Class TimerFrm
                         .Open()
                     End If
                 End With
-            Catch ex1
-                MessageBox.Show(ex1.Message, "Connection Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
+            Catch ex As Exception
+                MessageBox.Show(ex.Message, "Connection Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
             End Try
             Try
                 ' Columns are read by position, so this list must stay in the same order as in the
@@ -193,7 +176,7 @@ Partial Public Class TimerFrm
                 Cmd.Connection = OleCn
                 Dtr = Cmd.ExecuteReader
                 If Dtr.Read Then
-                    LogoutFrm = New EntryFrm2
+                    Dim LogoutFrm As New EntryFrm2
                     LogoutFrm.WindowState = FormWindowState.Normal
                     LogoutFrm.CBFormState.Text = "15"
                     LogoutFrm.txtSerialNo.Text = UCase(Dtr(0)).ToString
@@ -212,11 +195,10 @@ Partial Public Class TimerFrm
                 End If
                 OleCn.Close()
                 Dtr.Close()
-            Catch ex2
+            Catch ex As Exception
                 OleCn.Close()
-                MessageBox.Show(ex2.Message, "User-Logout Error:", MessageBoxButtons.OK, MessageBoxIcon.Error)
+                MessageBox.Show(ex.Message, "User-Logout Error:", MessageBoxButtons.OK, MessageBoxIcon.Error)
             End Try
-        Else
         End If
     End Sub
     ''' <summary>
@@ -224,22 +206,17 @@ Partial Public Class TimerFrm
     ''' TxtSnoCabin16 and the cabin string "16".
     ''' </summary>
     Private Sub LinkLblCabin16_LinkClicked(sender As System.Object, e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkLblCabin16.LinkClicked
-        Dim EX As Exception
-        Dim Cmd As OleDbCommand
-        Dim Dtr As OleDbDataReader
-        Dim ex1 As Exception
-        Dim LogoutFrm As EntryFrm2
-        Dim ex2 As Exception
         Try
             If TimerCabin16.Enabled = False Then
                 EntryFrm.CBFormState.SelectedItem = "16"
                 EntryFrm.ShowDialog()
                 Exit Sub
             End If
-        Catch EX
+        Catch ex As Exception
         End Try
         If TimerCabin16.Enabled = True Then
-            Cmd = New OleDbCommand
+            Dim Cmd As New OleDbCommand
+            Dim Dtr As OleDbDataReader
             Try
                 With OleCn
                     If .State <> ConnectionState.Open Then
@@ -247,8 +224,8 @@ Partial Public Class TimerFrm
                         .Open()
                     End If
                 End With
-            Catch ex1
-                MessageBox.Show(ex1.Message, "Connection Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
+            Catch ex As Exception
+                MessageBox.Show(ex.Message, "Connection Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
             End Try
             Try
                 ' Columns are read by position, so this list must stay in the same order as in the
@@ -258,7 +235,7 @@ Partial Public Class TimerFrm
                 Cmd.Connection = OleCn
                 Dtr = Cmd.ExecuteReader
                 If Dtr.Read Then
-                    LogoutFrm = New EntryFrm2
+                    Dim LogoutFrm As New EntryFrm2
                     LogoutFrm.WindowState = FormWindowState.Normal
                     LogoutFrm.CBFormState.Text = "16"
                     LogoutFrm.txtSerialNo.Text = UCase(Dtr(0)).ToString
@@ -277,11 +254,10 @@ Partial Public Class TimerFrm
                 End If
                 OleCn.Close()
                 Dtr.Close()
-            Catch ex2
+            Catch ex As Exception
                 OleCn.Close()
-                MessageBox.Show(ex2.Message, "User-Logout Error:", MessageBoxButtons.OK, MessageBoxIcon.Error)
+                MessageBox.Show(ex.Message, "User-Logout Error:", MessageBoxButtons.OK, MessageBoxIcon.Error)
             End Try
-        Else
         End If
     End Sub
     ''' <summary>
@@ -289,22 +265,17 @@ Partial Public Class TimerFrm
     ''' TxtSnoCabin17 and the cabin string "17".
     ''' </summary>
     Private Sub LinkLblCabin17_LinkClicked(sender As System.Object, e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkLblCabin17.LinkClicked
-        Dim EX As Exception
-        Dim Cmd As OleDbCommand
-        Dim Dtr As OleDbDataReader
-        Dim ex1 As Exception
-        Dim LogoutFrm As EntryFrm2
-        Dim ex2 As Exception
         Try
             If TimerCabin17.Enabled = False Then
                 EntryFrm.CBFormState.SelectedItem = "17"
                 EntryFrm.ShowDialog()
                 Exit Sub
             End If
-        Catch EX
+        Catch ex As Exception
         End Try
         If TimerCabin17.Enabled = True Then
-            Cmd = New OleDbCommand
+            Dim Cmd As New OleDbCommand
+            Dim Dtr As OleDbDataReader
             Try
                 With OleCn
                     If .State <> ConnectionState.Open Then
@@ -312,8 +283,8 @@ Partial Public Class TimerFrm
                         .Open()
                     End If
                 End With
-            Catch ex1
-                MessageBox.Show(ex1.Message, "Connection Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
+            Catch ex As Exception
+                MessageBox.Show(ex.Message, "Connection Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
             End Try
             Try
                 ' Columns are read by position, so this list must stay in the same order as in the
@@ -323,7 +294,7 @@ Partial Public Class TimerFrm
                 Cmd.Connection = OleCn
                 Dtr = Cmd.ExecuteReader
                 If Dtr.Read Then
-                    LogoutFrm = New EntryFrm2
+                    Dim LogoutFrm As New EntryFrm2
                     LogoutFrm.WindowState = FormWindowState.Normal
                     LogoutFrm.CBFormState.Text = "17"
                     LogoutFrm.txtSerialNo.Text = UCase(Dtr(0)).ToString
@@ -342,11 +313,10 @@ Partial Public Class TimerFrm
                 End If
                 OleCn.Close()
                 Dtr.Close()
-            Catch ex2
+            Catch ex As Exception
                 OleCn.Close()
-                MessageBox.Show(ex2.Message, "User-Logout Error:", MessageBoxButtons.OK, MessageBoxIcon.Error)
+                MessageBox.Show(ex.Message, "User-Logout Error:", MessageBoxButtons.OK, MessageBoxIcon.Error)
             End Try
-        Else
         End If
     End Sub
 End Class
