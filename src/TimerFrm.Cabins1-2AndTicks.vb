@@ -105,14 +105,14 @@ Partial Public Class TimerFrm
             ' The start time is parsed from the label text in the current culture. An empty or
             ' unparseable label throws, the Catch swallows it, the duration label keeps its
             ' previous text, and the timer keeps ticking.
-            Dim fividate As Date = CType(LblTimeCabin1.Text, Date)
+            Dim LoginTime As Date = CType(LblTimeCabin1.Text, Date)
             ' Now is formatted as a long time string and parsed back, so it carries only the time
             ' of day. If the label also holds only a time, the date parts cancel in the
             ' subtraction. Example: start 10:15:30 and now 11:47:05 give 01:31:35. A time of day
             ' before the start is on the next day: start 23:50:00 and now 00:10:00 give 00:20:00.
-            Dim sectime As Date = CType(Now.ToLongTimeString.ToString, Date)
-            If sectime < fividate Then sectime = sectime.AddDays(1)
-            Dim duration As TimeSpan = (sectime - fividate)
+            Dim CurrentTime As Date = CType(Now.ToLongTimeString.ToString, Date)
+            If CurrentTime < LoginTime Then CurrentTime = CurrentTime.AddDays(1)
+            Dim duration As TimeSpan = (CurrentTime - LoginTime)
             LblDurationCabin1.Text = duration.ToString
 
         Catch ex As Exception
@@ -131,10 +131,10 @@ Partial Public Class TimerFrm
     Private Sub TimerCabin2_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TimerCabin2.Tick
         Try
 
-            Dim fividate As Date = CType(LblTimeCabin2.Text, Date)
-            Dim sectime As Date = CType(Now.ToLongTimeString.ToString, Date)
-            If sectime < fividate Then sectime = sectime.AddDays(1)
-            Dim duration As TimeSpan = (sectime - fividate)
+            Dim LoginTime As Date = CType(LblTimeCabin2.Text, Date)
+            Dim CurrentTime As Date = CType(Now.ToLongTimeString.ToString, Date)
+            If CurrentTime < LoginTime Then CurrentTime = CurrentTime.AddDays(1)
+            Dim duration As TimeSpan = (CurrentTime - LoginTime)
             LblDurationCabin2.Text = duration.ToString
 
         Catch ex As Exception
@@ -149,10 +149,10 @@ Partial Public Class TimerFrm
     Private Sub TimerCabin3_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TimerCabin3.Tick
         Try
 
-            Dim fividate As Date = CType(LblTimeCabin3.Text, Date)
-            Dim sectime As Date = CType(Now.ToLongTimeString.ToString, Date)
-            If sectime < fividate Then sectime = sectime.AddDays(1)
-            Dim duration As TimeSpan = (sectime - fividate)
+            Dim LoginTime As Date = CType(LblTimeCabin3.Text, Date)
+            Dim CurrentTime As Date = CType(Now.ToLongTimeString.ToString, Date)
+            If CurrentTime < LoginTime Then CurrentTime = CurrentTime.AddDays(1)
+            Dim duration As TimeSpan = (CurrentTime - LoginTime)
             LblDurationCabin3.Text = duration.ToString
 
         Catch ex As Exception
@@ -167,10 +167,10 @@ Partial Public Class TimerFrm
     Private Sub TimerCabin4_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TimerCabin4.Tick
         Try
 
-            Dim fividate As Date = CType(LblTimeCabin4.Text, Date)
-            Dim sectime As Date = CType(Now.ToLongTimeString.ToString, Date)
-            If sectime < fividate Then sectime = sectime.AddDays(1)
-            Dim duration As TimeSpan = (sectime - fividate)
+            Dim LoginTime As Date = CType(LblTimeCabin4.Text, Date)
+            Dim CurrentTime As Date = CType(Now.ToLongTimeString.ToString, Date)
+            If CurrentTime < LoginTime Then CurrentTime = CurrentTime.AddDays(1)
+            Dim duration As TimeSpan = (CurrentTime - LoginTime)
             LblDurationCabin4.Text = duration.ToString
 
         Catch ex As Exception
@@ -185,10 +185,10 @@ Partial Public Class TimerFrm
     Private Sub TimerCabin5_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TimerCabin5.Tick
         Try
 
-            Dim fividate As Date = CType(LblTimeCabin5.Text, Date)
-            Dim sectime As Date = CType(Now.ToLongTimeString.ToString, Date)
-            If sectime < fividate Then sectime = sectime.AddDays(1)
-            Dim duration As TimeSpan = (sectime - fividate)
+            Dim LoginTime As Date = CType(LblTimeCabin5.Text, Date)
+            Dim CurrentTime As Date = CType(Now.ToLongTimeString.ToString, Date)
+            If CurrentTime < LoginTime Then CurrentTime = CurrentTime.AddDays(1)
+            Dim duration As TimeSpan = (CurrentTime - LoginTime)
             LblDurationCabin5.Text = duration.ToString
 
         Catch ex As Exception
@@ -203,10 +203,10 @@ Partial Public Class TimerFrm
     Private Sub TimerCabin6_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TimerCabin6.Tick
         Try
 
-            Dim fividate As Date = CType(LblTimeCabin6.Text, Date)
-            Dim sectime As Date = CType(Now.ToLongTimeString.ToString, Date)
-            If sectime < fividate Then sectime = sectime.AddDays(1)
-            Dim duration As TimeSpan = (sectime - fividate)
+            Dim LoginTime As Date = CType(LblTimeCabin6.Text, Date)
+            Dim CurrentTime As Date = CType(Now.ToLongTimeString.ToString, Date)
+            If CurrentTime < LoginTime Then CurrentTime = CurrentTime.AddDays(1)
+            Dim duration As TimeSpan = (CurrentTime - LoginTime)
             LblDurationCabin6.Text = duration.ToString
         Catch ex As Exception
 
@@ -220,10 +220,10 @@ Partial Public Class TimerFrm
     Private Sub TimerCabin7_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TimerCabin7.Tick
         Try
 
-            Dim fividate As Date = CType(LblTimeCabin7.Text, Date)
-            Dim sectime As Date = CType(Now.ToLongTimeString.ToString, Date)
-            If sectime < fividate Then sectime = sectime.AddDays(1)
-            Dim duration As TimeSpan = (sectime - fividate)
+            Dim LoginTime As Date = CType(LblTimeCabin7.Text, Date)
+            Dim CurrentTime As Date = CType(Now.ToLongTimeString.ToString, Date)
+            If CurrentTime < LoginTime Then CurrentTime = CurrentTime.AddDays(1)
+            Dim duration As TimeSpan = (CurrentTime - LoginTime)
             LblDurationCabin7.Text = duration.ToString
 
         Catch ex As Exception
@@ -238,10 +238,10 @@ Partial Public Class TimerFrm
     Private Sub TimerCabin8_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TimerCabin8.Tick
         Try
 
-            Dim fividate As Date = CType(LblTimeCabin8.Text, Date)
-            Dim sectime As Date = CType(Now.ToLongTimeString.ToString, Date)
-            If sectime < fividate Then sectime = sectime.AddDays(1)
-            Dim duration As TimeSpan = (sectime - fividate)
+            Dim LoginTime As Date = CType(LblTimeCabin8.Text, Date)
+            Dim CurrentTime As Date = CType(Now.ToLongTimeString.ToString, Date)
+            If CurrentTime < LoginTime Then CurrentTime = CurrentTime.AddDays(1)
+            Dim duration As TimeSpan = (CurrentTime - LoginTime)
             LblDurationCabin8.Text = duration.ToString
 
         Catch ex As Exception
@@ -256,10 +256,10 @@ Partial Public Class TimerFrm
     Private Sub TimerCabin9_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TimerCabin9.Tick
         Try
 
-            Dim fividate As Date = CType(LblTimeCabin9.Text, Date)
-            Dim sectime As Date = CType(Now.ToLongTimeString.ToString, Date)
-            If sectime < fividate Then sectime = sectime.AddDays(1)
-            Dim duration As TimeSpan = (sectime - fividate)
+            Dim LoginTime As Date = CType(LblTimeCabin9.Text, Date)
+            Dim CurrentTime As Date = CType(Now.ToLongTimeString.ToString, Date)
+            If CurrentTime < LoginTime Then CurrentTime = CurrentTime.AddDays(1)
+            Dim duration As TimeSpan = (CurrentTime - LoginTime)
             LblDurationCabin9.Text = duration.ToString
 
         Catch ex As Exception
@@ -274,10 +274,10 @@ Partial Public Class TimerFrm
     Private Sub TimerCabin10_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TimerCabin10.Tick
         Try
 
-            Dim fividate As Date = CType(LblTimeCabin10.Text, Date)
-            Dim sectime As Date = CType(Now.ToLongTimeString.ToString, Date)
-            If sectime < fividate Then sectime = sectime.AddDays(1)
-            Dim duration As TimeSpan = (sectime - fividate)
+            Dim LoginTime As Date = CType(LblTimeCabin10.Text, Date)
+            Dim CurrentTime As Date = CType(Now.ToLongTimeString.ToString, Date)
+            If CurrentTime < LoginTime Then CurrentTime = CurrentTime.AddDays(1)
+            Dim duration As TimeSpan = (CurrentTime - LoginTime)
             LblDurationCabin10.Text = duration.ToString
 
         Catch ex As Exception
@@ -292,10 +292,10 @@ Partial Public Class TimerFrm
     Private Sub TimerCabin11_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TimerCabin11.Tick
         Try
 
-            Dim fividate As Date = CType(LblTimeCabin11.Text, Date)
-            Dim sectime As Date = CType(Now.ToLongTimeString.ToString, Date)
-            If sectime < fividate Then sectime = sectime.AddDays(1)
-            Dim duration As TimeSpan = (sectime - fividate)
+            Dim LoginTime As Date = CType(LblTimeCabin11.Text, Date)
+            Dim CurrentTime As Date = CType(Now.ToLongTimeString.ToString, Date)
+            If CurrentTime < LoginTime Then CurrentTime = CurrentTime.AddDays(1)
+            Dim duration As TimeSpan = (CurrentTime - LoginTime)
             LblDurationCabin11.Text = duration.ToString
 
         Catch ex As Exception
@@ -310,10 +310,10 @@ Partial Public Class TimerFrm
     Private Sub TimerCabin12_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TimerCabin12.Tick
         Try
 
-            Dim fividate As Date = CType(LblTimeCabin12.Text, Date)
-            Dim sectime As Date = CType(Now.ToLongTimeString.ToString, Date)
-            If sectime < fividate Then sectime = sectime.AddDays(1)
-            Dim duration As TimeSpan = (sectime - fividate)
+            Dim LoginTime As Date = CType(LblTimeCabin12.Text, Date)
+            Dim CurrentTime As Date = CType(Now.ToLongTimeString.ToString, Date)
+            If CurrentTime < LoginTime Then CurrentTime = CurrentTime.AddDays(1)
+            Dim duration As TimeSpan = (CurrentTime - LoginTime)
             LblDurationCabin12.Text = duration.ToString
 
         Catch ex As Exception
@@ -328,10 +328,10 @@ Partial Public Class TimerFrm
     Private Sub TimerCabin13_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TimerCabin13.Tick
         Try
 
-            Dim fividate As Date = CType(LblTimeCabin13.Text, Date)
-            Dim sectime As Date = CType(Now.ToLongTimeString.ToString, Date)
-            If sectime < fividate Then sectime = sectime.AddDays(1)
-            Dim duration As TimeSpan = (sectime - fividate)
+            Dim LoginTime As Date = CType(LblTimeCabin13.Text, Date)
+            Dim CurrentTime As Date = CType(Now.ToLongTimeString.ToString, Date)
+            If CurrentTime < LoginTime Then CurrentTime = CurrentTime.AddDays(1)
+            Dim duration As TimeSpan = (CurrentTime - LoginTime)
             LblDurationCabin13.Text = duration.ToString
 
         Catch ex As Exception
@@ -346,10 +346,10 @@ Partial Public Class TimerFrm
     Private Sub TimerCabin14_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TimerCabin14.Tick
         Try
 
-            Dim fividate As Date = CType(LblTimeCabin14.Text, Date)
-            Dim sectime As Date = CType(Now.ToLongTimeString.ToString, Date)
-            If sectime < fividate Then sectime = sectime.AddDays(1)
-            Dim duration As TimeSpan = (sectime - fividate)
+            Dim LoginTime As Date = CType(LblTimeCabin14.Text, Date)
+            Dim CurrentTime As Date = CType(Now.ToLongTimeString.ToString, Date)
+            If CurrentTime < LoginTime Then CurrentTime = CurrentTime.AddDays(1)
+            Dim duration As TimeSpan = (CurrentTime - LoginTime)
             LblDurationCabin14.Text = duration.ToString
 
         Catch ex As Exception
@@ -364,10 +364,10 @@ Partial Public Class TimerFrm
     Private Sub TimerCabin15_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TimerCabin15.Tick
         Try
 
-            Dim fividate As Date = CType(LblTimeCabin15.Text, Date)
-            Dim sectime As Date = CType(Now.ToLongTimeString.ToString, Date)
-            If sectime < fividate Then sectime = sectime.AddDays(1)
-            Dim duration As TimeSpan = (sectime - fividate)
+            Dim LoginTime As Date = CType(LblTimeCabin15.Text, Date)
+            Dim CurrentTime As Date = CType(Now.ToLongTimeString.ToString, Date)
+            If CurrentTime < LoginTime Then CurrentTime = CurrentTime.AddDays(1)
+            Dim duration As TimeSpan = (CurrentTime - LoginTime)
             LblDurationCabin15.Text = duration.ToString
 
         Catch ex As Exception
@@ -382,10 +382,10 @@ Partial Public Class TimerFrm
     Private Sub TimerCabin16_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TimerCabin16.Tick
         Try
 
-            Dim fividate As Date = CType(LblTimeCabin16.Text, Date)
-            Dim sectime As Date = CType(Now.ToLongTimeString.ToString, Date)
-            If sectime < fividate Then sectime = sectime.AddDays(1)
-            Dim duration As TimeSpan = (sectime - fividate)
+            Dim LoginTime As Date = CType(LblTimeCabin16.Text, Date)
+            Dim CurrentTime As Date = CType(Now.ToLongTimeString.ToString, Date)
+            If CurrentTime < LoginTime Then CurrentTime = CurrentTime.AddDays(1)
+            Dim duration As TimeSpan = (CurrentTime - LoginTime)
             LblDurationCabin16.Text = duration.ToString
 
         Catch ex As Exception
@@ -400,10 +400,10 @@ Partial Public Class TimerFrm
     Private Sub TimerCabin17_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TimerCabin17.Tick
         Try
 
-            Dim fividate As Date = CType(LblTimeCabin17.Text, Date)
-            Dim sectime As Date = CType(Now.ToLongTimeString.ToString, Date)
-            If sectime < fividate Then sectime = sectime.AddDays(1)
-            Dim duration As TimeSpan = (sectime - fividate)
+            Dim LoginTime As Date = CType(LblTimeCabin17.Text, Date)
+            Dim CurrentTime As Date = CType(Now.ToLongTimeString.ToString, Date)
+            If CurrentTime < LoginTime Then CurrentTime = CurrentTime.AddDays(1)
+            Dim duration As TimeSpan = (CurrentTime - LoginTime)
             LblDurationCabin17.Text = duration.ToString
 
         Catch ex As Exception
@@ -418,10 +418,10 @@ Partial Public Class TimerFrm
     Private Sub TimerCabin18_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TimerCabin18.Tick
         Try
 
-            Dim fividate As Date = CType(LblTimeCabin18.Text, Date)
-            Dim sectime As Date = CType(Now.ToLongTimeString.ToString, Date)
-            If sectime < fividate Then sectime = sectime.AddDays(1)
-            Dim duration As TimeSpan = (sectime - fividate)
+            Dim LoginTime As Date = CType(LblTimeCabin18.Text, Date)
+            Dim CurrentTime As Date = CType(Now.ToLongTimeString.ToString, Date)
+            If CurrentTime < LoginTime Then CurrentTime = CurrentTime.AddDays(1)
+            Dim duration As TimeSpan = (CurrentTime - LoginTime)
             LblDurationCabin18.Text = duration.ToString
 
         Catch ex As Exception
@@ -436,10 +436,10 @@ Partial Public Class TimerFrm
     Private Sub TimerCabin19_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TimerCabin19.Tick
         Try
 
-            Dim fividate As Date = CType(LblTimeCabin19.Text, Date)
-            Dim sectime As Date = CType(Now.ToLongTimeString.ToString, Date)
-            If sectime < fividate Then sectime = sectime.AddDays(1)
-            Dim duration As TimeSpan = (sectime - fividate)
+            Dim LoginTime As Date = CType(LblTimeCabin19.Text, Date)
+            Dim CurrentTime As Date = CType(Now.ToLongTimeString.ToString, Date)
+            If CurrentTime < LoginTime Then CurrentTime = CurrentTime.AddDays(1)
+            Dim duration As TimeSpan = (CurrentTime - LoginTime)
             LblDurationCabin19.Text = duration.ToString
 
         Catch ex As Exception
@@ -454,10 +454,10 @@ Partial Public Class TimerFrm
     Private Sub TimerCabin20_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TimerCabin20.Tick
         Try
 
-            Dim fividate As Date = CType(LblTimeCabin20.Text, Date)
-            Dim sectime As Date = CType(Now.ToLongTimeString.ToString, Date)
-            If sectime < fividate Then sectime = sectime.AddDays(1)
-            Dim duration As TimeSpan = (sectime - fividate)
+            Dim LoginTime As Date = CType(LblTimeCabin20.Text, Date)
+            Dim CurrentTime As Date = CType(Now.ToLongTimeString.ToString, Date)
+            If CurrentTime < LoginTime Then CurrentTime = CurrentTime.AddDays(1)
+            Dim duration As TimeSpan = (CurrentTime - LoginTime)
             LblDurationCabin20.Text = duration.ToString
 
         Catch ex As Exception
