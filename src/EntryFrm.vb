@@ -24,7 +24,7 @@ Public Class EntryFrm
     ''' TabIndex order.
     ''' </summary>
     Private Sub EntryFrm_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles Me.KeyDown
-        e.SuppressKeyPress = CType(e.Control, Boolean)
+        e.SuppressKeyPress = e.Control
         If e.KeyCode = Keys.Enter Then
             SendKeys.Send("{tab}")
         End If
@@ -109,7 +109,7 @@ Public Class EntryFrm
     Private Sub SNoNavigation()
         Try
             OleCn.Close()
-            Me.con.ConnectionString = "Provider=Microsoft.Ace.oledb.12.0; Data Source=" + My.Application.Info.DirectoryPath.ToString + "\BackUp\Printmaker11.Accdb;Persist Security Info=False"
+            Me.con.ConnectionString = "Provider=Microsoft.Ace.oledb.12.0; Data Source=" + My.Application.Info.DirectoryPath + "\BackUp\Printmaker11.Accdb;Persist Security Info=False"
             If Me.con.State <> ConnectionState.Closed Then Me.con.Open()
             Me.myDA = New OleDbDataAdapter("SELECT * From Table1 order by SerialNo", Me.con)
             Me.myDA.Fill(Dst, "Table1")
@@ -159,29 +159,29 @@ Public Class EntryFrm
                 ' Value set on the next line replaces it, so the serial number is sent as the text
                 ' typed.
                 FrmOleDbParameterSrialno = New OleDbParameter("@SerialNo", CObj(SqlDbType.BigInt))
-                FrmOleDbParameterSrialno.Value = txtSerialNo.Text.ToString
+                FrmOleDbParameterSrialno.Value = txtSerialNo.Text
                 Sqlcommand.Parameters.Add(FrmOleDbParameterSrialno)
 
                 FrmOleDbParameterCabinNo = New OleDbParameter("@CabinNo", CObj(SqlDbType.BigInt))
                 ' CBFormState is hidden, so the cabin number comes from whatever selected it
                 ' before this click. If nothing was selected, an empty string is stored.
-                FrmOleDbParameterCabinNo.Value = CBFormState.Text.ToString
+                FrmOleDbParameterCabinNo.Value = CBFormState.Text
                 Sqlcommand.Parameters.Add(FrmOleDbParameterCabinNo)
 
                 FrmOleDbParameterDate = New OleDbParameter("@Dat", OleDbType.VarChar, 20)
-                FrmOleDbParameterDate.Value = txtDate.Text.ToString
+                FrmOleDbParameterDate.Value = txtDate.Text
                 Sqlcommand.Parameters.Add(FrmOleDbParameterDate)
 
                 FrmOleDbParameterCustomerName = New OleDbParameter("@CustomerName", OleDbType.VarChar, 255)
-                FrmOleDbParameterCustomerName.Value = txtName.Text.ToString
+                FrmOleDbParameterCustomerName.Value = txtName.Text
                 Sqlcommand.Parameters.Add(FrmOleDbParameterCustomerName)
 
                 FrmOleDbParametercommand = New OleDbParameter("@ID_Proof", OleDbType.VarChar, 255)
-                FrmOleDbParametercommand.Value = TxtIDProof.Text.ToString
+                FrmOleDbParametercommand.Value = TxtIDProof.Text
                 Sqlcommand.Parameters.Add(FrmOleDbParametercommand)
 
                 FrmOleDbParameterAds = New OleDbParameter("@Particular", OleDbType.VarChar, 255)
-                FrmOleDbParameterAds.Value = TxtParticular.Text.ToString
+                FrmOleDbParameterAds.Value = TxtParticular.Text
                 Sqlcommand.Parameters.Add(FrmOleDbParameterAds)
 
                 ' ExecuteNonQuery returns the number of rows affected. Any non-zero count counts
@@ -202,7 +202,7 @@ Public Class EntryFrm
                         Else
                             TimerFrm.TxtSnoCabin1.Text = txtSerialNo.Text
                             TimerFrm.LblNameCabin1.Text = txtName.Text
-                            TimerFrm.LblTimeCabin1.Text = Now.ToLongTimeString.ToString
+                            TimerFrm.LblTimeCabin1.Text = Now.ToLongTimeString
                             TimerFrm.TimerCabin1.Enabled = True
                             Me.Close()
                         End If
@@ -214,7 +214,7 @@ Public Class EntryFrm
                         Else
                             TimerFrm.TxtSnoCabin2.Text = txtSerialNo.Text
                             TimerFrm.LblNameCabin2.Text = txtName.Text
-                            TimerFrm.LblTimeCabin2.Text = Now.ToLongTimeString.ToString
+                            TimerFrm.LblTimeCabin2.Text = Now.ToLongTimeString
                             TimerFrm.TimerCabin2.Enabled = True
                             Me.Close()
                         End If
@@ -227,7 +227,7 @@ Public Class EntryFrm
                         Else
                             TimerFrm.TxtSnoCabin3.Text = txtSerialNo.Text
                             TimerFrm.LblNameCabin3.Text = txtName.Text
-                            TimerFrm.LblTimeCabin3.Text = Now.ToLongTimeString.ToString
+                            TimerFrm.LblTimeCabin3.Text = Now.ToLongTimeString
                             TimerFrm.TimerCabin3.Enabled = True
                             Me.Close()
                         End If
@@ -239,7 +239,7 @@ Public Class EntryFrm
                         Else
                             TimerFrm.TxtSnoCabin4.Text = txtSerialNo.Text
                             TimerFrm.LblNameCabin4.Text = txtName.Text
-                            TimerFrm.LblTimeCabin4.Text = Now.ToLongTimeString.ToString
+                            TimerFrm.LblTimeCabin4.Text = Now.ToLongTimeString
                             TimerFrm.TimerCabin4.Enabled = True
                             Me.Close()
                         End If
@@ -251,7 +251,7 @@ Public Class EntryFrm
                         Else
                             TimerFrm.TxtSnoCabin5.Text = txtSerialNo.Text
                             TimerFrm.LblNameCabin5.Text = txtName.Text
-                            TimerFrm.LblTimeCabin5.Text = Now.ToLongTimeString.ToString
+                            TimerFrm.LblTimeCabin5.Text = Now.ToLongTimeString
                             TimerFrm.TimerCabin5.Enabled = True
                             Me.Close()
                         End If
@@ -263,7 +263,7 @@ Public Class EntryFrm
                         Else
                             TimerFrm.TxtSnoCabin6.Text = txtSerialNo.Text
                             TimerFrm.LblNameCabin6.Text = txtName.Text
-                            TimerFrm.LblTimeCabin6.Text = Now.ToLongTimeString.ToString
+                            TimerFrm.LblTimeCabin6.Text = Now.ToLongTimeString
                             TimerFrm.TimerCabin6.Enabled = True
                             Me.Close()
                         End If
@@ -275,7 +275,7 @@ Public Class EntryFrm
                         Else
                             TimerFrm.TxtSnoCabin7.Text = txtSerialNo.Text
                             TimerFrm.LblNameCabin7.Text = txtName.Text
-                            TimerFrm.LblTimeCabin7.Text = Now.ToLongTimeString.ToString
+                            TimerFrm.LblTimeCabin7.Text = Now.ToLongTimeString
                             TimerFrm.TimerCabin7.Enabled = True
                             Me.Close()
                         End If
@@ -287,7 +287,7 @@ Public Class EntryFrm
                         Else
                             TimerFrm.TxtSnoCabin8.Text = txtSerialNo.Text
                             TimerFrm.LblNameCabin8.Text = txtName.Text
-                            TimerFrm.LblTimeCabin8.Text = Now.ToLongTimeString.ToString
+                            TimerFrm.LblTimeCabin8.Text = Now.ToLongTimeString
                             TimerFrm.TimerCabin8.Enabled = True
                             Me.Close()
                         End If
@@ -299,7 +299,7 @@ Public Class EntryFrm
                         Else
                             TimerFrm.TxtSnoCabin9.Text = txtSerialNo.Text
                             TimerFrm.LblNameCabin9.Text = txtName.Text
-                            TimerFrm.LblTimeCabin9.Text = Now.ToLongTimeString.ToString
+                            TimerFrm.LblTimeCabin9.Text = Now.ToLongTimeString
                             TimerFrm.TimerCabin9.Enabled = True
                             Me.Close()
                         End If
@@ -311,7 +311,7 @@ Public Class EntryFrm
                         Else
                             TimerFrm.TxtSnoCabin10.Text = txtSerialNo.Text
                             TimerFrm.LblNameCabin10.Text = txtName.Text
-                            TimerFrm.LblTimeCabin10.Text = Now.ToLongTimeString.ToString
+                            TimerFrm.LblTimeCabin10.Text = Now.ToLongTimeString
                             TimerFrm.TimerCabin10.Enabled = True
                             Me.Close()
                         End If
@@ -323,7 +323,7 @@ Public Class EntryFrm
                         Else
                             TimerFrm.TxtSnoCabin11.Text = txtSerialNo.Text
                             TimerFrm.LblNameCabin11.Text = txtName.Text
-                            TimerFrm.LblTimeCabin11.Text = Now.ToLongTimeString.ToString
+                            TimerFrm.LblTimeCabin11.Text = Now.ToLongTimeString
                             TimerFrm.TimerCabin11.Enabled = True
                             Me.Close()
                         End If
@@ -335,7 +335,7 @@ Public Class EntryFrm
                         Else
                             TimerFrm.TxtSnoCabin12.Text = txtSerialNo.Text
                             TimerFrm.LblNameCabin12.Text = txtName.Text
-                            TimerFrm.LblTimeCabin12.Text = Now.ToLongTimeString.ToString
+                            TimerFrm.LblTimeCabin12.Text = Now.ToLongTimeString
                             TimerFrm.TimerCabin12.Enabled = True
                             Me.Close()
                         End If
@@ -347,7 +347,7 @@ Public Class EntryFrm
                         Else
                             TimerFrm.TxtSnoCabin13.Text = txtSerialNo.Text
                             TimerFrm.LblNameCabin13.Text = txtName.Text
-                            TimerFrm.LblTimeCabin13.Text = Now.ToLongTimeString.ToString
+                            TimerFrm.LblTimeCabin13.Text = Now.ToLongTimeString
                             TimerFrm.TimerCabin13.Enabled = True
                             Me.Close()
                         End If
@@ -359,7 +359,7 @@ Public Class EntryFrm
                         Else
                             TimerFrm.TxtSnoCabin14.Text = txtSerialNo.Text
                             TimerFrm.LblNameCabin14.Text = txtName.Text
-                            TimerFrm.LblTimeCabin14.Text = Now.ToLongTimeString.ToString
+                            TimerFrm.LblTimeCabin14.Text = Now.ToLongTimeString
                             TimerFrm.TimerCabin14.Enabled = True
                             Me.Close()
                         End If
@@ -371,7 +371,7 @@ Public Class EntryFrm
                         Else
                             TimerFrm.TxtSnoCabin15.Text = txtSerialNo.Text
                             TimerFrm.LblNameCabin15.Text = txtName.Text
-                            TimerFrm.LblTimeCabin15.Text = Now.ToLongTimeString.ToString
+                            TimerFrm.LblTimeCabin15.Text = Now.ToLongTimeString
                             TimerFrm.TimerCabin15.Enabled = True
                             Me.Close()
                         End If
@@ -383,7 +383,7 @@ Public Class EntryFrm
                         Else
                             TimerFrm.TxtSnoCabin16.Text = txtSerialNo.Text
                             TimerFrm.LblNameCabin16.Text = txtName.Text
-                            TimerFrm.LblTimeCabin16.Text = Now.ToLongTimeString.ToString
+                            TimerFrm.LblTimeCabin16.Text = Now.ToLongTimeString
                             TimerFrm.TimerCabin16.Enabled = True
                             Me.Close()
                         End If
@@ -395,7 +395,7 @@ Public Class EntryFrm
                         Else
                             TimerFrm.TxtSnoCabin17.Text = txtSerialNo.Text
                             TimerFrm.LblNameCabin17.Text = txtName.Text
-                            TimerFrm.LblTimeCabin17.Text = Now.ToLongTimeString.ToString
+                            TimerFrm.LblTimeCabin17.Text = Now.ToLongTimeString
                             TimerFrm.TimerCabin17.Enabled = True
                             Me.Close()
                         End If
@@ -407,7 +407,7 @@ Public Class EntryFrm
                         Else
                             TimerFrm.TxtSnoCabin18.Text = txtSerialNo.Text
                             TimerFrm.LblNameCabin18.Text = txtName.Text
-                            TimerFrm.LblTimeCabin18.Text = Now.ToLongTimeString.ToString
+                            TimerFrm.LblTimeCabin18.Text = Now.ToLongTimeString
                             TimerFrm.TimerCabin18.Enabled = True
                             Me.Close()
                         End If
@@ -419,7 +419,7 @@ Public Class EntryFrm
                         Else
                             TimerFrm.TxtSnoCabin19.Text = txtSerialNo.Text
                             TimerFrm.LblNameCabin19.Text = txtName.Text
-                            TimerFrm.LblTimeCabin19.Text = Now.ToLongTimeString.ToString
+                            TimerFrm.LblTimeCabin19.Text = Now.ToLongTimeString
                             TimerFrm.TimerCabin19.Enabled = True
                             Me.Close()
                         End If
@@ -431,7 +431,7 @@ Public Class EntryFrm
                         Else
                             TimerFrm.TxtSnoCabin20.Text = txtSerialNo.Text
                             TimerFrm.LblNameCabin20.Text = txtName.Text
-                            TimerFrm.LblTimeCabin20.Text = Now.ToLongTimeString.ToString
+                            TimerFrm.LblTimeCabin20.Text = Now.ToLongTimeString
                             TimerFrm.TimerCabin20.Enabled = True
                             Me.Close()
                         End If
@@ -444,10 +444,10 @@ Public Class EntryFrm
                     Exit Sub
                 End If
             Catch ex As Exception
-                System.Windows.Forms.MessageBox.Show(ex.Message.ToString, "Data Error")
+                System.Windows.Forms.MessageBox.Show(ex.Message, "Data Error")
             End Try
         Catch ex As Exception
-            System.Windows.Forms.MessageBox.Show(ex.Message.ToString, "Data Error")
+            System.Windows.Forms.MessageBox.Show(ex.Message, "Data Error")
         End Try
     End Sub
     ''' <summary>

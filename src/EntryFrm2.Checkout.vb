@@ -35,40 +35,40 @@ Partial Public Class EntryFrm2
             ' Size caps the length of the value sent for these text parameters. The date is sent
             ' as text in the picker's display format.
             Dim DatParaam As New OleDbParameter("@Dat", OleDbType.VarChar, 20)
-            DatParaam.Value = txtDate.Text.ToString
+            DatParaam.Value = txtDate.Text
             Cmd.Parameters.Add(DatParaam)
 
             Dim CusNameParam As New OleDbParameter("@CustomerName", OleDbType.VarChar, 255)
-            CusNameParam.Value = txtName.Text.ToString
+            CusNameParam.Value = txtName.Text
             Cmd.Parameters.Add(CusNameParam)
 
             Dim IDProofParam As New OleDbParameter("@ID_Proof", OleDbType.VarChar, 255)
-            IDProofParam.Value = TxtIDProof.Text.ToString
+            IDProofParam.Value = TxtIDProof.Text
             Cmd.Parameters.Add(IDProofParam)
 
             Dim LoginTmParam As New OleDbParameter("@LoginTm", OleDbType.VarChar, 20)
-            LoginTmParam.Value = TxtLogin.Text.ToString
+            LoginTmParam.Value = TxtLogin.Text
             Cmd.Parameters.Add(LoginTmParam)
 
             Dim LogoutTimeParam As New OleDbParameter("@LogoutTime", OleDbType.VarChar, 20)
-            LogoutTimeParam.Value = txtLogout.Text.ToString
+            LogoutTimeParam.Value = txtLogout.Text
             Cmd.Parameters.Add(LogoutTimeParam)
 
             Dim DurationParam As New OleDbParameter("@Duration", OleDbType.VarChar, 20)
-            DurationParam.Value = TxtDuration.Text.ToString
+            DurationParam.Value = TxtDuration.Text
             Cmd.Parameters.Add(DurationParam)
 
             Dim AmountParam As New OleDbParameter("@Amount", OleDbType.VarChar, 10)
-            AmountParam.Value = TxtAmount.Text.ToString
+            AmountParam.Value = TxtAmount.Text
             Cmd.Parameters.Add(AmountParam)
 
             Dim ParticularParam As New OleDbParameter("@Particular", OleDbType.VarChar, 255)
-            ParticularParam.Value = TxtParticular.Text.ToString
+            ParticularParam.Value = TxtParticular.Text
             Cmd.Parameters.Add(ParticularParam)
 
             ' The serial number is an integer parameter, given the box's text.
             Dim SerialNoParam As New OleDbParameter("@SerialNo", OleDbType.Integer)
-            SerialNoParam.Value = txtSerialNo.Text.ToString
+            SerialNoParam.Value = txtSerialNo.Text
             Cmd.Parameters.Add(SerialNoParam)
 
             ' ExecuteNonQuery returns the affected row count, which converts to Boolean here. A
@@ -275,7 +275,7 @@ Partial Public Class EntryFrm2
             End If
 
         Catch ex As Exception
-            MessageBox.Show(ex.Message.ToString, "Data Error")
+            MessageBox.Show(ex.Message, "Data Error")
 
             Exit Sub
         End Try

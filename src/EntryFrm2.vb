@@ -97,7 +97,7 @@ Partial Public Class EntryFrm2
         Try
             OleCn.Close()
 
-            con.ConnectionString = "Provider=Microsoft.Ace.oledb.12.0; Data Source=" + My.Application.Info.DirectoryPath.ToString + "\BackUp\Printmaker11.Accdb;Persist Security Info=False"
+            con.ConnectionString = "Provider=Microsoft.Ace.oledb.12.0; Data Source=" + My.Application.Info.DirectoryPath + "\BackUp\Printmaker11.Accdb;Persist Security Info=False"
             Select Case con.State
                 Case 0
                 Case Else

@@ -37,7 +37,7 @@ Public Class Form1
                 MainFrm.cmdRefresh.PerformClick()
                 Me.Close()
             Catch ex As Exception
-                MessageBox.Show(ex.Message.ToString, "Deletion Error")
+                MessageBox.Show(ex.Message, "Deletion Error")
                 Exit Sub
             Finally
                 OleCn.Close()
@@ -47,7 +47,7 @@ Public Class Form1
 
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
         ' Timer1 reads this label back as the start time on every tick.
-        LblTimeCabin1.Text = Now.ToLongTimeString.ToString
+        LblTimeCabin1.Text = Now.ToLongTimeString
         TxtLogoutTimeCabin1.Enabled = True
         TimerCabin1.Enabled = True
         Timer1.Enabled = True
@@ -55,7 +55,7 @@ Public Class Form1
     End Sub
 
     Private Sub TimerCabin1_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TimerCabin1.Tick
-        TxtLogoutTimeCabin1.Text = Now.ToLongTimeString.ToString
+        TxtLogoutTimeCabin1.Text = Now.ToLongTimeString
 
     End Sub
 
@@ -66,7 +66,7 @@ Public Class Form1
             Dim CurrentTime As Date
             ' The long time string drops the date, so both values share one base date. Example:
             ' login 10:15:00, now 11:30:20 gives 01:15:20; after midnight, now is on the next day.
-            CurrentTime = CDate(Now.ToLongTimeString.ToString)
+            CurrentTime = CDate(Now.ToLongTimeString)
             If CurrentTime < LoginTime Then CurrentTime = CurrentTime.AddDays(1)
             Dim TimeDiff As New TimeSpan
             TimeDiff = CurrentTime - LoginTime

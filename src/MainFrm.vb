@@ -311,15 +311,15 @@ Public Class MainFrm
 
                 ' Reader columns are read by index 0 to 9, in the order of the SELECT list above.
                 ' Reordering that list shifts every field.
-                EditFrm.txtSerialNo.Text = UCase(objdrSetup.Item(0)).ToString
+                EditFrm.txtSerialNo.Text = UCase(objdrSetup.Item(0))
 
                 EditFrm.CBFormState.SelectedItem = objdrSetup.Item(1).ToString
 
                 ' The stored date is turned into text and parsed back with CDate, both under the
                 ' current culture.
-                EditFrm.txtDate.Value = CDate(UCase(objdrSetup.Item(2)).ToString)
+                EditFrm.txtDate.Value = CDate(UCase(objdrSetup.Item(2)))
 
-                EditFrm.txtName.Text = UCase(objdrSetup.Item(3)).ToString
+                EditFrm.txtName.Text = UCase(objdrSetup.Item(3))
 
                 EditFrm.txtIDProof.Text = UCase(objdrSetup.Item(4).ToString)
 
@@ -392,7 +392,7 @@ Public Class MainFrm
                     End If
 
                 Catch vbe As Exception
-                    MessageBox.Show(vbe.Message.ToString, "Deletion Error")
+                    MessageBox.Show(vbe.Message, "Deletion Error")
                     Exit Sub
                 End Try
 

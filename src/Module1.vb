@@ -11,7 +11,7 @@ Module Module1
     ''' The Access file BackUp\Printmaker11.Accdb beside the program.
     ''' </summary>
     Public Function StrConnection() As String
-        Return "Provider=Microsoft.Ace.oledb.12.0; Data Source=" + My.Application.Info.DirectoryPath.ToString + "\BackUp\Printmaker11.Accdb;Persist Security Info=False"
+        Return "Provider=Microsoft.Ace.oledb.12.0; Data Source=" + My.Application.Info.DirectoryPath + "\BackUp\Printmaker11.Accdb;Persist Security Info=False"
     End Function
 
     ''' <summary>

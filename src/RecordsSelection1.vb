@@ -61,7 +61,7 @@ Public Class RecordsSelection1
                     Catch bine As Exception
                         ' Text that CDbl cannot convert also lands here, because pasted text does
                         ' not raise KeyPress.
-                        MessageBox.Show(bine.Message.ToString, "Deletion Error")
+                        MessageBox.Show(bine.Message, "Deletion Error")
                         Exit Sub
                     End Try
 

@@ -58,7 +58,7 @@ Public Class RecordsSelection2
                         End If
 
                     Catch ex As Exception
-                        MessageBox.Show(ex.Message.ToString, "Deletion Error")
+                        MessageBox.Show(ex.Message, "Deletion Error")
                         Exit Sub
                     End Try
                 End If

@@ -65,18 +65,18 @@ Partial Public Class TimerFrm
                     ' The cabin number is passed as text and matches the item selected on the
                     ' entry form for the same cabin.
                     LogoutFrm.CBFormState.Text = "1"
-                    LogoutFrm.txtSerialNo.Text = UCase(rdr.Item(0)).ToString
+                    LogoutFrm.txtSerialNo.Text = UCase(rdr.Item(0))
                     ' UCase turns the Dat value into a string, which is converted back to a date
                     ' when assigned to Value. It must therefore parse in the current culture, or
                     ' the logout form is not shown.
-                    LogoutFrm.txtDate.Value = UCase(rdr.Item(2)).ToString
-                    LogoutFrm.txtName.Text = UCase(rdr.Item(3)).ToString
+                    LogoutFrm.txtDate.Value = UCase(rdr.Item(2))
+                    LogoutFrm.txtName.Text = UCase(rdr.Item(3))
                     LogoutFrm.TxtIDProof.Text = UCase(rdr.Item(4).ToString)
                     LogoutFrm.TxtParticular.Text = UCase(rdr.Item(5).ToString)
                     ' The login time and duration are copied from the labels, so the duration is
                     ' the one written at the last tick and is not recomputed at this moment.
                     LogoutFrm.TxtLogin.Text = LblTimeCabin1.Text
-                    LogoutFrm.txtLogout.Text = Now.ToLongTimeString.ToString
+                    LogoutFrm.txtLogout.Text = Now.ToLongTimeString
                     LogoutFrm.TxtDuration.Text = LblDurationCabin1.Text
                     LogoutFrm.ShowDialog()
                 Else
@@ -110,7 +110,7 @@ Partial Public Class TimerFrm
             ' of day. If the label also holds only a time, the date parts cancel in the
             ' subtraction. Example: start 10:15:30 and now 11:47:05 give 01:31:35. A time of day
             ' before the start is on the next day: start 23:50:00 and now 00:10:00 give 00:20:00.
-            Dim CurrentTime As Date = CType(Now.ToLongTimeString.ToString, Date)
+            Dim CurrentTime As Date = CType(Now.ToLongTimeString, Date)
             If CurrentTime < LoginTime Then CurrentTime = CurrentTime.AddDays(1)
             Dim duration As TimeSpan = (CurrentTime - LoginTime)
             LblDurationCabin1.Text = duration.ToString
@@ -132,7 +132,7 @@ Partial Public Class TimerFrm
         Try
 
             Dim LoginTime As Date = CType(LblTimeCabin2.Text, Date)
-            Dim CurrentTime As Date = CType(Now.ToLongTimeString.ToString, Date)
+            Dim CurrentTime As Date = CType(Now.ToLongTimeString, Date)
             If CurrentTime < LoginTime Then CurrentTime = CurrentTime.AddDays(1)
             Dim duration As TimeSpan = (CurrentTime - LoginTime)
             LblDurationCabin2.Text = duration.ToString
@@ -150,7 +150,7 @@ Partial Public Class TimerFrm
         Try
 
             Dim LoginTime As Date = CType(LblTimeCabin3.Text, Date)
-            Dim CurrentTime As Date = CType(Now.ToLongTimeString.ToString, Date)
+            Dim CurrentTime As Date = CType(Now.ToLongTimeString, Date)
             If CurrentTime < LoginTime Then CurrentTime = CurrentTime.AddDays(1)
             Dim duration As TimeSpan = (CurrentTime - LoginTime)
             LblDurationCabin3.Text = duration.ToString
@@ -168,7 +168,7 @@ Partial Public Class TimerFrm
         Try
 
             Dim LoginTime As Date = CType(LblTimeCabin4.Text, Date)
-            Dim CurrentTime As Date = CType(Now.ToLongTimeString.ToString, Date)
+            Dim CurrentTime As Date = CType(Now.ToLongTimeString, Date)
             If CurrentTime < LoginTime Then CurrentTime = CurrentTime.AddDays(1)
             Dim duration As TimeSpan = (CurrentTime - LoginTime)
             LblDurationCabin4.Text = duration.ToString
@@ -186,7 +186,7 @@ Partial Public Class TimerFrm
         Try
 
             Dim LoginTime As Date = CType(LblTimeCabin5.Text, Date)
-            Dim CurrentTime As Date = CType(Now.ToLongTimeString.ToString, Date)
+            Dim CurrentTime As Date = CType(Now.ToLongTimeString, Date)
             If CurrentTime < LoginTime Then CurrentTime = CurrentTime.AddDays(1)
             Dim duration As TimeSpan = (CurrentTime - LoginTime)
             LblDurationCabin5.Text = duration.ToString
@@ -204,7 +204,7 @@ Partial Public Class TimerFrm
         Try
 
             Dim LoginTime As Date = CType(LblTimeCabin6.Text, Date)
-            Dim CurrentTime As Date = CType(Now.ToLongTimeString.ToString, Date)
+            Dim CurrentTime As Date = CType(Now.ToLongTimeString, Date)
             If CurrentTime < LoginTime Then CurrentTime = CurrentTime.AddDays(1)
             Dim duration As TimeSpan = (CurrentTime - LoginTime)
             LblDurationCabin6.Text = duration.ToString
@@ -221,7 +221,7 @@ Partial Public Class TimerFrm
         Try
 
             Dim LoginTime As Date = CType(LblTimeCabin7.Text, Date)
-            Dim CurrentTime As Date = CType(Now.ToLongTimeString.ToString, Date)
+            Dim CurrentTime As Date = CType(Now.ToLongTimeString, Date)
             If CurrentTime < LoginTime Then CurrentTime = CurrentTime.AddDays(1)
             Dim duration As TimeSpan = (CurrentTime - LoginTime)
             LblDurationCabin7.Text = duration.ToString
@@ -239,7 +239,7 @@ Partial Public Class TimerFrm
         Try
 
             Dim LoginTime As Date = CType(LblTimeCabin8.Text, Date)
-            Dim CurrentTime As Date = CType(Now.ToLongTimeString.ToString, Date)
+            Dim CurrentTime As Date = CType(Now.ToLongTimeString, Date)
             If CurrentTime < LoginTime Then CurrentTime = CurrentTime.AddDays(1)
             Dim duration As TimeSpan = (CurrentTime - LoginTime)
             LblDurationCabin8.Text = duration.ToString
@@ -257,7 +257,7 @@ Partial Public Class TimerFrm
         Try
 
             Dim LoginTime As Date = CType(LblTimeCabin9.Text, Date)
-            Dim CurrentTime As Date = CType(Now.ToLongTimeString.ToString, Date)
+            Dim CurrentTime As Date = CType(Now.ToLongTimeString, Date)
             If CurrentTime < LoginTime Then CurrentTime = CurrentTime.AddDays(1)
             Dim duration As TimeSpan = (CurrentTime - LoginTime)
             LblDurationCabin9.Text = duration.ToString
@@ -275,7 +275,7 @@ Partial Public Class TimerFrm
         Try
 
             Dim LoginTime As Date = CType(LblTimeCabin10.Text, Date)
-            Dim CurrentTime As Date = CType(Now.ToLongTimeString.ToString, Date)
+            Dim CurrentTime As Date = CType(Now.ToLongTimeString, Date)
             If CurrentTime < LoginTime Then CurrentTime = CurrentTime.AddDays(1)
             Dim duration As TimeSpan = (CurrentTime - LoginTime)
             LblDurationCabin10.Text = duration.ToString
@@ -293,7 +293,7 @@ Partial Public Class TimerFrm
         Try
 
             Dim LoginTime As Date = CType(LblTimeCabin11.Text, Date)
-            Dim CurrentTime As Date = CType(Now.ToLongTimeString.ToString, Date)
+            Dim CurrentTime As Date = CType(Now.ToLongTimeString, Date)
             If CurrentTime < LoginTime Then CurrentTime = CurrentTime.AddDays(1)
             Dim duration As TimeSpan = (CurrentTime - LoginTime)
             LblDurationCabin11.Text = duration.ToString
@@ -311,7 +311,7 @@ Partial Public Class TimerFrm
         Try
 
             Dim LoginTime As Date = CType(LblTimeCabin12.Text, Date)
-            Dim CurrentTime As Date = CType(Now.ToLongTimeString.ToString, Date)
+            Dim CurrentTime As Date = CType(Now.ToLongTimeString, Date)
             If CurrentTime < LoginTime Then CurrentTime = CurrentTime.AddDays(1)
             Dim duration As TimeSpan = (CurrentTime - LoginTime)
             LblDurationCabin12.Text = duration.ToString
@@ -329,7 +329,7 @@ Partial Public Class TimerFrm
         Try
 
             Dim LoginTime As Date = CType(LblTimeCabin13.Text, Date)
-            Dim CurrentTime As Date = CType(Now.ToLongTimeString.ToString, Date)
+            Dim CurrentTime As Date = CType(Now.ToLongTimeString, Date)
             If CurrentTime < LoginTime Then CurrentTime = CurrentTime.AddDays(1)
             Dim duration As TimeSpan = (CurrentTime - LoginTime)
             LblDurationCabin13.Text = duration.ToString
@@ -347,7 +347,7 @@ Partial Public Class TimerFrm
         Try
 
             Dim LoginTime As Date = CType(LblTimeCabin14.Text, Date)
-            Dim CurrentTime As Date = CType(Now.ToLongTimeString.ToString, Date)
+            Dim CurrentTime As Date = CType(Now.ToLongTimeString, Date)
             If CurrentTime < LoginTime Then CurrentTime = CurrentTime.AddDays(1)
             Dim duration As TimeSpan = (CurrentTime - LoginTime)
             LblDurationCabin14.Text = duration.ToString
@@ -365,7 +365,7 @@ Partial Public Class TimerFrm
         Try
 
             Dim LoginTime As Date = CType(LblTimeCabin15.Text, Date)
-            Dim CurrentTime As Date = CType(Now.ToLongTimeString.ToString, Date)
+            Dim CurrentTime As Date = CType(Now.ToLongTimeString, Date)
             If CurrentTime < LoginTime Then CurrentTime = CurrentTime.AddDays(1)
             Dim duration As TimeSpan = (CurrentTime - LoginTime)
             LblDurationCabin15.Text = duration.ToString
@@ -383,7 +383,7 @@ Partial Public Class TimerFrm
         Try
 
             Dim LoginTime As Date = CType(LblTimeCabin16.Text, Date)
-            Dim CurrentTime As Date = CType(Now.ToLongTimeString.ToString, Date)
+            Dim CurrentTime As Date = CType(Now.ToLongTimeString, Date)
             If CurrentTime < LoginTime Then CurrentTime = CurrentTime.AddDays(1)
             Dim duration As TimeSpan = (CurrentTime - LoginTime)
             LblDurationCabin16.Text = duration.ToString
@@ -401,7 +401,7 @@ Partial Public Class TimerFrm
         Try
 
             Dim LoginTime As Date = CType(LblTimeCabin17.Text, Date)
-            Dim CurrentTime As Date = CType(Now.ToLongTimeString.ToString, Date)
+            Dim CurrentTime As Date = CType(Now.ToLongTimeString, Date)
             If CurrentTime < LoginTime Then CurrentTime = CurrentTime.AddDays(1)
             Dim duration As TimeSpan = (CurrentTime - LoginTime)
             LblDurationCabin17.Text = duration.ToString
@@ -419,7 +419,7 @@ Partial Public Class TimerFrm
         Try
 
             Dim LoginTime As Date = CType(LblTimeCabin18.Text, Date)
-            Dim CurrentTime As Date = CType(Now.ToLongTimeString.ToString, Date)
+            Dim CurrentTime As Date = CType(Now.ToLongTimeString, Date)
             If CurrentTime < LoginTime Then CurrentTime = CurrentTime.AddDays(1)
             Dim duration As TimeSpan = (CurrentTime - LoginTime)
             LblDurationCabin18.Text = duration.ToString
@@ -437,7 +437,7 @@ Partial Public Class TimerFrm
         Try
 
             Dim LoginTime As Date = CType(LblTimeCabin19.Text, Date)
-            Dim CurrentTime As Date = CType(Now.ToLongTimeString.ToString, Date)
+            Dim CurrentTime As Date = CType(Now.ToLongTimeString, Date)
             If CurrentTime < LoginTime Then CurrentTime = CurrentTime.AddDays(1)
             Dim duration As TimeSpan = (CurrentTime - LoginTime)
             LblDurationCabin19.Text = duration.ToString
@@ -455,7 +455,7 @@ Partial Public Class TimerFrm
         Try
 
             Dim LoginTime As Date = CType(LblTimeCabin20.Text, Date)
-            Dim CurrentTime As Date = CType(Now.ToLongTimeString.ToString, Date)
+            Dim CurrentTime As Date = CType(Now.ToLongTimeString, Date)
             If CurrentTime < LoginTime Then CurrentTime = CurrentTime.AddDays(1)
             Dim duration As TimeSpan = (CurrentTime - LoginTime)
             LblDurationCabin20.Text = duration.ToString
@@ -510,13 +510,13 @@ Partial Public Class TimerFrm
                     Dim LogoutFrm As New EntryFrm2
                     LogoutFrm.WindowState = FormWindowState.Normal
                     LogoutFrm.CBFormState.Text = "2"
-                    LogoutFrm.txtSerialNo.Text = UCase(rdr.Item(0)).ToString
-                    LogoutFrm.txtDate.Value = UCase(rdr.Item(2)).ToString
-                    LogoutFrm.txtName.Text = UCase(rdr.Item(3)).ToString
+                    LogoutFrm.txtSerialNo.Text = UCase(rdr.Item(0))
+                    LogoutFrm.txtDate.Value = UCase(rdr.Item(2))
+                    LogoutFrm.txtName.Text = UCase(rdr.Item(3))
                     LogoutFrm.TxtIDProof.Text = UCase(rdr.Item(4).ToString)
                     LogoutFrm.TxtParticular.Text = UCase(rdr.Item(5).ToString)
                     LogoutFrm.TxtLogin.Text = LblTimeCabin2.Text
-                    LogoutFrm.txtLogout.Text = Now.ToLongTimeString.ToString
+                    LogoutFrm.txtLogout.Text = Now.ToLongTimeString
                     LogoutFrm.TxtDuration.Text = LblDurationCabin2.Text
                     LogoutFrm.ShowDialog()
                 Else

@@ -51,9 +51,9 @@ Partial Public Class TimerFrm
                     Dim LogoutFrm As New EntryFrm2
                     LogoutFrm.WindowState = FormWindowState.Normal
                     LogoutFrm.CBFormState.Text = "13"
-                    LogoutFrm.txtSerialNo.Text = UCase(Dtr(0)).ToString
-                    LogoutFrm.txtDate.Value = UCase(Dtr(2)).ToString
-                    LogoutFrm.txtName.Text = UCase(Dtr(3)).ToString
+                    LogoutFrm.txtSerialNo.Text = UCase(Dtr(0))
+                    LogoutFrm.txtDate.Value = UCase(Dtr(2))
+                    LogoutFrm.txtName.Text = UCase(Dtr(3))
                     LogoutFrm.TxtIDProof.Text = UCase(Dtr(4).ToString)
                     LogoutFrm.TxtParticular.Text = UCase(Dtr(5).ToString)
                     ' Login time and duration come from the labels this cabin's timer keeps, not
@@ -61,7 +61,7 @@ Partial Public Class TimerFrm
                     LogoutFrm.TxtLogin.Text = LblTimeCabin13.Text
                     ' Logout is the click time in the current culture's long time format, e.g.
                     ' 2:05:09 PM.
-                    LogoutFrm.txtLogout.Text = Now.ToLongTimeString.ToString
+                    LogoutFrm.txtLogout.Text = Now.ToLongTimeString
                     LogoutFrm.TxtDuration.Text = LblDurationCabin13.Text
                     ' The checkout form is modal. The reader and connection stay open until it
                     ' closes.
@@ -120,13 +120,13 @@ Partial Public Class TimerFrm
                     Dim LogoutFrm As New EntryFrm2
                     LogoutFrm.WindowState = FormWindowState.Normal
                     LogoutFrm.CBFormState.Text = "14"
-                    LogoutFrm.txtSerialNo.Text = UCase(Dtr(0)).ToString
-                    LogoutFrm.txtDate.Value = UCase(Dtr(2)).ToString
-                    LogoutFrm.txtName.Text = UCase(Dtr(3)).ToString
+                    LogoutFrm.txtSerialNo.Text = UCase(Dtr(0))
+                    LogoutFrm.txtDate.Value = UCase(Dtr(2))
+                    LogoutFrm.txtName.Text = UCase(Dtr(3))
                     LogoutFrm.TxtIDProof.Text = UCase(Dtr(4).ToString)
                     LogoutFrm.TxtParticular.Text = UCase(Dtr(5).ToString)
                     LogoutFrm.TxtLogin.Text = LblTimeCabin14.Text
-                    LogoutFrm.txtLogout.Text = Now.ToLongTimeString.ToString
+                    LogoutFrm.txtLogout.Text = Now.ToLongTimeString
                     LogoutFrm.TxtDuration.Text = LblDurationCabin14.Text
                     LogoutFrm.ShowDialog()
                 Else
@@ -179,13 +179,13 @@ Partial Public Class TimerFrm
                     Dim LogoutFrm As New EntryFrm2
                     LogoutFrm.WindowState = FormWindowState.Normal
                     LogoutFrm.CBFormState.Text = "15"
-                    LogoutFrm.txtSerialNo.Text = UCase(Dtr(0)).ToString
-                    LogoutFrm.txtDate.Value = UCase(Dtr(2)).ToString
-                    LogoutFrm.txtName.Text = UCase(Dtr(3)).ToString
+                    LogoutFrm.txtSerialNo.Text = UCase(Dtr(0))
+                    LogoutFrm.txtDate.Value = UCase(Dtr(2))
+                    LogoutFrm.txtName.Text = UCase(Dtr(3))
                     LogoutFrm.TxtIDProof.Text = UCase(Dtr(4).ToString)
                     LogoutFrm.TxtParticular.Text = UCase(Dtr(5).ToString)
                     LogoutFrm.TxtLogin.Text = LblTimeCabin15.Text
-                    LogoutFrm.txtLogout.Text = Now.ToLongTimeString.ToString
+                    LogoutFrm.txtLogout.Text = Now.ToLongTimeString
                     LogoutFrm.TxtDuration.Text = LblDurationCabin15.Text
                     LogoutFrm.ShowDialog()
                 Else
@@ -238,13 +238,13 @@ Partial Public Class TimerFrm
                     Dim LogoutFrm As New EntryFrm2
                     LogoutFrm.WindowState = FormWindowState.Normal
                     LogoutFrm.CBFormState.Text = "16"
-                    LogoutFrm.txtSerialNo.Text = UCase(Dtr(0)).ToString
-                    LogoutFrm.txtDate.Value = UCase(Dtr(2)).ToString
-                    LogoutFrm.txtName.Text = UCase(Dtr(3)).ToString
+                    LogoutFrm.txtSerialNo.Text = UCase(Dtr(0))
+                    LogoutFrm.txtDate.Value = UCase(Dtr(2))
+                    LogoutFrm.txtName.Text = UCase(Dtr(3))
                     LogoutFrm.TxtIDProof.Text = UCase(Dtr(4).ToString)
                     LogoutFrm.TxtParticular.Text = UCase(Dtr(5).ToString)
                     LogoutFrm.TxtLogin.Text = LblTimeCabin16.Text
-                    LogoutFrm.txtLogout.Text = Now.ToLongTimeString.ToString
+                    LogoutFrm.txtLogout.Text = Now.ToLongTimeString
                     LogoutFrm.TxtDuration.Text = LblDurationCabin16.Text
                     LogoutFrm.ShowDialog()
                 Else
@@ -297,13 +297,13 @@ Partial Public Class TimerFrm
                     Dim LogoutFrm As New EntryFrm2
                     LogoutFrm.WindowState = FormWindowState.Normal
                     LogoutFrm.CBFormState.Text = "17"
-                    LogoutFrm.txtSerialNo.Text = UCase(Dtr(0)).ToString
-                    LogoutFrm.txtDate.Value = UCase(Dtr(2)).ToString
-                    LogoutFrm.txtName.Text = UCase(Dtr(3)).ToString
+                    LogoutFrm.txtSerialNo.Text = UCase(Dtr(0))
+                    LogoutFrm.txtDate.Value = UCase(Dtr(2))
+                    LogoutFrm.txtName.Text = UCase(Dtr(3))
                     LogoutFrm.TxtIDProof.Text = UCase(Dtr(4).ToString)
                     LogoutFrm.TxtParticular.Text = UCase(Dtr(5).ToString)
                     LogoutFrm.TxtLogin.Text = LblTimeCabin17.Text
-                    LogoutFrm.txtLogout.Text = Now.ToLongTimeString.ToString
+                    LogoutFrm.txtLogout.Text = Now.ToLongTimeString
                     LogoutFrm.TxtDuration.Text = LblDurationCabin17.Text
                     LogoutFrm.ShowDialog()
                 Else

@@ -52,16 +52,16 @@ Partial Public Class TimerFrm
                     LogoutFrm.CBFormState.Text = "18"
                     ' CabinNo, column 1, is skipped. The cabin number comes from which link was
                     ' clicked. Each value is upper-cased before it is shown.
-                    LogoutFrm.txtSerialNo.Text = UCase(MainReader.Item(0)).ToString
-                    LogoutFrm.txtDate.Value = UCase(MainReader.Item(2)).ToString
-                    LogoutFrm.txtName.Text = UCase(MainReader.Item(3)).ToString
+                    LogoutFrm.txtSerialNo.Text = UCase(MainReader.Item(0))
+                    LogoutFrm.txtDate.Value = UCase(MainReader.Item(2))
+                    LogoutFrm.txtName.Text = UCase(MainReader.Item(3))
                     LogoutFrm.TxtIDProof.Text = UCase(MainReader.Item(4).ToString)
                     LogoutFrm.TxtParticular.Text = UCase(MainReader.Item(5).ToString)
 
                     ' Login time and duration are copied from the cabin labels as they read at the
                     ' click, not recomputed. Logout is the current clock time in long time format.
                     LogoutFrm.TxtLogin.Text = Me.LblTimeCabin18.Text
-                    LogoutFrm.txtLogout.Text = Now.ToLongTimeString.ToString
+                    LogoutFrm.txtLogout.Text = Now.ToLongTimeString
                     LogoutFrm.TxtDuration.Text = Me.LblDurationCabin18.Text
                     ' The logout form is modal, so the connection below is not closed until staff
                     ' dismiss it.
@@ -123,14 +123,14 @@ Partial Public Class TimerFrm
                     Dim LogoutFrm As New EntryFrm2
                     LogoutFrm.WindowState = FormWindowState.Normal
                     LogoutFrm.CBFormState.Text = "19"
-                    LogoutFrm.txtSerialNo.Text = UCase(MainReader.Item(0)).ToString
-                    LogoutFrm.txtDate.Value = UCase(MainReader.Item(2)).ToString
-                    LogoutFrm.txtName.Text = UCase(MainReader.Item(3)).ToString
+                    LogoutFrm.txtSerialNo.Text = UCase(MainReader.Item(0))
+                    LogoutFrm.txtDate.Value = UCase(MainReader.Item(2))
+                    LogoutFrm.txtName.Text = UCase(MainReader.Item(3))
                     LogoutFrm.TxtIDProof.Text = UCase(MainReader.Item(4).ToString)
                     LogoutFrm.TxtParticular.Text = UCase(MainReader.Item(5).ToString)
 
                     LogoutFrm.TxtLogin.Text = Me.LblTimeCabin19.Text
-                    LogoutFrm.txtLogout.Text = Now.ToLongTimeString.ToString
+                    LogoutFrm.txtLogout.Text = Now.ToLongTimeString
                     LogoutFrm.TxtDuration.Text = Me.LblDurationCabin19.Text
                     LogoutFrm.ShowDialog()
                 Else
@@ -190,14 +190,14 @@ Partial Public Class TimerFrm
                     Dim LogoutFrm As New EntryFrm2
                     LogoutFrm.WindowState = FormWindowState.Normal
                     LogoutFrm.CBFormState.Text = "20"
-                    LogoutFrm.txtSerialNo.Text = UCase(MainReader.Item(0)).ToString
-                    LogoutFrm.txtDate.Value = UCase(MainReader.Item(2)).ToString
-                    LogoutFrm.txtName.Text = UCase(MainReader.Item(3)).ToString
+                    LogoutFrm.txtSerialNo.Text = UCase(MainReader.Item(0))
+                    LogoutFrm.txtDate.Value = UCase(MainReader.Item(2))
+                    LogoutFrm.txtName.Text = UCase(MainReader.Item(3))
                     LogoutFrm.TxtIDProof.Text = UCase(MainReader.Item(4).ToString)
                     LogoutFrm.TxtParticular.Text = UCase(MainReader.Item(5).ToString)
 
                     LogoutFrm.TxtLogin.Text = Me.LblTimeCabin20.Text
-                    LogoutFrm.txtLogout.Text = Now.ToLongTimeString.ToString
+                    LogoutFrm.txtLogout.Text = Now.ToLongTimeString
                     LogoutFrm.TxtDuration.Text = Me.LblDurationCabin20.Text
                     LogoutFrm.ShowDialog()
                 Else

@@ -77,11 +77,11 @@ Partial Public Class TimerFrm
                     ' A DBNull in the serial, date or name cannot convert to String, so the error
                     ' is shown below and the logout form is not opened. An empty ID proof or
                     ' particular shows as blank.
-                    LogoutFrm.txtSerialNo.Text = UCase(Rdr(0)).ToString
+                    LogoutFrm.txtSerialNo.Text = UCase(Rdr(0))
                     ' The date is turned into upper-case text before being assigned to Value, so
                     ' it goes through an implicit conversion from string in the current culture.
-                    LogoutFrm.txtDate.Value = UCase(Rdr(2)).ToString
-                    LogoutFrm.txtName.Text = UCase(Rdr(3)).ToString
+                    LogoutFrm.txtDate.Value = UCase(Rdr(2))
+                    LogoutFrm.txtName.Text = UCase(Rdr(3))
                     LogoutFrm.TxtIDProof.Text = UCase(Rdr(4).ToString)
                     LogoutFrm.TxtParticular.Text = UCase(Rdr(5).ToString)
                     ' Login time and duration come from the labels kept by this cabin's timer, not
@@ -89,7 +89,7 @@ Partial Public Class TimerFrm
                     LogoutFrm.TxtLogin.Text = LblTimeCabin3.Text
                     ' Logout time is the moment of the click, formatted with the current culture's
                     ' long time pattern.
-                    LogoutFrm.txtLogout.Text = Now.ToLongTimeString.ToString
+                    LogoutFrm.txtLogout.Text = Now.ToLongTimeString
                     LogoutFrm.TxtDuration.Text = LblDurationCabin3.Text
 
                     ' A new EntryFrm2 is created on every click. The reader and connection stay
@@ -177,13 +177,13 @@ Partial Public Class TimerFrm
                     Dim LogoutFrm As New EntryFrm2
                     LogoutFrm.WindowState = FormWindowState.Normal
                     LogoutFrm.CBFormState.Text = "4"
-                    LogoutFrm.txtSerialNo.Text = UCase(Rdr(0)).ToString
-                    LogoutFrm.txtDate.Value = UCase(Rdr(2)).ToString
-                    LogoutFrm.txtName.Text = UCase(Rdr(3)).ToString
+                    LogoutFrm.txtSerialNo.Text = UCase(Rdr(0))
+                    LogoutFrm.txtDate.Value = UCase(Rdr(2))
+                    LogoutFrm.txtName.Text = UCase(Rdr(3))
                     LogoutFrm.TxtIDProof.Text = UCase(Rdr(4).ToString)
                     LogoutFrm.TxtParticular.Text = UCase(Rdr(5).ToString)
                     LogoutFrm.TxtLogin.Text = LblTimeCabin4.Text
-                    LogoutFrm.txtLogout.Text = Now.ToLongTimeString.ToString
+                    LogoutFrm.txtLogout.Text = Now.ToLongTimeString
                     LogoutFrm.TxtDuration.Text = LblDurationCabin4.Text
 
                     LogoutFrm.ShowDialog()
@@ -263,13 +263,13 @@ Partial Public Class TimerFrm
                     Dim LogoutFrm As New EntryFrm2
                     LogoutFrm.WindowState = FormWindowState.Normal
                     LogoutFrm.CBFormState.Text = "5"
-                    LogoutFrm.txtSerialNo.Text = UCase(Rdr(0)).ToString
-                    LogoutFrm.txtDate.Value = UCase(Rdr(2)).ToString
-                    LogoutFrm.txtName.Text = UCase(Rdr(3)).ToString
+                    LogoutFrm.txtSerialNo.Text = UCase(Rdr(0))
+                    LogoutFrm.txtDate.Value = UCase(Rdr(2))
+                    LogoutFrm.txtName.Text = UCase(Rdr(3))
                     LogoutFrm.TxtIDProof.Text = UCase(Rdr(4).ToString)
                     LogoutFrm.TxtParticular.Text = UCase(Rdr(5).ToString)
                     LogoutFrm.TxtLogin.Text = LblTimeCabin5.Text
-                    LogoutFrm.txtLogout.Text = Now.ToLongTimeString.ToString
+                    LogoutFrm.txtLogout.Text = Now.ToLongTimeString
                     LogoutFrm.TxtDuration.Text = LblDurationCabin5.Text
 
                     LogoutFrm.ShowDialog()
@@ -349,13 +349,13 @@ Partial Public Class TimerFrm
                     Dim LogoutFrm As New EntryFrm2
                     LogoutFrm.WindowState = FormWindowState.Normal
                     LogoutFrm.CBFormState.Text = "6"
-                    LogoutFrm.txtSerialNo.Text = UCase(Rdr(0)).ToString
-                    LogoutFrm.txtDate.Value = UCase(Rdr(2)).ToString
-                    LogoutFrm.txtName.Text = UCase(Rdr(3)).ToString
+                    LogoutFrm.txtSerialNo.Text = UCase(Rdr(0))
+                    LogoutFrm.txtDate.Value = UCase(Rdr(2))
+                    LogoutFrm.txtName.Text = UCase(Rdr(3))
                     LogoutFrm.TxtIDProof.Text = UCase(Rdr(4).ToString)
                     LogoutFrm.TxtParticular.Text = UCase(Rdr(5).ToString)
                     LogoutFrm.TxtLogin.Text = LblTimeCabin6.Text
-                    LogoutFrm.txtLogout.Text = Now.ToLongTimeString.ToString
+                    LogoutFrm.txtLogout.Text = Now.ToLongTimeString
                     LogoutFrm.TxtDuration.Text = LblDurationCabin6.Text
 
                     LogoutFrm.ShowDialog()
@@ -435,13 +435,13 @@ Partial Public Class TimerFrm
                     Dim LogoutFrm As New EntryFrm2
                     LogoutFrm.WindowState = FormWindowState.Normal
                     LogoutFrm.CBFormState.Text = "7"
-                    LogoutFrm.txtSerialNo.Text = UCase(Rdr(0)).ToString
-                    LogoutFrm.txtDate.Value = UCase(Rdr(2)).ToString
-                    LogoutFrm.txtName.Text = UCase(Rdr(3)).ToString
+                    LogoutFrm.txtSerialNo.Text = UCase(Rdr(0))
+                    LogoutFrm.txtDate.Value = UCase(Rdr(2))
+                    LogoutFrm.txtName.Text = UCase(Rdr(3))
                     LogoutFrm.TxtIDProof.Text = UCase(Rdr(4).ToString)
                     LogoutFrm.TxtParticular.Text = UCase(Rdr(5).ToString)
                     LogoutFrm.TxtLogin.Text = LblTimeCabin7.Text
-                    LogoutFrm.txtLogout.Text = Now.ToLongTimeString.ToString
+                    LogoutFrm.txtLogout.Text = Now.ToLongTimeString
                     LogoutFrm.TxtDuration.Text = LblDurationCabin7.Text
 
                     LogoutFrm.ShowDialog()

@@ -61,9 +61,9 @@ Partial Public Class TimerFrm
                     Dim LogoutFrm As New EntryFrm2                        'just copy the text from login frm and invoice frm
                     LogoutFrm.WindowState = FormWindowState.Normal    'No need to show that fields again, just put that fields values in respective combos.
                     LogoutFrm.CBFormState.Text = "8"
-                    LogoutFrm.txtSerialNo.Text = UCase(Reader(0)).ToString
-                    LogoutFrm.txtDate.Value = UCase(Reader(2)).ToString
-                    LogoutFrm.txtName.Text = UCase(Reader(3)).ToString
+                    LogoutFrm.txtSerialNo.Text = UCase(Reader(0))
+                    LogoutFrm.txtDate.Value = UCase(Reader(2))
+                    LogoutFrm.txtName.Text = UCase(Reader(3))
                     LogoutFrm.TxtIDProof.Text = UCase(Reader(4).ToString)
                     LogoutFrm.TxtParticular.Text = UCase(Reader(5).ToString)
                     ' Login time and duration are read from this cabin's labels at the moment of
@@ -71,7 +71,7 @@ Partial Public Class TimerFrm
                     ' reach this form.
                     LogoutFrm.TxtLogin.Text = LblTimeCabin8.Text
                     ' Logout is stamped at the click, not when the checkout form is confirmed.
-                    LogoutFrm.txtLogout.Text = Now.ToLongTimeString.ToString
+                    LogoutFrm.txtLogout.Text = Now.ToLongTimeString
                     LogoutFrm.TxtDuration.Text = LblDurationCabin8.Text
                     ' ShowDialog blocks, so the connection and reader stay open until the checkout
                     ' form closes.
@@ -133,13 +133,13 @@ Partial Public Class TimerFrm
                     Dim LogoutFrm As New EntryFrm2
                     LogoutFrm.WindowState = FormWindowState.Normal
                     LogoutFrm.CBFormState.Text = "9"
-                    LogoutFrm.txtSerialNo.Text = UCase(Reader(0)).ToString
-                    LogoutFrm.txtDate.Value = UCase(Reader(2)).ToString
-                    LogoutFrm.txtName.Text = UCase(Reader(3)).ToString
+                    LogoutFrm.txtSerialNo.Text = UCase(Reader(0))
+                    LogoutFrm.txtDate.Value = UCase(Reader(2))
+                    LogoutFrm.txtName.Text = UCase(Reader(3))
                     LogoutFrm.TxtIDProof.Text = UCase(Reader(4).ToString)
                     LogoutFrm.TxtParticular.Text = UCase(Reader(5).ToString)
                     LogoutFrm.TxtLogin.Text = LblTimeCabin9.Text
-                    LogoutFrm.txtLogout.Text = Now.ToLongTimeString.ToString
+                    LogoutFrm.txtLogout.Text = Now.ToLongTimeString
                     LogoutFrm.TxtDuration.Text = LblDurationCabin9.Text
                     LogoutFrm.ShowDialog()
                 Else
@@ -197,13 +197,13 @@ Partial Public Class TimerFrm
                     Dim LogoutFrm As New EntryFrm2                        'just copy the text from login frm and invoice frm
                     LogoutFrm.WindowState = FormWindowState.Normal    'No need to show that fields again, just put that fields values in respective combos.
                     LogoutFrm.CBFormState.Text = "10"
-                    LogoutFrm.txtSerialNo.Text = UCase(Reader(0)).ToString
-                    LogoutFrm.txtDate.Value = UCase(Reader(2)).ToString
-                    LogoutFrm.txtName.Text = UCase(Reader(3)).ToString
+                    LogoutFrm.txtSerialNo.Text = UCase(Reader(0))
+                    LogoutFrm.txtDate.Value = UCase(Reader(2))
+                    LogoutFrm.txtName.Text = UCase(Reader(3))
                     LogoutFrm.TxtIDProof.Text = UCase(Reader(4).ToString)
                     LogoutFrm.TxtParticular.Text = UCase(Reader(5).ToString)
                     LogoutFrm.TxtLogin.Text = LblTimeCabin10.Text
-                    LogoutFrm.txtLogout.Text = Now.ToLongTimeString.ToString
+                    LogoutFrm.txtLogout.Text = Now.ToLongTimeString
                     LogoutFrm.TxtDuration.Text = LblDurationCabin10.Text
                     LogoutFrm.ShowDialog()
                 Else
@@ -258,13 +258,13 @@ Partial Public Class TimerFrm
                     Dim LogoutFrm As New EntryFrm2                        'just copy the text from login frm and invoice frm
                     LogoutFrm.WindowState = FormWindowState.Normal    'No need to show that fields again, just put that fields values in respective combos.
                     LogoutFrm.CBFormState.Text = "11"
-                    LogoutFrm.txtSerialNo.Text = UCase(Reader(0)).ToString
-                    LogoutFrm.txtDate.Value = UCase(Reader(2)).ToString
-                    LogoutFrm.txtName.Text = UCase(Reader(3)).ToString
+                    LogoutFrm.txtSerialNo.Text = UCase(Reader(0))
+                    LogoutFrm.txtDate.Value = UCase(Reader(2))
+                    LogoutFrm.txtName.Text = UCase(Reader(3))
                     LogoutFrm.TxtIDProof.Text = UCase(Reader(4).ToString)
                     LogoutFrm.TxtParticular.Text = UCase(Reader(5).ToString)
                     LogoutFrm.TxtLogin.Text = LblTimeCabin11.Text
-                    LogoutFrm.txtLogout.Text = Now.ToLongTimeString.ToString
+                    LogoutFrm.txtLogout.Text = Now.ToLongTimeString
                     LogoutFrm.TxtDuration.Text = LblDurationCabin11.Text
                     LogoutFrm.ShowDialog()
                 Else
@@ -324,13 +324,13 @@ Partial Public Class TimerFrm
                     Dim LogoutFrm As New EntryFrm2
                     LogoutFrm.WindowState = FormWindowState.Normal
                     LogoutFrm.CBFormState.Text = "12"
-                    LogoutFrm.txtSerialNo.Text = UCase(Reader(0)).ToString
-                    LogoutFrm.txtDate.Value = UCase(Reader(2)).ToString
-                    LogoutFrm.txtName.Text = UCase(Reader(3)).ToString
+                    LogoutFrm.txtSerialNo.Text = UCase(Reader(0))
+                    LogoutFrm.txtDate.Value = UCase(Reader(2))
+                    LogoutFrm.txtName.Text = UCase(Reader(3))
                     LogoutFrm.TxtIDProof.Text = UCase(Reader(4).ToString)
                     LogoutFrm.TxtParticular.Text = UCase(Reader(5).ToString)
                     LogoutFrm.TxtLogin.Text = LblTimeCabin12.Text
-                    LogoutFrm.txtLogout.Text = Now.ToLongTimeString.ToString
+                    LogoutFrm.txtLogout.Text = Now.ToLongTimeString
                     LogoutFrm.TxtDuration.Text = LblDurationCabin12.Text
                     LogoutFrm.ShowDialog()
                 Else
