@@ -149,18 +149,18 @@ Public Class EntryFrm
 
             Try
 
-                Dim striquery As String, FrmOleDbParameterSrialno, FrmOleDbParameterDate, FrmOleDbParameterCustomerName, FrmOleDbParameterAds, FrmOleDbParametercommand, FrmOleDbParameterCabinNo As OleDbParameter
+                Dim strQuery As String, FrmOleDbParameterSerialNo, FrmOleDbParameterDate, FrmOleDbParameterCustomerName, FrmOleDbParameterParticular, FrmOleDbParameterIDProof, FrmOleDbParameterCabinNo As OleDbParameter
                 ' OLE DB binds parameters by position, not by name. The Parameters.Add calls below
                 ' must stay in the same order as this column list.
-                striquery = "insert into Table1 (SerialNo,CabinNo,Dat,CustomerName,ID_Proof,Particular) values (@SerialNo,@CabinNo,@Dat,@CustomerName,@ID_Proof,@Particular)"
-                Dim Sqlcommand As New OleDbCommand(striquery, OleCn)
+                strQuery = "insert into Table1 (SerialNo,CabinNo,Dat,CustomerName,ID_Proof,Particular) values (@SerialNo,@CabinNo,@Dat,@CustomerName,@ID_Proof,@Particular)"
+                Dim Sqlcommand As New OleDbCommand(strQuery, OleCn)
 
                 ' With this constructor the second argument is an initial Value, not a type. The
                 ' Value set on the next line replaces it, so the serial number is sent as the text
                 ' typed.
-                FrmOleDbParameterSrialno = New OleDbParameter("@SerialNo", CObj(SqlDbType.BigInt))
-                FrmOleDbParameterSrialno.Value = txtSerialNo.Text
-                Sqlcommand.Parameters.Add(FrmOleDbParameterSrialno)
+                FrmOleDbParameterSerialNo = New OleDbParameter("@SerialNo", CObj(SqlDbType.BigInt))
+                FrmOleDbParameterSerialNo.Value = txtSerialNo.Text
+                Sqlcommand.Parameters.Add(FrmOleDbParameterSerialNo)
 
                 FrmOleDbParameterCabinNo = New OleDbParameter("@CabinNo", CObj(SqlDbType.BigInt))
                 ' CBFormState is hidden, so the cabin number comes from whatever selected it
@@ -176,13 +176,13 @@ Public Class EntryFrm
                 FrmOleDbParameterCustomerName.Value = txtName.Text
                 Sqlcommand.Parameters.Add(FrmOleDbParameterCustomerName)
 
-                FrmOleDbParametercommand = New OleDbParameter("@ID_Proof", OleDbType.VarChar, 255)
-                FrmOleDbParametercommand.Value = TxtIDProof.Text
-                Sqlcommand.Parameters.Add(FrmOleDbParametercommand)
+                FrmOleDbParameterIDProof = New OleDbParameter("@ID_Proof", OleDbType.VarChar, 255)
+                FrmOleDbParameterIDProof.Value = TxtIDProof.Text
+                Sqlcommand.Parameters.Add(FrmOleDbParameterIDProof)
 
-                FrmOleDbParameterAds = New OleDbParameter("@Particular", OleDbType.VarChar, 255)
-                FrmOleDbParameterAds.Value = TxtParticular.Text
-                Sqlcommand.Parameters.Add(FrmOleDbParameterAds)
+                FrmOleDbParameterParticular = New OleDbParameter("@Particular", OleDbType.VarChar, 255)
+                FrmOleDbParameterParticular.Value = TxtParticular.Text
+                Sqlcommand.Parameters.Add(FrmOleDbParameterParticular)
 
                 ' ExecuteNonQuery returns the number of rows affected. Any non-zero count counts
                 ' as success, and zero takes the failure branch.

@@ -34,9 +34,9 @@ Partial Public Class EntryFrm2
             Dim Cmd As New OleDbCommand("Update Table1 Set Dat=@Dat,CustomerName=@CustomerName,ID_Proof=@ID_Proof,LoginTime=@LoginTime,LogoutTime=@LogoutTime,Duration=@Duration,Amount=@Amount,Particular=@Particular where SerialNo=@SerialNo ", OleCn)
             ' Size caps the length of the value sent for these text parameters. The date is sent
             ' as text in the picker's display format.
-            Dim DatParaam As New OleDbParameter("@Dat", OleDbType.VarChar, 20)
-            DatParaam.Value = txtDate.Text
-            Cmd.Parameters.Add(DatParaam)
+            Dim DatParam As New OleDbParameter("@Dat", OleDbType.VarChar, 20)
+            DatParam.Value = txtDate.Text
+            Cmd.Parameters.Add(DatParam)
 
             Dim CusNameParam As New OleDbParameter("@CustomerName", OleDbType.VarChar, 255)
             CusNameParam.Value = txtName.Text
@@ -46,9 +46,9 @@ Partial Public Class EntryFrm2
             IDProofParam.Value = TxtIDProof.Text
             Cmd.Parameters.Add(IDProofParam)
 
-            Dim LoginTmParam As New OleDbParameter("@LoginTm", OleDbType.VarChar, 20)
-            LoginTmParam.Value = TxtLogin.Text
-            Cmd.Parameters.Add(LoginTmParam)
+            Dim LoginTimeParam As New OleDbParameter("@LoginTime", OleDbType.VarChar, 20)
+            LoginTimeParam.Value = TxtLogin.Text
+            Cmd.Parameters.Add(LoginTimeParam)
 
             Dim LogoutTimeParam As New OleDbParameter("@LogoutTime", OleDbType.VarChar, 20)
             LogoutTimeParam.Value = txtLogout.Text

@@ -40,22 +40,20 @@ Partial Public Class EntryFrm2
         End Try
         ' Runs even if opening failed above, so that error surfaces again here.
         Try
-            Dim sql As Object
-            sql = "select serialno from Table1 "
-            Dim cmd3 As New OleDb.OleDbCommand(sql, OleCn)
-            Dim reader As OleDb.OleDbDataReader = cmd3.ExecuteReader()
+            Dim cmd As New OleDb.OleDbCommand("select serialno from Table1 ", OleCn)
+            Dim reader As OleDb.OleDbDataReader = cmd.ExecuteReader()
 
-            Dim x As Object
+            Dim highest As Object
             Dim myNumb As Integer
 
-            ' x keeps the highest value, in whatever order the provider returns the rows.
+            ' highest keeps the largest value, in whatever order the provider returns the rows.
             While reader.Read()
-                If CDbl(reader.Item(0)) > CDbl(x) Then x = reader.Item(0)
+                If CDbl(reader.Item(0)) > CDbl(highest) Then highest = reader.Item(0)
             End While
-            ' Proposes the highest value plus one, e.g. 41 gives "42". An empty table leaves x
-            ' Nothing, which CDbl reads as 0, giving "1". A fractional value such as 41.5 fails
-            ' TryParse and leaves the box unchanged.
-            If Integer.TryParse(CDbl(x) + 1, myNumb) Then
+            ' Proposes the highest value plus one, e.g. 41 gives "42". An empty table leaves
+            ' highest Nothing, which CDbl reads as 0, giving "1". A fractional value such as 41.5
+            ' fails TryParse and leaves the box unchanged.
+            If Integer.TryParse(CDbl(highest) + 1, myNumb) Then
                 Me.txtSerialNo.Text = myNumb.ToString
 
             End If
@@ -99,7 +97,7 @@ Partial Public Class EntryFrm2
 
             con.ConnectionString = "Provider=Microsoft.Ace.oledb.12.0; Data Source=" + My.Application.Info.DirectoryPath + "\BackUp\Printmaker11.Accdb;Persist Security Info=False"
             Select Case con.State
-                Case 0
+                Case ConnectionState.Closed
                 Case Else
                     con.Open()
             End Select

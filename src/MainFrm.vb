@@ -272,8 +272,8 @@ Public Class MainFrm
         cmdRefresh.PerformClick()
     End Sub
     Private Sub EditToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles EditToolStripMenuItem.Click
-        Dim objconDb As New OleDb.OleDbCommand()
-        Dim objdrSetup As OleDb.OleDbDataReader
+        Dim objCommand As New OleDb.OleDbCommand()
+        Dim objReader As OleDb.OleDbDataReader
 
         Try
             With OleCn
@@ -292,18 +292,18 @@ Public Class MainFrm
 
             ' OLE DB binds the ? placeholder by position, so the parameter name below plays no
             ' part in matching.
-            objconDb.CommandText = "select [SerialNo],[CabinNo],[Dat],[CustomerName],[ID_Proof],[LoginTime],[LogoutTime],[Duration],[Amount],[Particular] from Table1 where SerialNo = ?"
+            objCommand.CommandText = "select [SerialNo],[CabinNo],[Dat],[CustomerName],[ID_Proof],[LoginTime],[LogoutTime],[Duration],[Amount],[Particular] from Table1 where SerialNo = ?"
             ' Relies on the first selected cell holding the serial number of the highlighted row.
-            objconDb.Parameters.AddWithValue("@SerialNo", Me.PrintmakerGridView.SelectedCells.Item(0).Value)
+            objCommand.Parameters.AddWithValue("@SerialNo", Me.PrintmakerGridView.SelectedCells.Item(0).Value)
 
 
-            objconDb.Connection = OleCn
+            objCommand.Connection = OleCn
 
-            objdrSetup = objconDb.ExecuteReader
+            objReader = objCommand.ExecuteReader
 
 
             ' If no row has that serial, nothing is read and the dialog is not shown.
-            If objdrSetup.Read() Then
+            If objReader.Read() Then
                 'Load the dialogState
                 Dim EditFrm As New EntryFrm2
 
@@ -311,27 +311,27 @@ Public Class MainFrm
 
                 ' Reader columns are read by index 0 to 9, in the order of the SELECT list above.
                 ' Reordering that list shifts every field.
-                EditFrm.txtSerialNo.Text = UCase(objdrSetup.Item(0))
+                EditFrm.txtSerialNo.Text = UCase(objReader.Item(0))
 
-                EditFrm.CBFormState.SelectedItem = objdrSetup.Item(1).ToString
+                EditFrm.CBFormState.SelectedItem = objReader.Item(1).ToString
 
                 ' The stored date is turned into text and parsed back with CDate, both under the
                 ' current culture.
-                EditFrm.txtDate.Value = CDate(UCase(objdrSetup.Item(2)))
+                EditFrm.txtDate.Value = CDate(UCase(objReader.Item(2)))
 
-                EditFrm.txtName.Text = UCase(objdrSetup.Item(3))
+                EditFrm.txtName.Text = UCase(objReader.Item(3))
 
-                EditFrm.txtIDProof.Text = UCase(objdrSetup.Item(4).ToString)
+                EditFrm.txtIDProof.Text = UCase(objReader.Item(4).ToString)
 
-                EditFrm.txtLogin.Text = objdrSetup.Item(5).ToString
+                EditFrm.txtLogin.Text = objReader.Item(5).ToString
 
-                EditFrm.TxtLogout.Text = objdrSetup.Item(6).ToString
+                EditFrm.TxtLogout.Text = objReader.Item(6).ToString
 
-                EditFrm.TxtDuration.Text = objdrSetup.Item(7).ToString
+                EditFrm.TxtDuration.Text = objReader.Item(7).ToString
 
-                EditFrm.TxtAmount.Text = objdrSetup.Item(8).ToString
+                EditFrm.TxtAmount.Text = objReader.Item(8).ToString
 
-                EditFrm.TxtParticular.Text = UCase(objdrSetup.Item(9).ToString)
+                EditFrm.TxtParticular.Text = UCase(objReader.Item(9).ToString)
 
                 ' The reader and connection stay open while the edit dialog is shown. They are
                 ' closed only after it returns.
@@ -341,7 +341,7 @@ Public Class MainFrm
 
             OleCn.Close()
 
-            objdrSetup.Close()
+            objReader.Close()
 
 
         Catch ex As Exception
@@ -391,8 +391,8 @@ Public Class MainFrm
                         Exit Sub
                     End If
 
-                Catch vbe As Exception
-                    MessageBox.Show(vbe.Message, "Deletion Error")
+                Catch ex As Exception
+                    MessageBox.Show(ex.Message, "Deletion Error")
                     Exit Sub
                 End Try
 
@@ -451,7 +451,6 @@ Public Class MainFrm
         Dim MyReport As New ReportDocument
         Dim myTables As Tables
         Dim myTable As Table
-        Dim myTableLogonInfos As New TableLogOnInfos
         Dim myTableLogonInfo As New TableLogOnInfo
         Dim myConnectionInfo As New ConnectionInfo
         Try
@@ -681,7 +680,6 @@ Public Class MainFrm
         Dim MyReport As New ReportDocument
         Dim myTables As Tables
         Dim myTable As Table
-        Dim myTableLogonInfos As New TableLogOnInfos
         Dim myTableLogonInfo As New TableLogOnInfo
         Dim myConnectionInfo As New ConnectionInfo
         Try
@@ -790,7 +788,6 @@ Public Class MainFrm
             Dim MyReport As New ReportDocument
             Dim myTables As Tables
             Dim myTable As Table
-            Dim myTableLogonInfos As New TableLogOnInfos
             Dim myTableLogonInfo As New TableLogOnInfo
             Dim myConnectionInfo As New ConnectionInfo
             Try

@@ -12,17 +12,17 @@ Public Class RecordsSelection1
                 Dim res As DialogResult
                 res = MessageBox.Show("Do you want to delete Records? ", "Response", MessageBoxButtons.YesNo, MessageBoxIcon.Question)
                 If res = Windows.Forms.DialogResult.Yes Then
-                    Dim OleCn As OleDbConnection
+                    Dim cn As OleDbConnection
                     Try
-                        OleCn = Module1.OleCn
-                        If OleCn.State <> ConnectionState.Open Then
-                            OleCn.ConnectionString = Module1.StrConnection
-                            OleCn.Open()
+                        cn = Module1.OleCn
+                        If cn.State <> ConnectionState.Open Then
+                            cn.ConnectionString = Module1.StrConnection
+                            cn.Open()
 
                         End If
                         ' This clears only the local variable. Module1.OleCn stays open and is
                         ' used by the queries below.
-                        OleCn = Nothing
+                        cn = Nothing
                     Catch ex As Exception
                         MessageBox.Show(ex.Message, "Connection Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
                     End Try
@@ -58,10 +58,10 @@ Public Class RecordsSelection1
                         End If
 
 
-                    Catch bine As Exception
+                    Catch ex As Exception
                         ' Text that CDbl cannot convert also lands here, because pasted text does
                         ' not raise KeyPress.
-                        MessageBox.Show(bine.Message, "Deletion Error")
+                        MessageBox.Show(ex.Message, "Deletion Error")
                         Exit Sub
                     End Try
 
@@ -81,8 +81,8 @@ Public Class RecordsSelection1
         ' Lowercase letters and punctuation, including '.', are blocked, so only whole serial
         ' numbers can be typed.
         Dim NotAllowed As String = "abcdefghijklmnopqrstuvwxyz~`@#$%^&*()_-+={[}]:;'.><?|/\.!"
-        ' Character 8 is Backspace, which must always pass so entries can be corrected.
-        If AscW(e.KeyChar) <> 8 Then
+        ' Backspace must always pass so entries can be corrected.
+        If e.KeyChar <> ControlChars.Back Then
             If NotAllowed.IndexOf(e.KeyChar) <> -1 Then
                 e.Handled = True
             End If
@@ -92,7 +92,7 @@ Public Class RecordsSelection1
 
     Private Sub txtLastSNo_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtLastSNo.KeyPress
         Dim NotAllowed As String = "abcdefghijklmnopqrstuvwxyz~`@#$%^&*()_-+={[}]:;'.><?|/\.!"
-        If AscW(e.KeyChar) <> 8 Then
+        If e.KeyChar <> ControlChars.Back Then
             If NotAllowed.IndexOf(e.KeyChar) <> -1 Then
                 e.Handled = True
             End If
@@ -128,21 +128,20 @@ Public Class RecordsSelection1
 
                 Dim tables As CrystalDecisions.CrystalReports.Engine.Tables
                 Dim table As CrystalDecisions.CrystalReports.Engine.Table
-                Dim tableLogonInfos As New TableLogOnInfos
                 Dim tableLogonInfo As New TableLogOnInfo
                 Dim myConnectionInfo As New CrystalDecisions.Shared.ConnectionInfo
 
 
-                Dim OleCn As OleDbConnection
+                Dim cn As OleDbConnection
 
 
                 Try
-                    OleCn = Module1.OleCn
-                    If OleCn.State <> ConnectionState.Open Then
-                        OleCn.ConnectionString = Module1.StrConnection
-                        OleCn.Open()
+                    cn = Module1.OleCn
+                    If cn.State <> ConnectionState.Open Then
+                        cn.ConnectionString = Module1.StrConnection
+                        cn.Open()
                     End If
-                    OleCn = Nothing
+                    cn = Nothing
                 Catch ex As Exception
                     MessageBox.Show(ex.Message, "Message", MessageBoxButtons.OK, MessageBoxIcon.Information)
                 End Try

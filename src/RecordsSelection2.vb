@@ -90,7 +90,6 @@ Public Class RecordsSelection2
         If CBFormState.Text = "Print" Then
 
             Dim Report As New CrystalDecisions.CrystalReports.Engine.ReportDocument
-            Dim TableLogOnInfos As New CrystalDecisions.Shared.TableLogOnInfos
             Dim TableLogOnInfo As New CrystalDecisions.Shared.TableLogOnInfo
             Dim ConnectionInfo As New CrystalDecisions.Shared.ConnectionInfo
             Dim CrTable As CrystalDecisions.CrystalReports.Engine.Table

@@ -53,10 +53,6 @@ Namespace Global.CrystalDecisions.[Shared]
     Public Class TableLogOnInfo
         Public Property ConnectionInfo As New ConnectionInfo
     End Class
-
-    Public Class TableLogOnInfos
-        Inherits ObjectModel.Collection(Of TableLogOnInfo)
-    End Class
 End Namespace
 
 Namespace Global.CrystalDecisions.Windows.Forms
