@@ -321,11 +321,11 @@ Public Class MainFrm
 
                 EditFrm.txtName.Text = UCase(objReader.Item(3))
 
-                EditFrm.txtIDProof.Text = UCase(objReader.Item(4).ToString)
+                EditFrm.TxtIDProof.Text = UCase(objReader.Item(4).ToString)
 
-                EditFrm.txtLogin.Text = objReader.Item(5).ToString
+                EditFrm.TxtLogin.Text = objReader.Item(5).ToString
 
-                EditFrm.TxtLogout.Text = objReader.Item(6).ToString
+                EditFrm.txtLogout.Text = objReader.Item(6).ToString
 
                 EditFrm.TxtDuration.Text = objReader.Item(7).ToString
 
@@ -579,7 +579,7 @@ Public Class MainFrm
                             Dim cb As New OleDbCommandBuilder(OleDa)
                             DtaSet.Clear()
                             .Fill(DtaSet, "Table1")
-                            GridView2(PrintmakerGridView)
+                            MarkingGridView(PrintmakerGridView)
                             Navigation()
                             ' Changing the text arms the second click. The single-record items are
                             ' disabled while rows are being marked.
@@ -766,7 +766,7 @@ Public Class MainFrm
                             Dim cb As New OleDbCommandBuilder(OleDa)
                             DtaSet.Clear()
                             .Fill(DtaSet, "Table1")
-                            GridView2(PrintmakerGridView)
+                            MarkingGridView(PrintmakerGridView)
                             Navigation()
                             MultipleToolStripMenuItemPrint.Text = "Print Selected Records"
                             MultipleToolStripMenuItemDelete.Enabled = False

@@ -26,7 +26,7 @@ Module Module1
     ''' <summary>
     ''' The marking layout: a check box column with an empty header first, then Table1's columns.
     ''' </summary>
-    Public Sub GridView2(ByVal grid As DataGridView)
+    Public Sub MarkingGridView(ByVal grid As DataGridView)
         grid.Columns.Add(New DataGridViewCheckBoxColumn)
         GridView(grid)
     End Sub
